@@ -1,0 +1,63 @@
+Namespace WindowsApplication1
+Partial Public Class Form15
+    Inherits System.Windows.Forms.Form
+
+
+    Private Sub Form15_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If woswr_vibor > 0 Then Button6.Visible = True Else Button6.Visible = False
+        If akt_vibor > 0 Then ListBox1.Visible = False
+        S_katalog = "moduli\moduli"
+        S_prefix = "mod"
+        S_koren = 1000
+        S_vkl = 0
+        ' Val takes only the leading number, so an empty or non-numeric file gives 0 and only text
+        ' starting with 1 triggers obnov.
+        If My.Computer.FileSystem.FileExists("moduli\setvkl.haccp") Then S_vkl = Val(My.Computer.FileSystem.ReadAllText("moduli\setvkl.haccp"))
+        If S_vkl = 1 Then obnov()
+        forma()
+
+    End Sub
+    Sub forma()
+        Panel7.Location = New Point(0, 0) : Panel7.Size = New Size(899, 752) : Panel7.Visible = False
+        Me.WindowState = FormWindowState.Maximized
+        haccp.Timer1.Start() : ComboBox1.DropDownStyle = ComboBoxStyle.DropDownList
+        With haccp
+            .Label12.Text = "Результати процесуального контролю" : .GroupBox3.Visible = True
+            .Panel1.Size = New Size(0, 0)
+        End With
+        Timer1.Start()
+        obnulfile()
+        ' These main-window entry points are disabled so this screen cannot be opened again while
+        ' it is open.
+        haccp.PictureBox4.Enabled = False : haccp.ToolStripButton4.Enabled = False : haccp.ПротоколыПроцToolStripMenuItem.Enabled = False
+        ' A zero size hides the button while it stays Visible and enabled.
+        Button2.Size = New Size(0, 0)
+        ' Every cell starts as a dashed placeholder so unfilled fields still print.
+        tb1 = "--------" : tb2 = "--------" : tb3 = "--------" : tb4 = "--------" : tb5 = "--------" : tb6 = "--------"
+        tb7 = "--------" : tb8 = "--------" : tb9 = "--------"
+        ' Relative paths depend on the working directory; a missing template file throws here.
+        kolon1 = My.Computer.FileSystem.ReadAllText("./moduli/moduli/protokol/1kolon.txt") : kolon2 = My.Computer.FileSystem.ReadAllText("./moduli/moduli/protokol/2kolon.txt")
+        fr0 = My.Computer.FileSystem.ReadAllText("./moduli/moduli/protokol/fr0.txt") : fr01 = My.Computer.FileSystem.ReadAllText("./moduli/moduli/protokol/fr01.txt")
+        ' Order matters: the licence holder's name goes between the two column fragments.
+        fr1 = fr0 & kolon1 & haccp.Licensia & kolon2 & fr01
+        fr2 = My.Computer.FileSystem.ReadAllText("./moduli/moduli/protokol/fr2.txt")
+        frp1 = "<tr> <td width='36%'><b><font face='Times New Roman, Times, serif' size='2'>"
+        frp2 = "</font></b></td><td width='64%'><font size='2' face='Times New Roman, Times, serif'>"
+        frp3 = "</font></td></tr>"
+        ' Same as the frp row but with a fixed 36-pixel height.
+        fro1 = " <tr><td width='36%' height='36'><b><font face='Times New Roman, Times, serif' size='2'>"
+        fro2 = "</font></b></td><td width='64%' height='36'><font size='2' face='Times New Roman, Times, serif'>"
+        fro3 = "</font></td></tr>"
+        numasif = 0
+        papka_god = ComboBox1.Text
+        vd = Data_cas()
+        ' Fixed positions need at least 16 characters, or Substring throws.
+        a_god = vd.Substring(8, 2) : a_den = vd.Substring(3, 2) : a_cas = vd.Substring(0, 2) : a_min = vd.Substring(11, 2) : a_min2 = vd.Substring(14, 2)
+        ' The two-digit year gets a "20" prefix, so "24" becomes "2024", before monia runs.
+        ComboBox1.Text = "20" & a_god : monia()
+        DataGridView1.DefaultCellStyle.WrapMode = DataGridViewTriState.True
+        GroupBox4.Size = New Size(0, 0)
+    End Sub
+
+End Class
+End Namespace

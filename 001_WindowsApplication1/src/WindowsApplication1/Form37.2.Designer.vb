@@ -1,0 +1,69 @@
+Namespace WindowsApplication1
+Partial Class Form37
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents RichTextBox3 As System.Windows.Forms.RichTextBox
+    Friend WithEvents LabelA4 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents LabelA2 As System.Windows.Forms.Label
+    Friend WithEvents LabelA3 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents LabelA1 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents LabelA As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox2 As System.Windows.Forms.ListBox
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents RichTextBox2 As System.Windows.Forms.RichTextBox
+    Friend WithEvents RichTextBox4 As System.Windows.Forms.RichTextBox
+    Friend WithEvents RichTextBox5 As System.Windows.Forms.RichTextBox
+    Friend WithEvents LabelA5 As System.Windows.Forms.Label
+    Friend WithEvents RichTextBox6 As System.Windows.Forms.RichTextBox
+    Friend WithEvents LabelA6 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button32 As System.Windows.Forms.Button
+    Friend WithEvents Button33 As System.Windows.Forms.Button
+    Friend WithEvents Button34 As System.Windows.Forms.Button
+    Friend WithEvents Button35 As System.Windows.Forms.Button
+    Friend WithEvents Button76 As System.Windows.Forms.Button
+    Friend WithEvents Button77 As System.Windows.Forms.Button
+    Friend WithEvents Button78 As System.Windows.Forms.Button
+    Friend WithEvents Button79 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button92 As System.Windows.Forms.Button
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Button81 As System.Windows.Forms.Button
+    Friend WithEvents Button91 As System.Windows.Forms.Button
+    Friend WithEvents Button73 As System.Windows.Forms.Button
+    Friend WithEvents RichTextBox7 As System.Windows.Forms.RichTextBox
+    Friend WithEvents LabelA7 As System.Windows.Forms.Label
+    Friend WithEvents RichTextBox8 As System.Windows.Forms.RichTextBox
+    Friend WithEvents LabelA8 As System.Windows.Forms.Label
+    Friend WithEvents RichTextBox9 As System.Windows.Forms.RichTextBox
+    Friend WithEvents LabelA9 As System.Windows.Forms.Label
+    Friend WithEvents RichTextBox10 As System.Windows.Forms.RichTextBox
+    Friend WithEvents LabelA10 As System.Windows.Forms.Label
+    Friend WithEvents RichTextBox11 As System.Windows.Forms.RichTextBox
+    Friend WithEvents LabelA11 As System.Windows.Forms.Label
+    Friend WithEvents RichTextBox12 As System.Windows.Forms.RichTextBox
+    Friend WithEvents LabelA12 As System.Windows.Forms.Label
+    Friend WithEvents RichTextBox13 As System.Windows.Forms.RichTextBox
+    Friend WithEvents LabelA13 As System.Windows.Forms.Label
+    Friend WithEvents RichTextBox14 As System.Windows.Forms.RichTextBox
+    Friend WithEvents LabelA14 As System.Windows.Forms.Label
+    Friend WithEvents RichTextBox15 As System.Windows.Forms.RichTextBox
+    Friend WithEvents LabelA15 As System.Windows.Forms.Label
+    Friend WithEvents RichTextBox16 As System.Windows.Forms.RichTextBox
+End Class
+End Namespace

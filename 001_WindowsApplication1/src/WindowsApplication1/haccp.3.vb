@@ -1,0 +1,584 @@
+Namespace WindowsApplication1
+Partial Public Class haccp
+    Inherits System.Windows.Forms.Form
+
+    Public baga3 As Integer
+    Public baga14 As Integer
+    Public baga15 As Integer
+    Public baga24 As Integer
+    Public baga35 As Integer
+    Public baga37 As Integer
+    Public baga38 As Integer
+    Public baga40 As Integer
+    Public baga41 As Integer
+    Public baga50 As Integer
+    Public baga53 As Integer
+    Public baga100 As Integer
+    Public baga200 As Integer
+
+    Private Sub ЛицензияToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+        MessageBox.Show("Согласно лицензии  AOP.UA.10000.1000000000-10000000-001/07.12.2015 правом использования и распространения программного обеспечения  HACCP-TRADING на территории Украины обладает ГС «СЕЙФФУД-ЕКЗАМПЛ» (SAFEFOOD-EXAMPLE)" & vbCrLf & vbCrLf & "Правом пользования HACCP-TRADING без передачи третьим лицам обладает: " & Licensia, "Лицензия")
+    End Sub
+    Private Sub АудитToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+        f27.WindowState = FormWindowState.Normal
+        f27.ShowDialog()
+    End Sub
+    Private Sub ToolStripButton19_Click(sender As Object, e As EventArgs)
+        f77.WindowState = FormWindowState.Normal
+        f77.ShowDialog()
+        f77.z = 1
+        f77.n = 0
+    End Sub
+    Private Sub ToolStripButton20_Click(sender As Object, e As EventArgs)
+        f78.WindowState = FormWindowState.Normal
+        f78.ShowDialog()
+        f78.z = 1
+        f78.n = 0
+    End Sub
+    Private Sub Timer200_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer200.Tick
+        If okot = 1 Then
+            Label20.Text = "Диалог"
+
+        Else
+            Label20.Text = ""
+        End If
+
+    End Sub
+
+    Private Sub ОбученияАтестацииToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ОбученияАтестацииToolStripMenuItem.Click
+        TopMost = False
+        f22.Label2.Text = "Навчання, атестація, Проведення інструктажів"
+        f22.Label1.Text = "Даний документ допоможе вам вести розділ протоколювання ЗАХОДІВ"
+        f22.fifa = ".\moduli\doc\wrd\info\obuc.doc"
+        f22.fifa2 = "Теми для навчань"
+        f22.WindowState = FormWindowState.Normal
+        f22.ShowDialog()
+    End Sub
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        sapadat()
+    End Sub
+
+    Private Sub СкачатьСамоучительToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim a As String = ""
+        If My.Computer.FileSystem.FileExists("moduli\setinter.txt") = True Then
+            If My.Computer.FileSystem.FileExists("moduli\setinter.txt") = True Then
+                a = Trim(My.Computer.FileSystem.ReadAllText("moduli\setinter.txt"))
+                If a.IndexOf(vbCrLf) > -1 Then
+                    a = Trim(put_internet_sprav.Substring(0, put_internet_sprav.IndexOf(vbCrLf)))
+                End If
+                a = a & "download.php?attachment=haccp_manfger.pdf"
+            End If
+        End If
+        If My.Computer.Network.IsAvailable = True Then
+
+            MessageBox.Show("Внимание сейчас с помощь Вашего браузера, который используется по умолчанию будет скачен Самоучитель в файле  haccp_manfger.pdf в папку которая настроена для скачивания файлов." & vbCrLf & vbCrLf & "Открыть этот файл можно с помощью специального PDF-ПРОСМОТРЩИКА, скачать который можно в интернете." & vbCrLf & vbCrLf & "Для возвращения в основную программу просто закройте браузер. ", "Сообщение")
+            Process.Start(a)
+        Else
+            MessageBox.Show(" Нет подключения к интернету", "Сообщение")
+        End If
+    End Sub
+    Private Sub ОтветственныйToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        f82.WindowState = FormWindowState.Normal
+        f82.ShowDialog()
+    End Sub
+    Public Sub PictureBox_1()
+        Dim f1 As New Form1
+        f1.MdiParent = Me
+        f1.ShowIcon = True
+        f1.ShowInTaskbar = True
+        f1.Show()
+        Timer1.Stop()
+        sakr()
+        baga = 1
+        Timer1.Start()
+
+        PictureBox1.Enabled = False
+
+        ToolStripButton1.Enabled = False
+
+
+        ХронологическимиМониторингамиToolStripMenuItem.Enabled = False
+
+        УправлениеХронологическимиМониторингамиToolStripMenuItem.Enabled = False
+    End Sub
+    Public Sub PictureBox_3()
+
+        Dim f14 As New Form14
+        f14.MdiParent = Me
+        f14.ShowIcon = True
+        f14.ShowInTaskbar = True
+        sakr()
+        baga14 = 1
+        f14.Show()
+
+
+        Timer1.Start()
+    End Sub
+    Public Sub PictureBox_11()
+
+
+        Dim f38 As New Form38
+        f38.MdiParent = Me
+        f38.ShowIcon = True
+        f38.ShowInTaskbar = True
+        sakr()
+        baga38 = 1
+        f38.Show()
+
+
+        Timer1.Start()
+    End Sub
+    Public Sub PictureBox_8()
+        Dim f24 As New Form24
+        f24.MdiParent = Me
+        f24.ShowIcon = True
+        f24.ShowInTaskbar = True
+        sakr()
+        baga24 = 1
+        f24.Show()
+
+
+        Timer1.Start()
+
+    End Sub
+
+    Private Sub ПротоколыХронологическихМониторинговToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Dim f3 As New Form3
+        f3.MdiParent = Me
+        f3.ShowIcon = True
+        f3.ShowInTaskbar = True
+        sakr()
+        baga3 = 1
+        f3.Show()
+
+
+        Timer1.Start()
+    End Sub
+
+    Private Sub ПротоколыПроцессуальныхМониторинговToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Dim f15 As New Form15
+        f15.MdiParent = Me
+        f15.ShowIcon = True
+        f15.ShowInTaskbar = True
+        sakr()
+        baga15 = 1
+        f15.Show()
+
+
+        Timer1.Start()
+    End Sub
+
+    Private Sub ПротоколированиеМероприятийToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+        Dim f40 As New Form40
+        f40.MdiParent = Me
+        f40.ShowIcon = True
+        f40.ShowInTaskbar = True
+        sakr()
+        baga40 = 1
+        f40.Show()
+
+        Timer1.Start()
+    End Sub
+
+    Private Sub ПротоколированиеСобытийToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+        Dim f35 As New Form35
+        f35.MdiParent = Me
+        f35.ShowIcon = True
+        f35.ShowInTaskbar = True
+        sakr()
+        baga35 = 1
+        f35.Show()
+
+
+        Timer1.Start()
+    End Sub
+
+    Private Sub ХронологическихМониторинговToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        PictureBox_1()
+    End Sub
+
+    Private Sub ПланаHACCPToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Dim f53 As New Form53
+        f53.MdiParent = Me
+        f53.ShowIcon = True
+        f53.ShowInTaskbar = True
+        sakr()
+        baga53 = 1
+        f53.Show()
+
+
+        Timer1.Start()
+    End Sub
+
+    Private Sub ИйToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Dim f50 As New Form50
+        f50.MdiParent = Me
+        f50.ShowIcon = True
+        f50.ShowInTaskbar = True
+        sakr()
+        baga50 = 1
+        f50.Show()
+
+
+        Timer1.Start()
+    End Sub
+
+    Private Sub ПротоколированияСобытToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        PictureBox_8()
+
+    End Sub
+
+    Private Sub ПроцессуальныхМониторинговToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        PictureBox_3()
+    End Sub
+
+
+    Private Sub ПротоколированияМероприятийToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        PictureBox_11()
+    End Sub
+
+    Private Sub ПрослеживаемостьToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        GroupBox6.Visible = True
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        GroupBox6.Visible = False
+
+    End Sub
+
+    Private Sub УдаленныйДоступToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+        Dim f73 As New Form73
+        f73.WindowState = FormWindowState.Normal
+        f73.ShowDialog()
+    End Sub
+    Private Sub PictureBox16_Click(sender As Object, e As EventArgs) Handles PictureBox16.Click
+        Dim f100 As New Form100
+        f100.MdiParent = Me
+        f100.ShowIcon = True
+        f100.ShowInTaskbar = True
+        sakr()
+        baga100 = 1
+        f100.Show()
+
+
+        Timer1.Start()
+    End Sub
+    Private Sub ПоверкаИзмерительнойТехникиToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ПоверкаИзмерительнойТехникиToolStripMenuItem.Click
+        Dim f100 As New Form100
+        f100.MdiParent = Me
+        f100.ShowIcon = True
+        f100.ShowInTaskbar = True
+        sakr()
+        baga100 = 1
+        f100.Show()
+
+
+        Timer1.Start()
+    End Sub
+    Private Sub ToolStripButton21_Click(sender As Object, e As EventArgs) Handles ToolStripButton21.Click
+        Dim f100 As New Form100
+        f100.MdiParent = Me
+        f100.ShowIcon = True
+        f100.ShowInTaskbar = True
+        sakr()
+        baga100 = 1
+        f100.Show()
+
+
+        Timer1.Start()
+    End Sub
+    Private Sub ДержпродспоживслужбаToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ДержпродспоживслужбаToolStripMenuItem.Click
+        GroupBox3.Visible = False
+        Dim f62 As New Form62
+        f62.ShowDialog()
+        Dim f200 As New Form200
+        f200.MdiParent = Me
+
+        f200.ShowIcon = True
+        f200.ShowInTaskbar = True
+        sakr()
+
+
+        ДержпродспоживслужбаToolStripMenuItem.Enabled = False
+
+        baga200 = 1
+        f200.Show()
+        Timer1.Start()
+
+
+    End Sub
+    Sub fo206()
+
+        Dim f206 As New Form206
+        f206.MdiParent = Me
+        f206.ShowIcon = True
+        f206.ShowInTaskbar = True
+
+
+        f206.Show()
+    End Sub
+    Sub fo3()
+
+        Dim f3 As New Form3
+        f3.MdiParent = Me
+        f3.ShowIcon = True
+        f3.ShowInTaskbar = True
+        sakr()
+        baga3 = 1
+        f3.akt_vibor = Akt_dps
+        f3.woswr_vibor = Woswr_dps
+        f3.Show()
+
+
+        Timer1.Start()
+    End Sub
+    Sub fo15()
+
+
+        Dim f15 As New Form15
+        f15.MdiParent = Me
+        f15.ShowIcon = True
+        f15.ShowInTaskbar = True
+        sakr()
+        baga15 = 1
+        f15.akt_vibor = Akt_dps
+        f15.woswr_vibor = Woswr_dps
+        f15.Show()
+
+
+        Timer1.Start()
+    End Sub
+    Sub fo40()
+
+        Dim f40 As New Form40
+        f40.MdiParent = Me
+        f40.ShowIcon = True
+        f40.ShowInTaskbar = True
+        sakr()
+        baga40 = 1
+        f40.akt_vibor = Akt_dps
+        f40.woswr_vibor = Woswr_dps
+        f40.Show()
+
+
+        Timer1.Start()
+    End Sub
+    Sub fo35()
+
+        Dim f35 As New Form35
+        f35.MdiParent = Me
+        f35.ShowIcon = True
+        f35.ShowInTaskbar = True
+        sakr()
+        baga35 = 1
+        f35.akt_vibor = Akt_dps
+        f35.woswr_vibor = Woswr_dps
+        f35.Show()
+
+
+        Timer1.Start()
+    End Sub
+    Sub fo50()
+        Dim f50 As New Form50
+        f50.MdiParent = Me
+        f50.ShowIcon = True
+        f50.ShowInTaskbar = True
+        sakr()
+        baga50 = 1
+
+        f50.woswr_vibor = Woswr_dps
+        f50.Show()
+
+
+        Timer1.Start()
+    End Sub
+    Sub fo37()
+
+
+        Dim f37 As New Form37
+        f37.MdiParent = Me
+        f37.ShowIcon = True
+        f37.ShowInTaskbar = True
+        sakr()
+        baga37 = 1
+
+        f37.woswr_vibor = Woswr_dps
+        f37.Show()
+
+
+        Timer1.Start()
+    End Sub
+
+    Sub fo43()
+        Dim f43 As New Form43
+        f43.WindowState = FormWindowState.Normal
+        f43.ShowDialog()
+    End Sub
+    Sub fo100()
+        Dim f100 As New Form100
+        f100.MdiParent = Me
+        f100.ShowIcon = True
+        f100.ShowInTaskbar = True
+        sakr()
+        baga100 = 1
+
+        f100.woswr_vibor = Woswr_dps
+        f100.Show()
+
+
+        Timer1.Start()
+    End Sub
+    Sub registracia()
+        Dim i As Boolean
+        i = My.Computer.FileSystem.FileExists("moduli\fort2.haccp")
+        If i = False Then
+            TopMost = False
+            Dim f102 As New Form102
+            f102.WindowState = FormWindowState.Normal
+            f102.ShowDialog()
+        End If
+    End Sub
+    Private Sub RassfToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        If My.Computer.Network.IsAvailable = True Then
+            Dim f101 As New Form101
+            f101.WindowState = FormWindowState.Normal
+            f101.ShowDialog()
+        Else
+            MessageBox.Show(" Вы не подключены к интернету", "Сообщение")
+        End If
+
+
+    End Sub
+
+    Private Sub РегистрацияToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles РегистрацияToolStripMenuItem.Click
+        Dim f102 As New Form102
+        f102.WindowState = FormWindowState.Normal
+        f102.ShowDialog()
+    End Sub
+
+    Private Sub ПрограммаToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ПрограммаToolStripMenuItem.Click
+        MessageBox.Show("Комп’ютерна програма «HACCP-TRADING» " & vbCrLf & "Свідоцтво про реєстрацію авторського права від 13.05.2017 № 71867", "Сообщение")
+    End Sub
+
+    Private Sub ОсновныеХарактеристикиСистемыToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ОсновныеХарактеристикиСистемыToolStripMenuItem1.Click
+        GroupBox6.Visible = False
+        Dim f37 As New Form37
+        f37.MdiParent = Me
+        f37.ShowIcon = True
+        f37.ShowInTaskbar = True
+        sakr()
+        baga37 = 1
+        f37.Show()
+
+
+        Timer1.Start()
+    End Sub
+
+    Private Sub ТехнологическиеСхемыToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ТехнологическиеСхемыToolStripMenuItem.Click
+        Dim f43 As New Form43
+        f43.WindowState = FormWindowState.Normal
+        f43.ShowDialog()
+    End Sub
+
+    Private Sub ПланыHACCPToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ПланыHACCPToolStripMenuItem.Click
+        GroupBox6.Visible = False
+        Dim f50 As New Form50
+        f50.MdiParent = Me
+        f50.ShowIcon = True
+        f50.ShowInTaskbar = True
+        sakr()
+        baga50 = 1
+        f50.Show()
+
+
+        Timer1.Start()
+
+    End Sub
+
+    Private Sub РезультатыМиниторингаКТКToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles РезультатыМиниторингаКТКToolStripMenuItem.Click
+        GroupBox6.Visible = False
+        Dim f53 As New Form53
+        f53.MdiParent = Me
+        f53.ShowIcon = True
+        f53.ShowInTaskbar = True
+        sakr()
+        baga53 = 1
+        f53.Show()
+
+
+        Timer1.Start()
+    End Sub
+
+    Private Sub ДеревоРешенийToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ДеревоРешенийToolStripMenuItem.Click
+        Dim f59 As New Form59
+        f59.WindowState = FormWindowState.Normal
+        f59.ShowDialog()
+    End Sub
+
+    Private Sub КакРаботатьToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        If My.Computer.Network.IsAvailable = True Then
+
+            baga = 7
+            Dim f209 As New Form209
+            f209.ShowDialog()
+            Me.Close()
+        Else
+            MessageBox.Show(" Немає мережі" & vbCrLf & "Підключіть комп'ютер до Інтернету і повторіть операцію", "Повідомлення")
+        End If
+    End Sub
+
+
+    Private Sub ЭлектронныйОтчетToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ЭлектронныйОтчетToolStripMenuItem.Click
+        Dim f54 As New Form54
+        S_vkl = 0
+        If My.Computer.FileSystem.FileExists("moduli\setvkl.haccp") = True Then
+
+            S_vkl = Val(My.Computer.FileSystem.ReadAllText("moduli\setvkl.haccp"))
+
+        End If
+        If S_vkl <> 1 Then
+            f54.WindowState = FormWindowState.Normal
+            f54.ShowDialog()
+        Else
+            MessageBox.Show("Данный компьютер не является главным компьютером системы и не формирует собственный отчет." & vbCrLf & "Есть возможность просмотреть отчет сохраненный на сервере.", "Сообщение")
+            Dim f45 As New Form45
+            f45.Label1.Text = "Скачать отчет с сервера"
+            f45.ShowDialog()
+
+            If f45.Dialog = 1 Then
+                Dim f71 As New Form71
+                f71.ShowDialog()
+            End If
+        End If
+    End Sub
+
+    Private Sub ІнспекторамToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ІнспекторамToolStripMenuItem.Click
+        Dim f63 As New Form63
+        f63.ShowDialog()
+    End Sub
+
+    Private Sub ДокументиHACCPToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ДокументиHACCPToolStripMenuItem.Click
+        Dim f208 As New Form208
+        f208.ShowDialog()
+    End Sub
+    Sub ks()
+        Dim f41 As New Form41
+        f41.MdiParent = Me
+        f41.ShowIcon = True
+        f41.ShowInTaskbar = True
+        sakr()
+        baga41 = 1
+        f41.Show()
+
+
+        Timer1.Start()
+    End Sub
+
+    Private Sub ЛіцензіяToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ЛіцензіяToolStripMenuItem.Click
+        MessageBox.Show("Комп’ютерна програма «HACCP-TRADING» " & vbCrLf & "Свідоцтво про реєстрацію №71867 від 13.05.2017 Державної служби інтелектуальної власності України." & vbCrLf & "Право розповсюдження програми на території України має  PUBLIC UNION «SAFEFOOD-EXAMPLE». " & vbCrLf & "Ліцензію на право користування HACCP-TRADING без передачі третім особам має:" & Licensia, "Ліцензія")
+    End Sub
+End Class
+End Namespace
