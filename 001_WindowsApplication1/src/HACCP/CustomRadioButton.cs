@@ -15,7 +15,7 @@ namespace HACCP
         public static readonly BindableProperty TextProperty = BindableProperty.Create(nameof(Text), typeof(string), typeof(CustomRadioButton), null, BindingMode.TwoWay);
         public static readonly BindableProperty FontSizeProperty = BindableProperty.Create(nameof(FontSize), typeof(double), typeof(CustomRadioButton), 0.0, BindingMode.TwoWay);
         public static readonly BindableProperty CommandProperty = BindableProperty.Create(nameof(Command), typeof(ICommand), typeof(CustomRadioButton), null);
-        public static readonly BindableProperty TextColorProperty = BindableProperty.Create<CustomRadioButton, Color>(p => p.TextColor, Color.Black, BindingMode.OneWay);
+        public static readonly BindableProperty TextColorProperty = BindableProperty.Create(nameof(TextColor), typeof(Color), typeof(CustomRadioButton), Color.Black, BindingMode.OneWay);
 
         public ICommand Command
         {
@@ -25,7 +25,7 @@ namespace HACCP
 
         public bool Checked
         {
-            get { return this.GetValue<bool>(CheckedProperty); }
+            get { return (bool)GetValue(CheckedProperty); }
             set
             {
                 SetValue(CheckedProperty, value);
@@ -37,17 +37,17 @@ namespace HACCP
 
         public String Text
         {
-            get { return this.GetValue<String>(TextProperty); }
+            get { return (String)GetValue(TextProperty); }
             set { SetValue(TextProperty, value); }
         }
         public Color TextColor
         {
-            get { return this.GetValue<Color>(TextColorProperty); }
+            get { return (Color)GetValue(TextColorProperty); }
             set { SetValue(TextColorProperty, value); }
         }
         public double FontSize
         {
-            get { return this.GetValue<double>(FontSizeProperty); }
+            get { return (double)GetValue(FontSizeProperty); }
             set { SetValue(FontSizeProperty, value); }
         }
 

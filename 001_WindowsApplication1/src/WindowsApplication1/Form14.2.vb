@@ -22,8 +22,8 @@ Partial Public Class Form14
     Friend WithEvents Button17 As System.Windows.Forms.Button
 
     Dim mod2 As String
-    Dim Masif() As String
-    Dim Masif2() As String
+    Dim Masif(1000) As String
+    Dim Masif2(1000) As String
     Dim numasif As Integer
     Dim nm As String
     Dim nmm As String
@@ -38,9 +38,9 @@ Partial Public Class Form14
 
     Dim opus As String
     Dim fileExists As Boolean
-    Public f16 As Form16
-    Public f7 As Form7
-    Public f9 As Form9
+    Public f16 As New Form16
+    Public f7 As New Form7
+    Public f9 As New Form9
 
     Dim posl_mon As Integer 'номер последнего мониторинга
 

@@ -11,6 +11,23 @@ Partial Public Class Form14
     Friend WithEvents Button21 As System.Windows.Forms.Button
     Friend WithEvents Button22 As System.Windows.Forms.Button
 
+    Dim mod3, mod8 As String
+    Dim datamon As String
+    Dim Rich2 As String
+    Dim vibor2 As Integer
+    Dim grom As Integer
+    Dim monitorang_pusk As Integer
+    Dim grafik_file As String
+    Dim grafik_data As String
+    Dim grafik_god As String
+    Dim grafik_data2 As Long
+    Dim grafik_min As Long
+    Dim grafik_max As Long
+    Dim a_god_public As String
+    Dim a_den_public As String
+    Dim a_cas_public As String
+    Public f6 As New Form6
+
     Private Sub Form14_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Button23.Visible = True

@@ -52,10 +52,10 @@ Partial Public Class Form15
     Dim numasif As Integer, sss As Integer
     ''' <summary>
     ''' Field initializers run on construction, before InitializeComponent, so every Form15 builds
-    ''' its own Form18 and Form7 even if they are never shown. These instances are Public, so other
+    ''' its own Form5 and Form7 even if they are never shown. These instances are Public, so other
     ''' forms can reach them through the Form15 reference.
     ''' </summary>
-    Public f18 As New Form18
+    Public f18 As New Form5
     Public f7 As New Form7
     Dim L1 As String, L2 As String, L3 As String, L9 As String, L13 As String, L15 As String
     Dim L17 As String, L18 As String, Ln As String

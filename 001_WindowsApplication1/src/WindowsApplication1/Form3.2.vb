@@ -119,5 +119,27 @@ Partial Public Class Form3
         GroupBox4.Size = New Size(0, 0)
     End Sub
 
+    ''' <summary>
+    ''' Fills ListBox1 with every monitoring mod1001..mod2000 that has a protokol.haccp, and Masif
+    ''' with its folder number at the same index. The first one is selected only if one was found.
+    ''' </summary>
+    Public Sub monia()
+        ListBox1.Items.Clear()
+        ListBox2.Items.Clear()
+        numasif = 0
+        Dim fle As String
+        Dim objekt As String
+        For i = 1 To 1000
+            objekt = 1000 + i
+            fle = "./moduli/mod" & objekt & "/protokol.haccp"
+            If My.Computer.FileSystem.FileExists(fle) Then
+                ListBox1.Items.Add(My.Computer.FileSystem.ReadAllText(fle))
+                Masif(numasif) = objekt
+                numasif = numasif + 1
+            End If
+        Next
+        If ListBox1.Items.Count > 0 Then ListBox1.SelectedIndex = 0
+    End Sub
+
 End Class
 End Namespace

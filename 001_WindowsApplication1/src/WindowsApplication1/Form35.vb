@@ -31,7 +31,7 @@ Public Class Form35
     Private Masif(1000) As String
     Private numasif As Integer
     Private sss As Integer
-    Public f18 As New Form18
+    Public f18 As New Form5
     Private L1, L2, L3 As String  ' название журнала 1,2,3
     Private L9, L13, L15, L17, L18, Ln As String
     Private L15_pusk As Integer

@@ -63,5 +63,49 @@ Partial Public Class Form37
 		sagrus()
 	End Sub
 
+	''' <summary>
+	''' Hides every item control until a section and subsection are chosen; pola shows them again.
+	''' </summary>
+	Sub vikl()
+		LabelA.Visible = False : Label3.Visible = False
+		LabelA1.Visible = False : LabelA2.Visible = False : LabelA3.Visible = False : LabelA4.Visible = False : LabelA5.Visible = False : LabelA6.Visible = False
+		LabelA7.Visible = False : LabelA8.Visible = False : LabelA9.Visible = False : LabelA10.Visible = False : LabelA11.Visible = False : LabelA12.Visible = False
+		LabelA13.Visible = False : LabelA14.Visible = False : LabelA15.Visible = False : LabelA16.Visible = False : LabelA17.Visible = False : LabelA18.Visible = False
+		RichTextBox1.Visible = False : RichTextBox2.Visible = False : RichTextBox3.Visible = False : RichTextBox4.Visible = False : RichTextBox5.Visible = False : RichTextBox6.Visible = False
+		RichTextBox7.Visible = False : RichTextBox8.Visible = False : RichTextBox9.Visible = False : RichTextBox10.Visible = False : RichTextBox11.Visible = False : RichTextBox12.Visible = False
+		RichTextBox13.Visible = False : RichTextBox14.Visible = False : RichTextBox15.Visible = False : RichTextBox16.Visible = False : RichTextBox17.Visible = False : RichTextBox18.Visible = False
+		Button1.Visible = False : Button2.Visible = False : Button3.Visible = False : Button4.Visible = False : Button5.Visible = False : Button6.Visible = False
+		Button7.Visible = False : Button8.Visible = False : Button9.Visible = False : Button10.Visible = False : Button11.Visible = False : Button12.Visible = False
+		Button13.Visible = False : Button14.Visible = False : Button15.Visible = False : Button16.Visible = False : Button17.Visible = False
+		Button32.Visible = False : Button33.Visible = False : Button34.Visible = False : Button35.Visible = False : Button36.Visible = False : Button37.Visible = False
+		Button38.Visible = False : Button39.Visible = False : Button40.Visible = False : Button41.Visible = False : Button42.Visible = False : Button43.Visible = False
+		Button44.Visible = False : Button45.Visible = False : Button46.Visible = False : Button47.Visible = False : Button48.Visible = False
+		Label4.Visible = True
+		Button77.Visible = False
+		Button78.Visible = False
+		CheckBox1.Visible = False
+		PictureBox1.Visible = False
+	End Sub
+
+	''' <summary>
+	''' Lists the sections: every folder ./moduli/hr/mod1 to mod1000 whose name file "a" exists.
+	''' Masif maps list positions to folder numbers; posl_mon ends as the highest number found.
+	''' </summary>
+	Sub sagrus()
+		posl_mon = 0
+		numasif = 0
+		Dim i As Integer
+		For i = 1 To 1000
+			mod2 = "./moduli/hr/mod" & i & "/a"
+			fileExists = My.Computer.FileSystem.FileExists(mod2)
+			If fileExists = True Then
+				ListBox1.Items.Add(My.Computer.FileSystem.ReadAllText(mod2))
+				Masif(numasif) = i
+				posl_mon = i
+				numasif = numasif + 1
+			End If
+		Next i
+	End Sub
+
 End Class
 End Namespace

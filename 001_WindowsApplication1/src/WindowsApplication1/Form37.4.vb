@@ -842,5 +842,39 @@ Partial Public Class Form37
     End Sub
 #End Region
 
+    ''' <summary>
+    ''' Empties the texts of the item whose caption was just removed (letter bukv) in every
+    ''' subsection of the section, so adding the item again starts blank.
+    ''' </summary>
+    Sub ocis()
+        Dim j As Integer
+        For j = 0 To ListBox2.Items.Count - 1
+            mod3 = "./moduli/hr/mod" & Masif(ListBox1.SelectedIndex) & "/" & bukv & Masif2(j)
+            If My.Computer.FileSystem.FileExists(mod3) = True Then
+                My.Computer.FileSystem.WriteAllText(mod3, "", False)
+            End If
+        Next
+        Select Case bukv
+            Case "b" : RichTextBox1.Text = ""
+            Case "c" : RichTextBox2.Text = ""
+            Case "d" : RichTextBox3.Text = ""
+            Case "e" : RichTextBox4.Text = ""
+            Case "f" : RichTextBox5.Text = ""
+            Case "g" : RichTextBox6.Text = ""
+            Case "h" : RichTextBox7.Text = ""
+            Case "i" : RichTextBox8.Text = ""
+            Case "k" : RichTextBox9.Text = ""
+            Case "l" : RichTextBox10.Text = ""
+            Case "m" : RichTextBox11.Text = ""
+            Case "n" : RichTextBox12.Text = ""
+            Case "o" : RichTextBox13.Text = ""
+            Case "p" : RichTextBox14.Text = ""
+            Case "q" : RichTextBox15.Text = ""
+            Case "r" : RichTextBox16.Text = ""
+            Case "s" : RichTextBox17.Text = ""
+            Case "t" : RichTextBox18.Text = ""
+        End Select
+    End Sub
+
 End Class
 End Namespace

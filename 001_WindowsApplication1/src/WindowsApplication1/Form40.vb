@@ -28,7 +28,7 @@ Public Class Form40
     Private Masif() As String = New String(1000) {}
     Private numasif As Integer
     Private sss As Integer
-    Public f18 As New Form18
+    Public f18 As New Form5
     Public f7 As New Form7
     Private L1 As String
     Private L2 As String

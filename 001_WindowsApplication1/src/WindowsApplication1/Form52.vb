@@ -25,7 +25,7 @@ Public Class Form52
     Dim fileContents3, fileContents2 As String
     Dim vibor As Integer
     Dim vibor2, vibor3 As String
-    Public f4 As New Form4
+    Public f4 As New Form17
     Public f9 As New Form9
     Public f11 As New Form11
     Public f109 As New Form109

@@ -687,5 +687,46 @@ Partial Public Class Form53
         pola()
     End Sub
 
+    ''' <summary>
+    ''' Hides the record view (grid and its heading) so nothing shows until a record is chosen.
+    ''' </summary>
+    Public Sub otkl()
+        DataGridView1.Visible = False
+        GroupBox2.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Fills ListBox1 from .\moduli\shem\1.blok to 1000.blok, as Form50.pola does. Files of 100
+    ''' characters or less are skipped; field 400 of a kept file holds the chart name.
+    ''' </summary>
+    Public Sub pola()
+        nm = 0
+        nK = 0
+        ListBox1.Items.Clear()
+        Masif.Clear()
+        For Zstr = 1 To 1000
+            nm = Zstr
+            mod2 = ".\moduli\shem\" + nm.ToString + ".blok"
+            fileExists = My.Computer.FileSystem.FileExists(mod2)
+            If fileExists Then
+                Tstr = My.Computer.FileSystem.ReadAllText(mod2)
+                If Tstr.Length > 100 Then
+                    Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(mod2)
+                        MyReader.SetDelimiters("########")
+                        While Not MyReader.EndOfData
+                            fields = MyReader.ReadFields()
+                        End While
+                    End Using
+                    zit1 = Trim(fields(400))
+                    If zit1.Length > 1 Then
+                        ListBox1.Items.Add(zit1)
+                        nK += 1
+                        Masif.Add(nm)
+                    End If
+                End If
+            End If
+        Next
+    End Sub
+
 End Class
 End Namespace

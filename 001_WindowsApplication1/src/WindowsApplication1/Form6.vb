@@ -274,6 +274,36 @@ Partial Public Class Form6
     End Sub
 
     ''' <summary>
+    ''' Shows point n (after n = n + 1) in the current slots: Ob3 the name from k&lt;n&gt;, Ob2 the lower
+    ''' norm from kn&lt;n&gt;, Ob1 the upper norm from kv&lt;n&gt;. A missing file leaves its box empty. The
+    ''' point is on when t&lt;n&gt; reads 6; otherwise its boxes are disabled.
+    ''' </summary>
+    Public Sub grupa()
+        n = n + 1
+        Ob3.Text = ""
+        Ob2.Text = ""
+        Ob1.Text = ""
+        mod1 = adreso + "/k" & n & ".haccp"
+        If My.Computer.FileSystem.FileExists(mod1) Then Ob3.Text = My.Computer.FileSystem.ReadAllText(mod1)
+        mod1 = adreso + "/kn" & n & ".haccp"
+        If My.Computer.FileSystem.FileExists(mod1) Then Ob2.Text = My.Computer.FileSystem.ReadAllText(mod1)
+        mod1 = adreso + "/kv" & n & ".haccp"
+        If My.Computer.FileSystem.FileExists(mod1) Then Ob1.Text = My.Computer.FileSystem.ReadAllText(mod1)
+
+        Dim vkl As Integer = 0
+        mod1 = adreso + "/t" & n & ".haccp"
+        If My.Computer.FileSystem.FileExists(mod1) Then vkl = Val(My.Computer.FileSystem.ReadAllText(mod1))
+        If vkl = 6 Then
+            Bat2.Text = "Вимкнути"
+        Else
+            Bat2.Text = "Увімкнути"
+        End If
+        Ob1.Enabled = (vkl = 6)
+        Ob2.Enabled = (vkl = 6)
+        Ob3.Enabled = (vkl = 6)
+    End Sub
+
+    ''' <summary>
     ''' Button 2k switches point k on or off, so ton must equal k. For Button 4, ton is 2.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs)

@@ -2,19 +2,6 @@ Namespace WindowsApplication1
 Partial Public Class haccp
     Inherits System.Windows.Forms.Form
 
-    Public baga3 As Integer
-    Public baga14 As Integer
-    Public baga15 As Integer
-    Public baga24 As Integer
-    Public baga35 As Integer
-    Public baga37 As Integer
-    Public baga38 As Integer
-    Public baga40 As Integer
-    Public baga41 As Integer
-    Public baga50 As Integer
-    Public baga53 As Integer
-    Public baga100 As Integer
-    Public baga200 As Integer
 
     Private Sub ЛицензияToolStripMenuItem1_Click(sender As Object, e As EventArgs)
         MessageBox.Show("Согласно лицензии  AOP.UA.10000.1000000000-10000000-001/07.12.2015 правом использования и распространения программного обеспечения  HACCP-TRADING на территории Украины обладает ГС «СЕЙФФУД-ЕКЗАМПЛ» (SAFEFOOD-EXAMPLE)" & vbCrLf & vbCrLf & "Правом пользования HACCP-TRADING без передачи третьим лицам обладает: " & Licensia, "Лицензия")
@@ -579,6 +566,46 @@ Partial Public Class haccp
 
     Private Sub ЛіцензіяToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ЛіцензіяToolStripMenuItem.Click
         MessageBox.Show("Комп’ютерна програма «HACCP-TRADING» " & vbCrLf & "Свідоцтво про реєстрацію №71867 від 13.05.2017 Державної служби інтелектуальної власності України." & vbCrLf & "Право розповсюдження програми на території України має  PUBLIC UNION «SAFEFOOD-EXAMPLE». " & vbCrLf & "Ліцензію на право користування HACCP-TRADING без передачі третім особам має:" & Licensia, "Ліцензія")
+    End Sub
+    ''' <summary>
+    ''' The entry after a successful licence check: shows again what haccp_Load hid and starts the
+    ''' due check.
+    ''' </summary>
+    Public Sub vhod()
+        MenuStrip1.Visible = True
+        ToolStrip1.Visible = True
+        GroupBox1.Visible = True
+        Panel1.Size = New Size(8000, 34)
+        Timer1.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Tells every open child to close itself (each polls its flag for 7) and enables again the
+    ''' launchers that the children disable while they are open.
+    ''' </summary>
+    Public Sub sakr()
+        baga = 7 : baga3 = 7 : baga12 = 7 : baga14 = 7 : baga15 = 7 : baga19 = 7 : baga20 = 7
+        baga24 = 7 : baga35 = 7 : baga37 = 7 : baga38 = 7 : baga40 = 7 : baga41 = 7 : baga50 = 7
+        baga53 = 7 : baga100 = 7 : baga200 = 7 : baga206 = 7
+        For Each c As Control In {PictureBox1, PictureBox2, PictureBox3, PictureBox4, PictureBox5, PictureBox6, PictureBox7, PictureBox8,
+                PictureBox9, PictureBox10, PictureBox11, PictureBox12, PictureBox13, PictureBox14, PictureBox15, PictureBox16}
+            c.Enabled = True
+        Next
+        For Each item As ToolStripItem In ToolStrip1.Items
+            item.Enabled = True
+        Next
+        For Each item As ToolStripItem In MenuStrip1.Items
+            vkl_menu(item)
+        Next
+    End Sub
+
+    Private Sub vkl_menu(item As ToolStripItem)
+        item.Enabled = True
+        Dim menu = TryCast(item, ToolStripMenuItem)
+        If menu Is Nothing Then Return
+        For Each sub_item As ToolStripItem In menu.DropDownItems
+            vkl_menu(sub_item)
+        Next
     End Sub
 End Class
 End Namespace

@@ -1,0 +1,79 @@
+Namespace WindowsApplication1
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Form109
+    Inherits System.Windows.Forms.Form
+
+    'Форма переопределяет dispose для очистки списка компонентов.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.Name = "Label1"
+        Me.Label1.Location = New System.Drawing.Point(12, 9)
+        Me.Label1.Size = New System.Drawing.Size(370, 20)
+        Me.Label1.Text = "Примітка до запису"
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Location = New System.Drawing.Point(12, 35)
+        Me.TextBox1.Size = New System.Drawing.Size(370, 20)
+        '
+        'Button1
+        '
+        Me.Button1.Name = "Button1"
+        Me.Button1.Location = New System.Drawing.Point(170, 110)
+        Me.Button1.Size = New System.Drawing.Size(100, 25)
+        Me.Button1.Text = "Ок"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'Button2
+        '
+        Me.Button2.Name = "Button2"
+        Me.Button2.Location = New System.Drawing.Point(285, 110)
+        Me.Button2.Size = New System.Drawing.Size(100, 25)
+        Me.Button2.Text = "Скасувати"
+        Me.Button2.UseVisualStyleBackColor = True
+        '
+        'Form109
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(400, 150)
+        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.Label1)
+        Me.Name = "Form109"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Примітка"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+End Class
+End Namespace

@@ -1,0 +1,12 @@
+Namespace WindowsApplication1
+Public Class Form70
+
+    Public S_put As String
+    Public vibor_obnov As Integer
+
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        Close()
+    End Sub
+
+End Class
+End Namespace
