@@ -38,6 +38,12 @@ Public Module Ui
                                  f.Dispose()
                              Next
                              Forms.GetType().GetProperty("haccp").SetValue(Forms, Nothing)
+                             Dim data = Environment.CurrentDirectory
+                             Environment.CurrentDirectory = Path.GetTempPath()
+                             Try
+                                 Directory.Delete(data, True)
+                             Catch ex As IOException
+                             End Try
                              done.Set()
                          End Try
                      End Sub)
@@ -95,5 +101,22 @@ Public Module Ui
     Public Function Invoke(target As Object, name As String, ParamArray args As Object()) As Object
         Dim m = target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
         Return m.Invoke(target, args)
+    End Function
+    ''' <summary>Once a message box shows, closes it and hands its text to seen.</summary>
+    Public Sub WhenMessage(Optional seen As Action(Of String) = Nothing)
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.GetType().Name = "MessageBoxForm")
+                                   If f Is Nothing Then Return
+                                   timer.Stop()
+                                   If seen IsNot Nothing Then seen(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & MessageText(f))
+                                   f.Close()
+                               End Sub
+        timer.Start()
+    End Sub
+
+    Private Function MessageText(f As Form) As String
+        Dim field = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Return If(field Is Nothing, "", CStr(field.GetValue(f)))
     End Function
 End Module

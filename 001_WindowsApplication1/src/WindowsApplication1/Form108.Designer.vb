@@ -28,7 +28,7 @@ Partial Class Form108
         Me.Button1.Name = "Button1"
         Me.Button1.Location = New System.Drawing.Point(285, 115)
         Me.Button1.Size = New System.Drawing.Size(100, 25)
-        Me.Button1.Text = "Закрити"
+        Me.Button1.Text = "Далі"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Form108
@@ -39,7 +39,7 @@ Partial Class Form108
         Me.Controls.Add(Me.Button1)
         Me.Name = "Form108"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Оператор ринку"
+        Me.Text = "Реєстрація оператора ринку"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

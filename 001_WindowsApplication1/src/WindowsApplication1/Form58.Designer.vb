@@ -28,7 +28,7 @@ Partial Class Form58
         Me.Button1.Name = "Button1"
         Me.Button1.Location = New System.Drawing.Point(285, 115)
         Me.Button1.Size = New System.Drawing.Size(100, 25)
-        Me.Button1.Text = "Закрити"
+        Me.Button1.Text = "Ок"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Form58
@@ -39,7 +39,7 @@ Partial Class Form58
         Me.Controls.Add(Me.Button1)
         Me.Name = "Form58"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Реєстрація"
+        Me.Text = "Реєстрацію завершено"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -3,6 +3,11 @@ Public Class Form93
 
     Public sajt As String
 
+    Private Sub Form93_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Label1.Text = sajt
+        WebBrowser1.Navigate(sajt)
+    End Sub
+
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Close()
     End Sub

@@ -20,15 +20,22 @@ Partial Class Form96
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Location = New System.Drawing.Point(12, 40)
+        Me.TextBox1.Size = New System.Drawing.Size(370, 20)
         '
         'Button1
         '
         Me.Button1.Name = "Button1"
-        Me.Button1.Location = New System.Drawing.Point(285, 115)
+        Me.Button1.Location = New System.Drawing.Point(285, 110)
         Me.Button1.Size = New System.Drawing.Size(100, 25)
-        Me.Button1.Text = "Закрити"
+        Me.Button1.Text = "Далі"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Form96
@@ -37,13 +44,15 @@ Partial Class Form96
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(400, 150)
         Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.TextBox1)
         Me.Name = "Form96"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Сума"
+        Me.Text = "Сума оплати"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
 End Class
 End Namespace
