@@ -471,8 +471,7 @@ Partial Public Class Form15
             Dim result2 As Boolean
             If save_d.IndexOf(Microsoft.VisualBasic.vbNewLine) > -1 Then : save_d = Trim(save_d.Substring(0, save_d.IndexOf(Microsoft.VisualBasic.vbNewLine))) : End If
 
-            ' An empty save_d, from a missing or blank set.txt, makes Substring(-1) throw here.
-            If save_d.Substring(save_d.Length - 1) = "\" Then : save_d = save_d.Substring(0, save_d.Length - 1) : ElseIf save_d.Substring(save_d.Length - 1) = "/" Then : save_d = save_d.Substring(0, save_d.Length - 1) : End If
+            If save_d.EndsWith("\") Then : save_d = save_d.Substring(0, save_d.Length - 1) : ElseIf save_d.EndsWith("/") Then : save_d = save_d.Substring(0, save_d.Length - 1) : End If
 
             save_v = vibor3r.Replace(".\", save_d + "\")
 

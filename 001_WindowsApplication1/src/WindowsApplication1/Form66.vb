@@ -105,6 +105,7 @@ Public Class Form66
                                 ' files are never overwritten.
                                 If Not My.Computer.FileSystem.FileExists("." & S_F_user) Then 'если клиентского файла нет то сбросить серверный файл и перметнуть его
                                     S_fileContents = My.Computer.FileSystem.ReadAllText(S_F_server)
+                                    My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.GetParentPath("." & S_F_user))
                                     My.Computer.FileSystem.WriteAllText("." & S_F_user, S_fileContents, False)
                                     fo = fo + 1
                                 End If
