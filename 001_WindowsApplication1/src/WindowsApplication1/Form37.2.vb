@@ -31,7 +31,7 @@ Partial Public Class Form37
 		Panel3.Visible = False
 		Panel3.BringToFront()
 		haccp.Timer1.Start()
-		haccp.Label12.Text = "Управління процесуальними моніторингами"
+		haccp.Label12.Text = "Основні характеристики системи"
 		haccp.GroupBox3.Visible = False
 		' A zero size collapses the main window's Panel1 rather than only hiding it.
 		haccp.Panel1.Size = New Size(0, 0)
@@ -44,11 +44,12 @@ Partial Public Class Form37
 		Button77.Visible = False
 		Button78.Visible = False
 		CheckBox1.Visible = False
-		' Disabling these main-window entries keeps the monitoring controls unavailable while this
-		' screen is open.
-		haccp.PictureBox3.Enabled = False
-		haccp.ToolStripButton3.Enabled = False
-		haccp.УправлениеПроцессуальнымиМониторингамиToolStripMenuItem.Enabled = False
+		' Disabling this screen's own launchers keeps a second copy from opening while it is open;
+		' Timer1 enables them again when it closes.
+		haccp.PictureBox12.Enabled = False
+		haccp.ToolStripButton18.Enabled = False
+		haccp.ОсновныеХарактеристикиСистемыToolStripMenuItem.Enabled = False
+		haccp.ОсновныеХарактеристикиСистемыToolStripMenuItem1.Enabled = False
 
 		Timer1.Start()
 

@@ -146,6 +146,40 @@ Partial Public Class Form37
         pola()
     End Sub
 
+    ''' <summary>
+    ''' Captions 0 to 3 (LabelA is the caption of the section name, file aa): Form7 on the caption
+    ''' file, as LabelA4_Click.
+    ''' </summary>
+    Private Sub LabelA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelA.Click, LabelA1.Click, LabelA2.Click, LabelA3.Click
+        Dim n As Integer = Array.IndexOf(New Object() {LabelA, LabelA1, LabelA2, LabelA3}, sender)
+        Dim files() As String = {file_L0, file_L1, file_L2, file_L3}
+        Dim texts() As String = {L0, L1, L2, L3}
+        redag(files(n), texts(n))
+        pola()
+    End Sub
+
+    ''' <summary>
+    ''' The texts of the chosen subsection: Form7 on the file pola read into the box.
+    ''' </summary>
+    Private Sub RichTextBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RichTextBox1.Click, RichTextBox2.Click, RichTextBox3.Click, RichTextBox4.Click, RichTextBox5.Click, RichTextBox6.Click, RichTextBox7.Click, RichTextBox8.Click, RichTextBox9.Click, RichTextBox10.Click, RichTextBox11.Click, RichTextBox12.Click, RichTextBox13.Click, RichTextBox14.Click, RichTextBox15.Click, RichTextBox16.Click, RichTextBox17.Click, RichTextBox18.Click
+        Dim n As Integer = Array.IndexOf(New Object() {RichTextBox1, RichTextBox2, RichTextBox3, RichTextBox4, RichTextBox5, RichTextBox6, RichTextBox7, RichTextBox8, RichTextBox9, RichTextBox10, RichTextBox11, RichTextBox12, RichTextBox13, RichTextBox14, RichTextBox15, RichTextBox16, RichTextBox17, RichTextBox18}, sender)
+        Dim files() As String = {file_r1, file_r2, file_r3, file_r4, file_r5, file_r6, file_r7, file_r8, file_r9, file_r10, file_r11, file_r12, file_r13, file_r14, file_r15, file_r16, file_r17, file_r18}
+        Dim texts() As String = {r1, r2, r3, r4, r5, r6, r7, r8, r9, r10, r11, r12, r13, r14, r15, r16, r17, r18}
+        redag(files(n), texts(n))
+        pola()
+    End Sub
+
+    ''' <summary>
+    ''' Opens f7 (Form7) modally on fil with tekst as its starting text; f7 writes the file on Ok.
+    ''' </summary>
+    Sub redag(ByVal fil As String, ByVal tekst As String)
+        f7.otkr_file = fil
+        f7.tekst_file = tekst
+        f7.TextBox1.Size = New System.Drawing.Size(709, 471)
+        f7.WindowState = FormWindowState.Normal
+        f7.ShowDialog()
+    End Sub
+
 
 #Region "Add"
 
