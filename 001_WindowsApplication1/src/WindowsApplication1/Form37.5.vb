@@ -167,7 +167,7 @@ Partial Public Class Form37
     ''' chosen subsection are copied into it through Bufer.
     ''' </summary>
     Private Sub Button76_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button76.Click
-        If ListBox1.SelectedIndex < 0 Then Exit Sub
+        If ListBox1.SelectedIndex < 0 Or GroupBox3.Visible = True Then Exit Sub
         sapr_sohr()
         If S_sapr_sohr = 1 Then
             Dim put As String = "./moduli/hr/mod" & Masif(ListBox1.SelectedIndex) & "/"
