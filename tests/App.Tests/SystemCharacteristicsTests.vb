@@ -66,7 +66,6 @@ Public Class SystemCharacteristicsTests
     <Fact>
     Public Sub SectionLoopListsTheNamedFoldersAndSkipsSwitchedOffOnes()
         Run(Sub()
-                Directory.CreateDirectory("moduli/hr/mod3")
                 For Each d In {"mod2", "mod5", "mod7"}
                     Directory.CreateDirectory("moduli/hr/" & d)
                 Next
