@@ -30,6 +30,8 @@ Public Module Ui
             work.Add(Sub()
                          Try
                              Environment.CurrentDirectory = NewData()
+                             ' Module1 keeps the network mode once read; each test starts without it.
+                             S_vkl = 0 : S_pusk = 0
                              body()
                          Catch ex As Exception
                              failure = ex
