@@ -188,6 +188,8 @@ Partial Public Class Form14
         f16.numerato = CInt(nmm)
         Me.f16.WindowState = FormWindowState.Normal
         Me.f16.ShowDialog()
+        ' The run changes the last-run date (1.haccp) and the postponement (otlog.haccp).
+        pola()
     End Sub
 
     ''' <summary>

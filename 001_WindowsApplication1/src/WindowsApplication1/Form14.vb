@@ -373,11 +373,13 @@ Partial Public Class Form14
         mod3 = "./moduli/moduli/mod" & vibor2 & "/sameri.haccp"
         Dim sameriExists As Boolean
         sameriExists = My.Computer.FileSystem.FileExists(mod3)
+        ' The limits button is offered only for a monitoring with measurement points.
+        Button24.Enabled = sameriExists
 
     End Sub
 
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button24.Click
         vibor2 = Masif(ListBox1.SelectedIndex)
         mod3 = "./moduli/moduli/mod" & vibor2 & "/sameri.haccp"
         Dim sameriExists As Boolean

@@ -73,5 +73,47 @@ Partial Public Class Form15
         If ListBox1.Items.Count > 0 Then ListBox1.SelectedIndex = 0
     End Sub
 
+    ' A year is chosen: the monitorings are listed again and the first one shows that year.
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        papka_god = ComboBox1.Text : monia()
+    End Sub
+
+    ' A monitoring is chosen: its records of the year (folder <yy>) newer than the cut-off
+    ' obnul.haccp are counted per month (row B records, C nonconformities .n, D decisions .r; 13 =
+    ' the year) and listed in ListBox2 as "dd.MM.yy    в HH:mm", the form statis and the ListBox2
+    ' handler use; the first one is selected.
+    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
+        If ListBox1.SelectedIndex < 0 AndAlso Not akt_vibor > 0 Then Exit Sub
+        GroupBox3.Enabled = False : obnulfile()
+        ListBox2.Items.Clear() : DataGridView1.Rows.Clear()
+        Dim nom_mod As String = If(akt_vibor > 0, akt_vibor, Masif(ListBox1.SelectedIndex))
+        katalog_rab = "./moduli/moduli/mod" & nom_mod & "/" & (Val(ComboBox1.Text) - 2000)
+        Dim sch(2, 13) As Integer
+        Dim ras() As String = {".haccp", ".n", ".r"}
+        If My.Computer.FileSystem.DirectoryExists(katalog_rab) Then
+            For r = 0 To 2
+                Dim fa As New System.Collections.Generic.List(Of String)(My.Computer.FileSystem.GetFiles(katalog_rab, FileIO.SearchOption.SearchTopLevelOnly, "*" & ras(r)))
+                fa.Sort()
+                For Each fle As String In fa
+                    Dim imya As String = My.Computer.FileSystem.GetName(fle)
+                    If Not imya.EndsWith(ras(r)) OrElse imya.Length < 10 + ras(r).Length Then Continue For
+                    datfil = Val(imya.Substring(0, 10))
+                    If datfil <= obnul Then Continue For
+                    Dim m As Integer = Val(imya.Substring(2, 2))
+                    If m >= 1 AndAlso m <= 12 Then sch(r, m) += 1 : sch(r, 13) += 1
+                    If r = 0 Then ListBox2.Items.Add(imya.Substring(4, 2) & "." & imya.Substring(2, 2) & "." & imya.Substring(0, 2) & "    в " & imya.Substring(6, 2) & ":" & imya.Substring(8, 2))
+                Next
+            Next
+        End If
+        Dim ryad() As String = {"B", "C", "D"}
+        For r = 0 To 2
+            For m = 1 To 13
+                Me.Controls.Find("Label" & ryad(r) & m, True)(0).Text = If(sch(r, m) = 0, "", CStr(sch(r, m)))
+            Next
+        Next
+        Label4.Text = sch(0, 13)
+        If ListBox2.Items.Count > 0 Then ListBox2.SelectedIndex = 0
+    End Sub
+
 End Class
 End Namespace

@@ -4,6 +4,8 @@ Partial Public Class Form15
 
     'Дозноси данные
     Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
+        ' Clearing the list (another monitoring or year) leaves no record selected.
+        If ListBox2.SelectedIndex < 0 Then Exit Sub
 
         ' GroupBox3 stays disabled until the new protocol has been built. The last step enables it
         ' again.

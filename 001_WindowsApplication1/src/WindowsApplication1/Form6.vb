@@ -135,6 +135,12 @@ Partial Public Class Form6
     Friend WithEvents Button36 As System.Windows.Forms.Button
     Friend WithEvents TextBox54 As System.Windows.Forms.TextBox
 
+    ' Callers reuse one instance for different monitorings (adreso), so the points are read again
+    ' on every show, not only on the first Load.
+    Private Sub Form6_Load(sender As Object, e As EventArgs) Handles MyBase.Load, MyBase.VisibleChanged
+        If Visible Then grupa2()
+    End Sub
+
     ''' <summary>
     ''' Point k always uses GroupBox k, Buttons 2k-1 and 2k, and TextBoxes 3k-2 to 3k. For k = 14
     ''' that is Buttons 27 and 28 and TextBoxes 40 to 42. Bata1 must use the same TextBox sets in
@@ -306,57 +312,57 @@ Partial Public Class Form6
     ''' <summary>
     ''' Button 2k switches point k on or off, so ton must equal k. For Button 4, ton is 2.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ton = 1
         Call Bata2()
 
     End Sub
 
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         ton = 2
         Call Bata2()
 
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs)
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         ton = 3
         Call Bata2()
 
     End Sub
 
-    Private Sub Button8_Click(sender As Object, e As EventArgs)
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
         ton = 4
         Call Bata2()
 
     End Sub
 
-    Private Sub Button10_Click(sender As Object, e As EventArgs)
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         ton = 5
         Call Bata2()
 
     End Sub
-    Private Sub Button12_Click(sender As Object, e As EventArgs)
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         ton = 6
         Call Bata2()
 
     End Sub
-    Private Sub Button14_Click(sender As Object, e As EventArgs)
+    Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
         ton = 7
         Call Bata2()
 
     End Sub
-    Private Sub Button16_Click(sender As Object, e As EventArgs)
+    Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
         ton = 8
         Call Bata2()
 
     End Sub
-    Private Sub Button18_Click(sender As Object, e As EventArgs)
+    Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
         ton = 9
         Call Bata2()
 
     End Sub
-    Private Sub Button20_Click(sender As Object, e As EventArgs)
+    Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
         ton = 10
         Call Bata2()
 
@@ -403,13 +409,13 @@ Partial Public Class Form6
     End Sub
 
     ''' <summary>
-    ''' Toggles the on/off flag of point ton. The flag file must already exist, because ReadAllText
-    ''' throws if it is missing.
+    ''' Toggles the on/off flag of point ton. A missing flag file (a new monitoring) counts as off.
     ''' </summary>
     Public Sub Bata2()
 
         mod1 = adreso + "/t" & ton & ".haccp"
-        Dim line As String = My.Computer.FileSystem.ReadAllText(mod1)
+        Dim line As String = ""
+        If My.Computer.FileSystem.FileExists(mod1) Then line = My.Computer.FileSystem.ReadAllText(mod1)
         ' Val reads leading digits only, so an empty file becomes 0 and a file holding "6" becomes
         ' 6.
         line = Val(line)
@@ -427,52 +433,52 @@ Partial Public Class Form6
     ''' <summary>
     ''' Button 2k-1 sets nobi2 to k. Bata1 does not read nobi2.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         nobi2 = 1
         Call Bata1()
 
     End Sub
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         nobi2 = 2
         Call Bata1()
 
     End Sub
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         nobi2 = 3
         Call Bata1()
 
     End Sub
-    Private Sub Button7_Click(sender As Object, e As EventArgs)
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         nobi2 = 4
         Call Bata1()
 
     End Sub
-    Private Sub Button9_Click(sender As Object, e As EventArgs)
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         nobi2 = 5
         Call Bata1()
 
     End Sub
-    Private Sub Button11_Click(sender As Object, e As EventArgs)
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         nobi2 = 6
         Call Bata1()
 
     End Sub
-    Private Sub Button13_Click(sender As Object, e As EventArgs)
+    Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
         nobi2 = 7
         Call Bata1()
 
     End Sub
-    Private Sub Button15_Click(sender As Object, e As EventArgs)
+    Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
         nobi2 = 8
         Call Bata1()
 
     End Sub
-    Private Sub Button17_Click(sender As Object, e As EventArgs)
+    Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
         nobi2 = 9
         Call Bata1()
 
     End Sub
-    Private Sub Button19_Click(sender As Object, e As EventArgs)
+    Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
         nobi2 = 10
         Call Bata1()
 
@@ -702,12 +708,13 @@ Partial Public Class Form6
     ''' Reads point nobi's flag file into t_dlina. For nobi = 4 the path is adreso + "/t4.haccp".
     ''' </summary>
     Public Sub tvkl()
-        ' t_dlina is cleared first so the last point's value cannot carry over. If ReadAllText
-        ' throws, t_dlina stays 0 and the point is not treated as on.
+        ' t_dlina is cleared first so the last point's value cannot carry over. A missing flag
+        ' file leaves it 0, so the point is not treated as on.
         t_dlina = 0
 
         Dim Path1 As String
         Path1 = adreso + "/t" & nobi & ".haccp"
+        If Not My.Computer.FileSystem.FileExists(Path1) Then Exit Sub
         Dim Opis As String = My.Computer.FileSystem.ReadAllText(Path1)
         ' Val stops at the first non-numeric character, and the Double result is rounded into the
         ' Integer. "6" gives 6, and "6abc" also gives 6.
