@@ -82,9 +82,6 @@ Partial Public Class Form14
                 numasif = numasif + 1
             End If
         Next
-        ' Selects the first row only when something was found; an empty list keeps SelectedIndex
-        ' at -1.
-        If rz > 0 Then ListBox2.SelectedIndex = 0
 
         ' Panels here are hidden by zero size and shown by giving them a size and location, not by
         ' Visible.
@@ -95,6 +92,9 @@ Partial Public Class Form14
         PictureBox9.Size = New Size(0, 0)
         ListBox2.Location = New Point(99, 99)
         ListBox2.Size = New Size(336, 238)
+        ' Selects the first row only when something was found; an empty list keeps SelectedIndex
+        ' at -1. Mono throws on a selection in a list of zero size, so this comes after the resize.
+        If rz > 0 Then ListBox2.SelectedIndex = 0
         GroupBox3.Location = New Point(441, 167)
         GroupBox3.Size = New Size(540, 119)
 
@@ -526,6 +526,8 @@ Partial Public Class Form14
 
         GroupBox4.Location = New Point(0, 0)
         GroupBox4.Size = New Size(0, 0)
+        ' Button10 hid the erase button while the rename panel was open.
+        Button17.Visible = True
 
     End Sub
 
