@@ -73,6 +73,7 @@ Public Class PrerequisitesPart2Tests
                 Assert.Equal("Холодильники", File.ReadAllText("moduli/moduli/mod1002/protokol.haccp"))
                 Assert.True(File.Exists("moduli/moduli/mod1002/sameri.haccp"))
                 Assert.True(f14.Button24.Enabled)
+                Assert.True(f14.Button13.CanSelect)
             End Sub)
     End Sub
 

@@ -544,6 +544,8 @@ Partial Public Class Form14
     End Sub
 
     Public Sub pb_vkl()
+        ' The panels' openers hide Panel2 (Пуск and the duties texts): it comes back here.
+        Panel2.Visible = True
         PictureBox8.Enabled = True
         PictureBox9.Enabled = True
         PictureBox10.Enabled = True
