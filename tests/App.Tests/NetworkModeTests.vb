@@ -10,6 +10,23 @@ Public Class NetworkModeTests
     End Function
 
     <Fact>
+    Public Sub ResultsScreenOffersTheServerUpdateAtLoad()
+        Run(Sub()
+                ServerMode()
+                Dim main = MainWindowTests.StartMain()
+                main.vhod()
+                Dim offered = False
+                WhenShown(Of Form66)(Sub(f)
+                                         offered = True
+                                         f.Close()
+                                     End Sub)
+                Dim f15 As New Form15 With {.MdiParent = main}
+                f15.Show()
+                Assert.True(offered)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub UpdateCopiesOnlyMissingRecordsAndThePreviousYearOnce()
         Run(Sub()
                 Dim server = ServerMode()
@@ -60,6 +77,21 @@ Public Class NetworkModeTests
                 S_file = "2601011200.haccp" : S_sapis = "запис"
                 sapis_set()
                 Assert.Equal("запис", File.ReadAllText(server & "/moduli/moduli/mod1001/26/2601011200.haccp"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ARunOfAMonitoringLandsInBothTrees()
+        Run(Sub()
+                Dim server = ServerMode()
+                Directory.CreateDirectory(server & "/moduli/moduli")
+                Dim f16 As New Form16 With {.numerato = 1001}
+                f16.Show()
+                f16.zapis("", "", "")
+                Dim stamp = File.ReadAllText("moduli/moduli/mod1001/1.haccp")
+                Dim rec = "/moduli/moduli/mod1001/" & stamp.Substring(0, 2) & "/" & stamp & ".haccp"
+                Assert.Equal(File.ReadAllText("." & rec), File.ReadAllText(server & rec))
+                Assert.Equal(stamp, File.ReadAllText(server & "/moduli/moduli/mod1001/1.haccp"))
             End Sub)
     End Sub
 
