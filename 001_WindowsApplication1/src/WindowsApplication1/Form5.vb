@@ -10,7 +10,11 @@ Public Class Form5
     Dim filename_tmp As String
     Public dn As String
 
-    Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    ''' <summary>
+    ''' Builds the table each time the form is shown: its callers keep and reshow one instance.
+    ''' </summary>
+    Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+        If Not Visible Then Exit Sub
         AO = ""
         A3 = ""
         kolon1 = ReadAllText("./moduli/protokol/protokol/1kolon.txt")
