@@ -45,6 +45,11 @@ Public Class PrerequisitesPart1Tests
                 Assert.Contains("Опишіть", f.RichTextBox1.Text)
                 Assert.Equal("Інтервал: 1 дн.", f.Label7.Text)
                 Assert.Equal("Моніторинг не проводився", f.Label9.Text)
+                ' Another screen opening (sakr) closes it through Timer1.
+                Main.sakr()
+                Pump(1300)
+                Assert.False(f.Visible)
+                Assert.True(Main.PictureBox1.Enabled)
             End Sub)
     End Sub
 

@@ -258,6 +258,11 @@ Public Class Form1
         GroupBox3.BringToFront()
     End Sub
 
+    ''' <summary>While a run is open its programme stays selected.</summary>
+    Private Sub GroupBox3_VisibleChanged(sender As Object, e As EventArgs) Handles GroupBox3.VisibleChanged
+        ListBox1.Enabled = Not GroupBox3.Visible
+    End Sub
+
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         zapusk()
     End Sub
