@@ -232,7 +232,7 @@ Public Class Form1
     Private Sub RichTextBox3_Click(sender As Object, e As EventArgs) Handles RichTextBox3.Click
         If papka = "" Then Exit Sub
         f9.numerato = CInt(Masif(ListBox1.SelectedIndex))
-        f9.numerato2 = 0
+        f9.numerato2 = 2
         f9.WindowState = FormWindowState.Normal
         f9.ShowDialog()
     End Sub

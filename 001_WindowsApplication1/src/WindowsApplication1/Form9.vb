@@ -10,9 +10,10 @@ Public Class Form9
     Public obn As Integer
     Const razd As String = "#12131415161718#"
 
-    ' numerato2 = 1: part 2 (./moduli/moduli), 0: activities (./moduli/moduli3).
+    ' numerato2 = 1: part 2 (./moduli/moduli), 0: activities (./moduli/moduli3), 2: part 1 (./moduli).
     Function tabl() As String
         If numerato2 = 1 Then Return "./moduli/moduli/mod" & numerato & "/tabl.haccp"
+        If numerato2 = 2 Then Return "./moduli/mod" & numerato & "/tabl.haccp"
         Return "./moduli/moduli3/mod" & numerato & "/tabl.haccp"
     End Function
 
