@@ -20,8 +20,16 @@ Partial Class Form107
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Me.Label1 = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.Name = "Label1"
+        Me.Label1.Location = New System.Drawing.Point(12, 12)
+        Me.Label1.Size = New System.Drawing.Size(376, 90)
+        Me.Label1.Text = "Програма знаходиться всередині архівного файлу. Перед тім як замовляти код активації, витягніть папку з програмою з архівного файлу, збережіть її окремо."
         '
         'Button1
         '
@@ -37,6 +45,7 @@ Partial Class Form107
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(400, 150)
         Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Label1)
         Me.Name = "Form107"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Повідомлення"
@@ -44,6 +53,7 @@ Partial Class Form107
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
 End Class
 End Namespace

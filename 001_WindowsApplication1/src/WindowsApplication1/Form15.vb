@@ -77,7 +77,7 @@ Partial Public Class Form15
     Dim Masif4 As New System.Collections.Generic.List(Of String)
     Dim Masif5 As New System.Collections.Generic.List(Of String)
     Dim Masif6 As New System.Collections.Generic.List(Of String)
-    Public obnul As Integer
+    Public obnul As Long
     Dim datfil As Long
     Dim AO As String, A3 As String
     Dim sapis As String

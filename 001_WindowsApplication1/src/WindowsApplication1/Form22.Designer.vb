@@ -23,6 +23,9 @@ Partial Class Form22
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button3 = New System.Windows.Forms.Button()
+        Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
         Me.SuspendLayout()
         '
         'Label2
@@ -47,11 +50,29 @@ Partial Class Form22
         Me.Button1.Text = "Закрити"
         Me.Button1.UseVisualStyleBackColor = True
         '
+        'Button2
+        '
+        Me.Button2.Name = "Button2"
+        Me.Button2.Location = New System.Drawing.Point(12, 115)
+        Me.Button2.Size = New System.Drawing.Size(120, 25)
+        Me.Button2.Text = "Відкрити документ"
+        Me.Button2.UseVisualStyleBackColor = True
+        '
+        'Button3
+        '
+        Me.Button3.Name = "Button3"
+        Me.Button3.Location = New System.Drawing.Point(140, 115)
+        Me.Button3.Size = New System.Drawing.Size(120, 25)
+        Me.Button3.Text = "Зберегти копію"
+        Me.Button3.UseVisualStyleBackColor = True
+        '
         'Form22
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(400, 150)
+        Me.Controls.Add(Me.Button3)
+        Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label2)
@@ -65,5 +86,8 @@ Partial Class Form22
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
 End Class
 End Namespace

@@ -20,7 +20,7 @@ Public Class Form26
     Dim op1, sele As String
     Dim MT As String
     Dim numo As Integer
-    Public obnul As Integer
+    Public obnul As Long
     Dim Z, Z1, Z2, Z3, Z4, Z5, Z6, Z7, Z8, Z9, Z10, Z11, Z12, Z13, Z14, Z15, Z16, Z17, Z18, Z19 As String
     Dim Z20, Z21, Z22, Z23, Z24, Z25, Z26, Z27, Z28, Z29, Z30, Z31 As String
     Dim mmes, filip As String

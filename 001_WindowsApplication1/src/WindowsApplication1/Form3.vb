@@ -130,7 +130,7 @@ Partial Public Class Form3
 
     Dim Masif6 As New List(Of String)
 
-    Public obnul As Integer 'обнуление формы перед открытием файла
+    Public obnul As Long 'обнуление формы перед открытием файла
     Private datfil As Long
 
     Private sapis As String

@@ -72,7 +72,7 @@ Public Class Form38
     ''' Reset threshold read from obnul.haccp. A stored last-record value at or below it counts as
     ''' never recorded.
     ''' </summary>
-    Dim obnulen As Integer
+    Dim obnulen As Long
     Dim gorn As Integer
 
     Private Sub Form38_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load

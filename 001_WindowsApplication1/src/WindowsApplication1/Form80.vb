@@ -18,6 +18,15 @@ Public Class Form80
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
+        obnul_dat()
+
+        MessageBox.Show("Обнулення дат проведення моніторингів виконано", "Повідомлення")
+
+    End Sub
+
+    ''' <summary>Empties the 1.haccp (date of the last monitoring done) of every folder under moduli.</summary>
+    Public Sub obnul_dat()
+
         ' Relative to the current working directory; throws if "moduli" is missing there.
         S_sub_dir = My.Computer.FileSystem.GetDirectories(".\moduli", FileIO.SearchOption.SearchAllSubDirectories)
         S_sub_dir_cislo = S_sub_dir.Count
@@ -25,9 +34,7 @@ Public Class Form80
         For s = 0 To S_sub_dir_cislo - 1
             katalog = S_sub_dir.Item(s)
             katalog2 = My.Computer.FileSystem.GetName(katalog)
-            ' Drops the folder path's last two characters, so ".\moduli\x\ab" becomes
-            ' ".\moduli\x\" and the file checked is ".\moduli\x\1.haccp".
-            katalog3 = katalog.Substring(0, katalog.Length - 2)
+            katalog3 = katalog & "\"
             fpro = katalog3 & "1.haccp"
 
             If My.Computer.FileSystem.FileExists(fpro) Then
@@ -36,8 +43,6 @@ Public Class Form80
             End If
 
         Next
-
-        MessageBox.Show("Обнулення дат проведення моніторингів виконано", "Повідомлення")
 
     End Sub
 End Class

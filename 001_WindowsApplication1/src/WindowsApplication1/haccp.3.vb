@@ -68,7 +68,7 @@ Partial Public Class haccp
         f82.WindowState = FormWindowState.Normal
         f82.ShowDialog()
     End Sub
-    Public Sub PictureBox_1()
+    Public Sub PictureBox_1() Handles PictureBox1.Click, ToolStripButton1.Click, УправлениеХронологическимиМониторингамиToolStripMenuItem.Click, ХронологическимиМониторингамиToolStripMenuItem.Click
         Dim f1 As New Form1
         f1.MdiParent = Me
         f1.ShowIcon = True
@@ -88,7 +88,7 @@ Partial Public Class haccp
 
         УправлениеХронологическимиМониторингамиToolStripMenuItem.Enabled = False
     End Sub
-    Public Sub PictureBox_3()
+    Public Sub PictureBox_3() Handles PictureBox3.Click, ToolStripButton3.Click, УправлениеПроцессуальнымиМониторингамиToolStripMenuItem.Click, ПроцессуальнымиМониторингамиToolStripMenuItem.Click
 
         Dim f14 As New Form14
         f14.MdiParent = Me
@@ -101,7 +101,7 @@ Partial Public Class haccp
 
         Timer1.Start()
     End Sub
-    Public Sub PictureBox_11()
+    Public Sub PictureBox_11() Handles PictureBox11.Click, ToolStripButton14.Click, ПротоколированиеМероприятийToolStripMenuItem.Click
 
 
         Dim f38 As New Form38
@@ -115,7 +115,7 @@ Partial Public Class haccp
 
         Timer1.Start()
     End Sub
-    Public Sub PictureBox_8()
+    Public Sub PictureBox_8() Handles PictureBox8.Click, ToolStripButton16.Click, ПротоколированиеСобытийToolStripMenuItem.Click
         Dim f24 As New Form24
         f24.MdiParent = Me
         f24.ShowIcon = True
@@ -129,7 +129,7 @@ Partial Public Class haccp
 
     End Sub
 
-    Private Sub ПротоколыХронологическихМониторинговToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ПротоколыХронологическихМониторинговToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click, ToolStripButton2.Click, ПротоколToolStripMenuItem.Click
         Dim f3 As New Form3
         f3.MdiParent = Me
         f3.ShowIcon = True
@@ -142,7 +142,7 @@ Partial Public Class haccp
         Timer1.Start()
     End Sub
 
-    Private Sub ПротоколыПроцессуальныхМониторинговToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ПротоколыПроцессуальныхМониторинговToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click, ToolStripButton4.Click, ПротоколыПроцToolStripMenuItem.Click
         Dim f15 As New Form15
         f15.MdiParent = Me
         f15.ShowIcon = True
@@ -155,7 +155,7 @@ Partial Public Class haccp
         Timer1.Start()
     End Sub
 
-    Private Sub ПротоколированиеМероприятийToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub ПротоколированиеМероприятийToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles PictureBox10.Click, ToolStripButton15.Click, РезультатыПротоколированияМероприятийToolStripMenuItem.Click
         Dim f40 As New Form40
         f40.MdiParent = Me
         f40.ShowIcon = True
@@ -167,7 +167,7 @@ Partial Public Class haccp
         Timer1.Start()
     End Sub
 
-    Private Sub ПротоколированиеСобытийToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub ПротоколированиеСобытийToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles PictureBox9.Click, ToolStripButton17.Click, РезультатыПротоколированияСобытийToolStripMenuItem.Click
         Dim f35 As New Form35
         f35.MdiParent = Me
         f35.ShowIcon = True
@@ -450,7 +450,7 @@ Partial Public Class haccp
         MessageBox.Show("Комп’ютерна програма «HACCP-TRADING» " & vbCrLf & "Свідоцтво про реєстрацію авторського права від 13.05.2017 № 71867", "Сообщение")
     End Sub
 
-    Private Sub ОсновныеХарактеристикиСистемыToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ОсновныеХарактеристикиСистемыToolStripMenuItem1.Click
+    Private Sub ОсновныеХарактеристикиСистемыToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ОсновныеХарактеристикиСистемыToolStripMenuItem1.Click, PictureBox12.Click, ToolStripButton18.Click, ОсновныеХарактеристикиСистемыToolStripMenuItem.Click
         GroupBox6.Visible = False
         Dim f37 As New Form37
         f37.MdiParent = Me
@@ -464,13 +464,13 @@ Partial Public Class haccp
         Timer1.Start()
     End Sub
 
-    Private Sub ТехнологическиеСхемыToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ТехнологическиеСхемыToolStripMenuItem.Click
+    Private Sub ТехнологическиеСхемыToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ТехнологическиеСхемыToolStripMenuItem.Click, PictureBox13.Click
         Dim f43 As New Form43
         f43.WindowState = FormWindowState.Normal
         f43.ShowDialog()
     End Sub
 
-    Private Sub ПланыHACCPToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ПланыHACCPToolStripMenuItem.Click
+    Private Sub ПланыHACCPToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ПланыHACCPToolStripMenuItem.Click, PictureBox14.Click
         GroupBox6.Visible = False
         Dim f50 As New Form50
         f50.MdiParent = Me
@@ -485,7 +485,7 @@ Partial Public Class haccp
 
     End Sub
 
-    Private Sub РезультатыМиниторингаКТКToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles РезультатыМиниторингаКТКToolStripMenuItem.Click
+    Private Sub РезультатыМиниторингаКТКToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles РезультатыМиниторингаКТКToolStripMenuItem.Click, PictureBox15.Click
         GroupBox6.Visible = False
         Dim f53 As New Form53
         f53.MdiParent = Me
@@ -551,7 +551,7 @@ Partial Public Class haccp
         Dim f208 As New Form208
         f208.ShowDialog()
     End Sub
-    Sub ks()
+    Sub ks() Handles PictureBox6.Click, ToolStripButton6.Click, ОператорыХАССПToolStripMenuItem.Click
         Dim f41 As New Form41
         f41.MdiParent = Me
         f41.ShowIcon = True
@@ -606,6 +606,213 @@ Partial Public Class haccp
         For Each sub_item As ToolStripItem In menu.DropDownItems
             vkl_menu(sub_item)
         Next
+    End Sub
+    Private Sub КалибровкаИзмерительнойТехникиToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles КалибровкаИзмерительнойТехникиToolStripMenuItem.Click, PictureBox5.Click, ToolStripButton5.Click
+        Dim f19 As New Form19
+        f19.MdiParent = Me
+        f19.ShowIcon = True
+        f19.ShowInTaskbar = True
+        sakr()
+        baga19 = 1
+        f19.Show()
+
+
+        Timer1.Start()
+    End Sub
+
+    Private Sub КоличествоНесоответствийПоГодамToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles КоличествоНесоответствийПоГодамToolStripMenuItem.Click, PictureBox7.Click, ToolStripButton7.Click
+        GroupBox6.Visible = False
+        Dim f20 As New Form20
+        f20.MdiParent = Me
+        f20.ShowIcon = True
+        f20.ShowInTaskbar = True
+        sakr()
+        baga20 = 1
+        f20.Show()
+
+
+        Timer1.Start()
+    End Sub
+
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+        GroupBox3.Visible = False
+    End Sub
+
+    Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
+        GroupBox1.Visible = False
+    End Sub
+
+    Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
+        GroupBox1.Visible = True
+        GroupBox3.Visible = True
+    End Sub
+
+    Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
+        Close()
+    End Sub
+
+    Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
+        Panel6.Visible = False
+        Label2.Visible = True
+    End Sub
+
+    Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
+        GroupBox5.Visible = False
+        Label13.Visible = False
+    End Sub
+
+    Private Sub ПраваяПанельИнструментовToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ПраваяПанельИнструментовToolStripMenuItem.Click
+        GroupBox3.Visible = Not GroupBox3.Visible
+    End Sub
+
+    Private Sub ЛеваяПанельИнструментовToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ЛеваяПанельИнструментовToolStripMenuItem.Click
+        GroupBox1.Visible = Not GroupBox1.Visible
+    End Sub
+
+    ' Monitorings are switched on and off on the management screens (their panels rename
+    ' protokol.haccp), so each item opens the screen its text names.
+    Private Sub ВключитьВыключитьМониторингиToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ВключитьВыключитьМониторингиToolStripMenuItem.Click
+        PictureBox_1()
+    End Sub
+
+    Private Sub ВключитьВыключитьХронологическиеМониторингиToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ВключитьВыключитьХронологическиеМониторингиToolStripMenuItem.Click
+        PictureBox_3()
+    End Sub
+
+    Private Sub ВключитВыключитьПротоколированиеМероприятийToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ВключитВыключитьПротоколированиеМероприятийToolStripMenuItem.Click
+        PictureBox_11()
+    End Sub
+
+    Private Sub ВключитьВыключитьПротоколированиеСобытийToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ВключитьВыключитьПротоколированиеСобытийToolStripMenuItem.Click
+        PictureBox_8()
+    End Sub
+
+    Private Sub ОбнулитьТочкуОтчетаToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ОбнулитьТочкуОтчетаToolStripMenuItem.Click
+        Dim f45 As New Form45
+        f45.Label1.Text = "Видалити зроблені записи?" & vbCrLf & "Записи, зроблені до цієї хвилини, більше не показуватимуться в результатах."
+        f45.ShowDialog()
+        If f45.Dialog = 1 Then tocka_obnul()
+    End Sub
+
+    ''' <summary>
+    ''' Writes the cut-off stamp (yyMMddHHmm, packed from Data_cas as Mhrono does) that the results
+    ''' screens read from obnul.haccp: records up to it are no longer shown.
+    ''' </summary>
+    Sub tocka_obnul()
+        Dim d As String = Data_cas()
+        Dim stamp As String = d.Substring(8, 2) & d.Substring(3, 2) & d.Substring(0, 2) & d.Substring(11, 2) & d.Substring(14, 2)
+        My.Computer.FileSystem.CreateDirectory("./moduli/moduli3")
+        My.Computer.FileSystem.WriteAllText("./moduli/obnul.haccp", stamp, False)
+        My.Computer.FileSystem.WriteAllText("./moduli/moduli3/obnul.haccp", stamp, False)
+    End Sub
+
+    Private Sub ОбнулитьДатыПроведенныхМониторинговToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ОбнулитьДатыПроведенныхМониторинговToolStripMenuItem.Click
+        Dim f80 As New Form80
+        f80.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Clears out all that was recorded: the records made so far are hidden (the cut-off stamp of
+    ''' "Видалити зроблені записи") and the dates of the monitorings done are emptied (as Form80).
+    ''' </summary>
+    Private Sub ГенеральнаяЧисткаToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ГенеральнаяЧисткаToolStripMenuItem.Click
+        Dim f45 As New Form45
+        f45.Label1.Text = "Генеральна чистка: видалити зроблені записи і обнулити дати проведених моніторингів?"
+        f45.ShowDialog()
+        If f45.Dialog <> 1 Then Return
+        tocka_obnul()
+        Dim f80 As New Form80
+        f80.obnul_dat()
+        MessageBox.Show("Генеральну чистку виконано", "Повідомлення")
+    End Sub
+
+    Private Sub ПолитикаToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ПолитикаToolStripMenuItem.Click
+        TopMost = False
+        f22.Label2.Text = "Політика"
+        f22.Label1.Text = "Політика безпечності харчових продуктів"
+        f22.fifa = ".\moduli\doc\wrd\info\politika.doc"
+        f22.fifa2 = "Політика"
+        f22.WindowState = FormWindowState.Normal
+        f22.ShowDialog()
+    End Sub
+
+    Private Sub ТехническаяСпецификацияToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ТехническаяСпецификацияToolStripMenuItem.Click, ToolStripButton11.Click
+        TopMost = False
+        f22.Label2.Text = "Коротка довідка"
+        f22.Label1.Text = "Коротка довідка по роботі з програмою"
+        f22.fifa = ".\moduli\doc\wrd\info\dovidka.doc"
+        f22.fifa2 = "Коротка довідка"
+        f22.WindowState = FormWindowState.Normal
+        f22.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' The due check: unless a dialog is open, opens the first that is due of the HACCP plan
+    ''' checks (Mktk), the monitorings (Mhrono) and the measures (Mmerop), as Form38 and Form50 do.
+    ''' </summary>
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        If okot <> 0 Then Return
+        Mktk()
+        If Mktk_A = 1 Then
+            svotkl = 1
+            Timer3.Start()
+            Dim f50 As New Form50
+            f50.MdiParent = Me
+            f50.ShowIcon = True
+            f50.ShowInTaskbar = True
+            f50.Timer2.Interval = 1
+            sakr()
+            baga50 = 1
+            f50.Show()
+            Timer1.Start()
+            Return
+        End If
+        Mhrono()
+        If Mhrono_A = 1 Then
+            svotkl = 1
+            Timer3.Start()
+            Dim f1 As New Form1
+            f1.MdiParent = Me
+            f1.ShowIcon = True
+            f1.ShowInTaskbar = True
+            f1.Timer2.Interval = 1
+            sakr()
+            baga = 1
+            f1.Show()
+            Timer1.Start()
+            Return
+        End If
+        Mmerop()
+        If Mmerop_A = 1 Then
+            svotkl = 1
+            Timer3.Start()
+            Dim f38 As New Form38
+            f38.MdiParent = Me
+            f38.ShowIcon = True
+            f38.ShowInTaskbar = True
+            f38.Timer2.Interval = 1
+            sakr()
+            baga38 = 1
+            f38.Show()
+            Timer1.Start()
+        End If
+    End Sub
+
+    ''' <summary>While a due monitoring is open (svotkl = 1) the main window stays maximised and in front.</summary>
+    Private Sub Timer3_Tick(sender As Object, e As EventArgs) Handles Timer3.Tick
+        If svotkl = 1 Then
+            WindowState = FormWindowState.Maximized
+            TopMost = True
+        Else
+            TopMost = False
+            Timer3.Stop()
+        End If
+    End Sub
+
+    ''' <summary>Ends the ten-minute postponement that Form52 starts.</summary>
+    Private Sub Timer8_Tick(sender As Object, e As EventArgs) Handles Timer8.Tick
+        minut10 = 0
+        Timer8.Stop()
     End Sub
 End Class
 End Namespace
