@@ -38,7 +38,7 @@ Public Class MainWindowJobsTests
 
     ''' <summary>Answers the next message box (Mono shows it as a form of its own) by closing it.</summary>
     Private Shared Sub WhenMessage(Optional seen As Action(Of String) = Nothing)
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50} : AfterTest.Add(timer)
         AddHandler timer.Tick, Sub()
                                    Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.GetType().Name = "MessageBoxForm")
                                    If box Is Nothing Then Return
@@ -51,7 +51,7 @@ Public Class MainWindowJobsTests
 
     ''' <summary>Answers the next file dialog (a form of Mono's own) by closing it.</summary>
     Private Shared Sub WhenDialog(seen As Action)
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50} : AfterTest.Add(timer)
         AddHandler timer.Tick, Sub()
                                    Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.Modal AndAlso x.GetType().Assembly Is GetType(Form).Assembly)
                                    If box Is Nothing Then Return
@@ -119,7 +119,7 @@ Public Class MainWindowJobsTests
         Run(Sub()
                 Dim main = Opened()
                 Dim shown As Form = Nothing
-                Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+                Dim timer As New System.Windows.Forms.Timer With {.Interval = 50} : AfterTest.Add(timer)
                 AddHandler timer.Tick, Sub()
                                            Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.GetType().Name = dialog)
                                            If f Is Nothing Then Return

@@ -17,7 +17,7 @@ Public Class PrerequisitesPart1Tests
 
     ''' <summary>Answers the window (e.g. a message box) with this caption once it shows.</summary>
     Private Shared Sub WhenCaption(caption As String, answer As Action(Of Form))
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50} : AfterTest.Add(timer)
         AddHandler timer.Tick, Sub()
                                    Dim m = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.Text = caption)
                                    If m Is Nothing Then Return

@@ -12,14 +12,10 @@ Public Class PrerequisitesPart2Tests
     End Function
 
     ''' <summary>Answers every message box shown meanwhile with OK and keeps its text.</summary>
-    Private Shared messageTimer As System.Windows.Forms.Timer
-
     Private Shared Function AnswerMessages() As List(Of String)
         Dim texts As New List(Of String)
-        ' The UI thread outlives a test: an earlier test's answering timer is stopped first.
-        If messageTimer IsNot Nothing Then messageTimer.Dispose()
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-        messageTimer = timer
+        AfterTest.Add(timer)
         AddHandler timer.Tick, Sub()
                                    For Each f In Application.OpenForms.Cast(Of Form)().ToList()
                                        If f.Visible AndAlso f.GetType().Name.Contains("MessageBox") Then

@@ -109,7 +109,7 @@ Public Class SystemCharacteristicsTests
         Run(Sub()
                 Dim f = Open()
                 File.WriteAllText("moduli/setvkl.haccp", "1")
-                Dim timer As New Timer With {.Interval = 50}
+                Dim timer As New Timer With {.Interval = 50} : AfterTest.Add(timer)
                 AddHandler timer.Tick, Sub()
                                            For Each m In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso x.GetType().Name.Contains("MessageBox")).ToList()
                                                timer.Stop()

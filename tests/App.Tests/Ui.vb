@@ -10,6 +10,8 @@ Public Module Ui
     Private ReadOnly work As New BlockingCollection(Of Action)
     Private ReadOnly uiThread As Thread = StartThread()
     Private ReadOnly shipped As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "moduli")
+    ''' <summary>What a test leaves running (answering timers) is disposed when it ends.</summary>
+    Public ReadOnly AfterTest As New List(Of IDisposable)
 
     Private Function StartThread() As Thread
         Dim t As New Thread(Sub()
@@ -36,6 +38,10 @@ Public Module Ui
                          Catch ex As Exception
                              failure = ex
                          Finally
+                             For Each d In AfterTest
+                                 d.Dispose()
+                             Next
+                             AfterTest.Clear()
                              For Each f In Application.OpenForms.Cast(Of Form)().ToList()
                                  f.Dispose()
                              Next
@@ -81,6 +87,7 @@ Public Module Ui
     ''' </summary>
     Public Sub WhenShown(Of T As Form)(answer As Action(Of T))
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AfterTest.Add(timer)
         AddHandler timer.Tick, Sub()
                                    Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
                                    If f Is Nothing Then Return
@@ -107,6 +114,7 @@ Public Module Ui
     ''' <summary>Once a message box shows, closes it and hands its text to seen.</summary>
     Public Sub WhenMessage(Optional seen As Action(Of String) = Nothing)
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AfterTest.Add(timer)
         AddHandler timer.Tick, Sub()
                                    Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.GetType().Name = "MessageBoxForm")
                                    If f Is Nothing Then Return
