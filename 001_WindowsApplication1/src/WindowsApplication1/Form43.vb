@@ -51,7 +51,7 @@ Public Class Form43
         Button3.Enabled = False
         Button4.Enabled = False
         pola()
-        If nK > 1 Then
+        If nK > 0 Then
             ListBox1.SelectedIndex = 0
             Button1.Enabled = True
             Button6.Enabled = True

@@ -204,12 +204,12 @@ Public Class Form50
     End Sub
     ''' <summary>
     ''' Closes this form within a second after haccp.baga50 becomes 7, and re-enables
-    ''' haccp.PictureBox4.
+    ''' haccp.PictureBox14.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         If haccp.baga50 = 7 Then
             Timer1.Stop()
-            haccp.PictureBox4.Enabled = True
+            haccp.PictureBox14.Enabled = True
             Close()
         End If
     End Sub
@@ -381,9 +381,10 @@ Public Class Form50
         TextBox9.Text = fields2(k - 4).Replace("<br>", vbNewLine)
         TextBox10.Text = fields2(k - 3).Replace("<br>", vbNewLine)
         TextBox11.Text = fields2(k - 2).Replace("<br>", vbNewLine)
-        ' otlog.haccp must exist in the CCP folder, because ReadAllText throws otherwise.
+        ' A CCP folder made by Form51 has no otlog.haccp: that reads as no postponement.
         S_filename = katename + "\" + Trim(sele) + "\otlog.haccp"
-        otlog = My.Computer.FileSystem.ReadAllText(S_filename)
+        otlog = ""
+        If My.Computer.FileSystem.FileExists(S_filename) Then otlog = My.Computer.FileSystem.ReadAllText(S_filename)
         otlog = Trim(otlog)
         ' The text is read as five two-character pieces and needs ten characters. Pieces 4 and 5
         ' are shown first, then 3, 2 and 1: "2403151030" shows "Отложено на 10-30   15.03.24".
@@ -2009,6 +2010,7 @@ Public Class Form50
         If Module1.okot = 0 Then
             Timer2.Stop()
             exi = 1
+            f52.dm = 0
             For Zstr = 1 To 1000
                 danal = ".\moduli\shem\" + Zstr.ToString + "blok\"
 

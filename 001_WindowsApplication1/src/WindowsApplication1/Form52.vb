@@ -396,7 +396,7 @@ Public Class Form52
         ad_cas = a_cas
         ' For example, a field value of 20 plus 6 gives 26. The field at characters 0-1 goes up by
         ' one, and this field becomes 02.
-        If s_min > 24 Then
+        If s_min >= 24 Then
             a_cas = Val(ad_cas + 1)
 
             If a_cas.Length < 2 Then
@@ -408,16 +408,18 @@ Public Class Form52
             End If
 
         End If
+        ad_cas = a_cas
         ad_den = a_den
-        If ad_cas > 31 Then
+        If ad_cas > Date.DaysInMonth(2000 + CInt(a_god), ad_den) Then
 
             a_den = Val(ad_den + 1)
             If a_den.Length < 2 Then
-                a_min = "0" + a_min
+                a_den = "0" + a_den
             End If
 
             a_cas = "01"
         End If
+        ad_den = a_den
         ad_god = a_god
 
         If ad_den > 12 Then

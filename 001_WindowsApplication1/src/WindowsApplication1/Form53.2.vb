@@ -423,67 +423,67 @@ Partial Public Class Form53
         End If
     End Sub
 
-    Private Sub LabelA1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub LabelA1_Click(sender As System.Object, e As System.EventArgs) Handles LabelA1.Click
         Mes = 1
         statis()
     End Sub
-    Private Sub LabelA2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub LabelA2_Click(sender As System.Object, e As System.EventArgs) Handles LabelA2.Click
         Mes = 2
         statis()
     End Sub
 
-    Private Sub LabelA3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub LabelA3_Click(sender As System.Object, e As System.EventArgs) Handles LabelA3.Click
         Mes = 3
         statis()
 
     End Sub
 
-    Private Sub LabelA4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub LabelA4_Click(sender As System.Object, e As System.EventArgs) Handles LabelA4.Click
         Mes = 4
         statis()
     End Sub
 
-    Private Sub LabelA5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub LabelA5_Click(sender As System.Object, e As System.EventArgs) Handles LabelA5.Click
         Mes = 5
         statis()
     End Sub
 
-    Private Sub LabelA6_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub LabelA6_Click(sender As System.Object, e As System.EventArgs) Handles LabelA6.Click
         Mes = 6
         statis()
     End Sub
 
-    Private Sub LabelA7_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub LabelA7_Click(sender As System.Object, e As System.EventArgs) Handles LabelA7.Click
         Mes = 7
         statis()
     End Sub
 
-    Private Sub LabelA8_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub LabelA8_Click(sender As System.Object, e As System.EventArgs) Handles LabelA8.Click
         Mes = 8
         statis()
     End Sub
 
-    Private Sub LabelA9_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub LabelA9_Click(sender As System.Object, e As System.EventArgs) Handles LabelA9.Click
         Mes = 9
         statis()
     End Sub
 
-    Private Sub LabelA10_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub LabelA10_Click(sender As System.Object, e As System.EventArgs) Handles LabelA10.Click
         Mes = 10
         statis()
     End Sub
 
-    Private Sub LabelA11_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub LabelA11_Click(sender As System.Object, e As System.EventArgs) Handles LabelA11.Click
         Mes = 11
         statis()
     End Sub
 
-    Private Sub LabelA12_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub LabelA12_Click(sender As System.Object, e As System.EventArgs) Handles LabelA12.Click
         Mes = 12
         statis()
     End Sub
 
-    Private Sub LabelA13_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub LabelA13_Click(sender As System.Object, e As System.EventArgs) Handles LabelA13.Click
         Mes = 13
         statis()
     End Sub
@@ -499,7 +499,7 @@ Partial Public Class Form53
             obnul = Trim(obnul)
         End If
     End Sub
-    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
         ' The zero-size panel is made visible by giving it a real size and position. Button5 and a
         ' successful save hide it again by setting its size to 0.
         GroupBox4.Size = New Size(866, 176)
@@ -507,7 +507,7 @@ Partial Public Class Form53
 
     End Sub
 
-    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         Dim T As String
         Dim A1 As Integer
         Dim DD3, DD2, DD32 As String
@@ -604,7 +604,7 @@ Partial Public Class Form53
 
     End Sub
 
-    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
         GroupBox4.Size = New Size(0, 0)
         GroupBox4.Location = New Point(0, 0)
         TextBox1.Text = ""
@@ -621,7 +621,7 @@ Partial Public Class Form53
         ' A3a only grows here, so each row stays in the report until A3a is cleared.
         A3a += AO
     End Sub
-    Private Sub PictureBox2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PictureBox2_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox2.Click
         ' TopMost is cleared so that the Word window can come to the front over this form.
         haccp.TopMost = False
         haccp.WindowState = FormWindowState.Normal
@@ -640,11 +640,11 @@ Partial Public Class Form53
     ''' </summary>
     Sub doc()
         Dim A As String = "текст"
-        Text = fra1 + A1 + fra2 + " " + fra3 + A3a + fra6
+        Dim Text As String = fra1 + A1 + fra2 + " " + fra3 + A3a + fra6
         filename_tmp = My.Computer.FileSystem.GetTempFileName
         My.Computer.FileSystem.WriteAllText(filename_tmp, Text, False)
     End Sub
-    Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox1.Click
         ' Dots are replaced so that the suggested name has only one dot, the one before ".doc".
         Dim tb1b As String = tb1.Replace(".", "_")
         SaveFileDialog1.FileName = tb1b + ".doc"
@@ -653,20 +653,20 @@ Partial Public Class Form53
         SaveFileDialog1.ShowDialog()
     End Sub
 
-    Private Sub SaveFileDialog1_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub SaveFileDialog1_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
         Dim DD3f As String
         DD3f = SaveFileDialog1.FileName
         ' The report is rebuilt here so the saved file reflects the current A3a even if the
         ' preview was never opened.
         doc()
-        My.Computer.FileSystem.WriteAllText(DD3f, Text, False)
+        My.Computer.FileSystem.WriteAllText(DD3f, My.Computer.FileSystem.ReadAllText(filename_tmp), False)
     End Sub
 
     ''' <summary>
     ''' Switching the selection resets the lists, the grid and the resolution panel, then reloads
     ''' the data the same way as after a save.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ComboBox1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         ListBox1.Items.Clear()
         ListBox2.Items.Clear()
         ListBox3.Items.Clear()
@@ -726,6 +726,151 @@ Partial Public Class Form53
                 End If
             End If
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Set up as Form50's forma: the form fills the MDI area, the record view stays hidden until a
+    ''' record is picked, and the year box starts at the current year.
+    ''' </summary>
+    Private Sub Form53_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        WindowState = FormWindowState.Maximized
+        haccp.Panel1.Size = New System.Drawing.Size(0, 0)
+        haccp.GroupBox3.Visible = False
+        DataGridView1.DefaultCellStyle.WrapMode = DataGridViewTriState.True
+        GroupBox4.Size = New Size(0, 0)
+        odin = 1
+        Label13.Text = ""
+        Button3.Visible = False
+        otkl()
+        obnulfile()
+        Panel7.Visible = False
+        perenos = My.Computer.FileSystem.ReadAllText(".\moduli\pereno.haccp")
+        haccp.PictureBox15.Enabled = False
+        Timer1.Start()
+        pola()
+        kolon1 = My.Computer.FileSystem.ReadAllText(".\moduli\shem\html\1kolon.txt")
+        kolon2 = My.Computer.FileSystem.ReadAllText(".\moduli\shem\html\2kolon.txt")
+        fra0 = My.Computer.FileSystem.ReadAllText(".\moduli\shem\html\fr0.txt")
+        fra01 = My.Computer.FileSystem.ReadAllText(".\moduli\shem\html\fr01.txt")
+        fra1 = fra0 + kolon1 + haccp.Licensia + kolon2 + fra01
+        fra2 = My.Computer.FileSystem.ReadAllText(".\moduli\shem\html\fr2.txt")
+        fra3 = My.Computer.FileSystem.ReadAllText(".\moduli\shem\html\fr3.txt")
+        fra6 = My.Computer.FileSystem.ReadAllText(".\moduli\shem\html\fr6.txt")
+        ' Selecting the year runs ComboBox1_SelectedIndexChanged, which lists the charts again.
+        ComboBox1.SelectedItem = Date.Now.Year.ToString
+    End Sub
+
+    ''' <summary>
+    ''' Lists the CCPs of the chosen chart from its .blok_ktk file, as Form50.ktkm does.
+    ''' </summary>
+    Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
+        ListBox2.Items.Clear()
+        ListBox3.Items.Clear()
+        Panel7.Visible = False
+        otkl()
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
+        katename = ".\moduli\shem\" + Masif(ListBox1.SelectedIndex).ToString + "blok"
+        Dim file_kt As String = ".\moduli\shem\" + Masif(ListBox1.SelectedIndex).ToString + ".blok_ktk"
+        If My.Computer.FileSystem.FileExists(file_kt) Then
+            If My.Computer.FileSystem.ReadAllText(file_kt).Length > 1000 Then
+                Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(file_kt)
+                    MyReader.SetDelimiters("########")
+                    While Not MyReader.EndOfData
+                        fields2 = MyReader.ReadFields()
+                    End While
+                End Using
+                If fields2.Length > 269 Then
+                    For Zstr = 1 To 30
+                        If Trim(fields2((Zstr - 1) * 9)).Length > 2 Then
+                            ListBox2.Items.Add("КТК № " + Zstr.ToString)
+                        End If
+                    Next
+                End If
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The records of a CCP for the chosen year lie in &lt;chart&gt;blok\&lt;kt&gt;\&lt;yy&gt;.
+    ''' </summary>
+    Private Sub ListBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox2.SelectedIndexChanged
+        If ListBox2.SelectedIndex < 0 Then Exit Sub
+        otkl()
+        sele = ListBox2.SelectedItem
+        kt = Val(sele.Substring(5))
+        Dim god As String = ComboBox1.Text
+        If god.Length > 2 Then god = god.Substring(god.Length - 2)
+        dirkt = katename + "\" + kt.ToString + "\" + god
+        statis2()
+        Panel7.Visible = True
+        Mes = 13
+        statis()
+    End Sub
+
+    ''' <summary>
+    ''' Shows a record written by Form52 (fields separated by #12131415161718#: the CCP and note,
+    ''' the date, two placeholders, the deviation text, the operator) with its .n deviation and .r
+    ''' decision files, in the grid and as the HTML rows of A3a.
+    ''' </summary>
+    Private Sub ListBox3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox3.SelectedIndexChanged
+        If ListBox3.SelectedIndex < 0 Then Exit Sub
+        tb1 = ListBox3.SelectedItem
+        ' "15.03.24    в 09:30" is the record 2403150930.haccp.
+        Dim imja As String = tb1.Substring(6, 2) + tb1.Substring(3, 2) + tb1.Substring(0, 2) + tb1.Substring(14, 2) + tb1.Substring(17, 2)
+        Dim zapis As String = dirkt + "\" + imja
+        If Not My.Computer.FileSystem.FileExists(zapis + ".haccp") Then Exit Sub
+        Dim pola_z() As String = Split(My.Computer.FileSystem.ReadAllText(zapis + ".haccp"), "#12131415161718#")
+        If pola_z.Length < 6 Then Exit Sub
+        Dim narush As String = ""
+        Dim rish As String = ""
+        If My.Computer.FileSystem.FileExists(zapis + ".n") Then narush = My.Computer.FileSystem.ReadAllText(zapis + ".n")
+        vibor3r = zapis + ".r"
+        If My.Computer.FileSystem.FileExists(vibor3r) Then rish = My.Computer.FileSystem.ReadAllText(vibor3r)
+        DataGridView1.Rows.Clear()
+        A3a = ""
+        A1 = ListBox1.SelectedItem & " - " & ListBox2.SelectedItem
+        Label13.Text = A1 + "   " + tb1
+        For Each r As String() In New String()() {
+                New String() {"Технологічна схема", ListBox1.SelectedItem},
+                New String() {"Критична точка контролю", pola_z(0)},
+                New String() {"Дата і час моніторингу", pola_z(1)},
+                New String() {"Оператор HACCP", pola_z(5)},
+                New String() {"Результат", If(narush = "", "Порушень не виявлено", "Виявлено невідповідність")},
+                New String() {"Характер виявлених порушень", narush},
+                New String() {"Рішення по невідповідності", rish}}
+            If narush = "" And (r(0) = "Характер виявлених порушень" Or r(0) = "Рішення по невідповідності") Then Continue For
+            T1 = r(0)
+            T2 = Replace(r(1), "<br>", vbCrLf)
+            DataGridView1.Rows.Add(T1, T2)
+            htm()
+        Next
+        ' A deviation without a decision can get one: Button3 opens GroupBox4, Button4 writes vibor3r.
+        Button3.Visible = narush <> "" And rish = ""
+        Button3.Size = New Size(250, 23)
+        DataGridView1.Visible = True
+        GroupBox2.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Closes the form once haccp.sakr asks its children to close (baga53 = 7).
+    ''' </summary>
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        If haccp.baga53 = 7 Then
+            Timer1.Stop()
+            haccp.PictureBox15.Enabled = True
+            Close()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Saves the statistics table that PictureBox4 built in sapis.
+    ''' </summary>
+    Private Sub SaveFileDialog2_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog2.FileOk
+        My.Computer.FileSystem.WriteAllText(SaveFileDialog2.FileName, sapis, False)
+    End Sub
+
+    Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
+        MessageBox.Show("Для того щоб роздрукувати документ, його потрібно спочатку відкрити в текстовому редакторі Microsoft Word.  " & "  Для этого кликните соседний значок  -W-   " & Chr(44) & "   далее для вызова печати используйте интерфейс  Microsoft Word. ", "Как распечатать протокол.")
     End Sub
 
 End Class
