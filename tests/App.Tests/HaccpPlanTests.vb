@@ -303,6 +303,9 @@ Public Class HaccpPlanTests
                 main.vhod()
                 Chart(1)
                 Chart(2)
+                ' Mono's SoundPlayer waits forever when the machine has no sound card: give it ALSA's null device.
+                File.WriteAllText("asound.conf", "pcm.!default { type null }")
+                Environment.SetEnvironmentVariable("ALSA_CONFIG_PATH", Path.GetFullPath("asound.conf"))
                 File.WriteAllBytes("moduli/1.wav", {82, 73, 70, 70, 36, 0, 0, 0, 87, 65, 86, 69, 102, 109, 116, 32, 16, 0, 0, 0, 1, 0, 1, 0, 64, 31, 0, 0, 64, 31, 0, 0, 1, 0, 8, 0, 100, 97, 116, 97, 0, 0, 0, 0})
                 Dim f = Plan(main)
                 Dim shown As New List(Of String)
@@ -313,8 +316,11 @@ Public Class HaccpPlanTests
                              If shown.Count = 1 Then c.Button7.PerformClick() Else c.Button5.PerformClick()
                          End Sub
                 WhenShown(answer)
+                Pump(300)
                 Invoke(f, "Timer2_Tick", f, EventArgs.Empty)
+
                 Assert.Equal({".\moduli\shem\1blok\1\"}, shown)
+                Pump(300)
                 Invoke(f, "Timer2_Tick", f, EventArgs.Empty)
                 Assert.Equal({".\moduli\shem\1blok\1\", ".\moduli\shem\1blok\1\", ".\moduli\shem\2blok\1\"}, shown)
             End Sub)
