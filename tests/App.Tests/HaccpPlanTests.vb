@@ -150,6 +150,9 @@ Public Class HaccpPlanTests
                 Assert.Contains("1. Приймання сировини", html)
                 Assert.Contains("KTK № 1", html)
                 Assert.Contains("Інтервал між моніторингом: 1    година", html)
+                f.SaveFileDialog1.FileName = Path.GetFullPath("plan.doc")
+                Invoke(f, "SaveFileDialog1_FileOk", f, New ComponentModel.CancelEventArgs())
+                Assert.Equal(html, File.ReadAllText("plan.doc"))
                 Invoke(f, "Button19_Click", f, EventArgs.Empty)
                 f.ListBox2.SelectedIndex = 0
                 f.Button2.PerformClick()
@@ -236,7 +239,9 @@ Public Class HaccpPlanTests
                 Dim grid = r.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(x) Not x.IsNewRow).ToDictionary(Function(x) CStr(x.Cells(0).Value), Function(x) CStr(x.Cells(1).Value))
                 Assert.Equal("Іван Петренко", grid("Оператор HACCP"))
                 Assert.Equal("Порушень не виявлено", grid("Результат"))
-                Invoke(r, "doc")
+                r.SaveFileDialog1.FileName = Path.GetFullPath("record.doc")
+                Invoke(r, "SaveFileDialog1_FileOk", r, New ComponentModel.CancelEventArgs())
+                Assert.Contains("Іван Петренко", File.ReadAllText("record.doc"))
                 Assert.Equal("Результати моніторингу КТК", r.Text)
             End Sub)
     End Sub
