@@ -63,6 +63,35 @@ Public Class HaccpPlanTests
     End Sub
 
     <Fact>
+    Public Sub Form43CopiesDeletesAndOpensTheTableOfAChart()
+        Run(Sub()
+                MainWindowTests.StartMain().vhod()
+                Chart()
+                Dim f As New Form43
+                f.Show()
+                f.Button4.PerformClick()
+                Assert.Equal(File.ReadAllText("moduli/shem/1.blok"), File.ReadAllText("moduli/shem/2.blok"))
+                Assert.Equal(File.ReadAllText("moduli/shem/1.blok_ktk"), File.ReadAllText("moduli/shem/2.blok_ktk"))
+                Assert.True(File.Exists("moduli/shem/2blok/1/1cas.haccp"))
+                Pump(2300)
+                Assert.Equal(2, f.ListBox1.Items.Count)
+                f.ListBox1.SelectedIndex = 1
+                WhenShown(Of Form47)(Sub(t)
+                                         Assert.Equal("Схема 1", t.Label1.Text)
+                                         Assert.Equal("1. Приймання сировини", t.DataGridView1(0, 1).Value)
+                                         t.Close()
+                                     End Sub)
+                f.Button6.PerformClick()
+                f.ListBox1.SelectedIndex = 0
+                f.Button3.PerformClick()
+                Assert.Equal("", File.ReadAllText("moduli/shem/1.blok"))
+                Assert.False(Directory.Exists("moduli/shem/1blok"))
+                Pump(2300)
+                Assert.Equal(1, f.ListBox1.Items.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Form44EditsAChartThatForm43AndForm47Read()
         Run(Sub()
                 MainWindowTests.StartMain().vhod()
@@ -154,6 +183,12 @@ Public Class HaccpPlanTests
                 Invoke(f, "SaveFileDialog1_FileOk", f, New ComponentModel.CancelEventArgs())
                 Assert.Equal(html, File.ReadAllText("plan.doc"))
                 Invoke(f, "Button19_Click", f, EventArgs.Empty)
+                f.PictureBox1.Visible = True
+                Invoke(f, "PictureBox1_Click", f, EventArgs.Empty)
+                Dim card = File.ReadAllText("moduli/monit.htm")
+                Assert.Contains("План контролю КТК", card)
+                Assert.Contains("t≤4°C<br>не вище", card)
+                Invoke(f, "Button19_Click", f, EventArgs.Empty)
                 f.ListBox2.SelectedIndex = 0
                 f.Button2.PerformClick()
                 Assert.Equal(0, f.ListBox2.Items.Count)
@@ -243,6 +278,20 @@ Public Class HaccpPlanTests
                 Invoke(r, "SaveFileDialog1_FileOk", r, New ComponentModel.CancelEventArgs())
                 Assert.Contains("Іван Петренко", File.ReadAllText("record.doc"))
                 Assert.Equal("Результати моніторингу КТК", r.Text)
+                Invoke(r, "LabelA" & (Date.Now.Month Mod 12 + 1) & "_Click", r, EventArgs.Empty)
+                Assert.Equal(0, r.ListBox3.Items.Count)
+                Invoke(r.Controls.Find("LabelA" & Date.Now.Month, True)(0), "OnClick", EventArgs.Empty)
+                Assert.Equal(1, r.ListBox3.Items.Count)
+                Invoke(r, "PictureBox4_Click", r, EventArgs.Empty)
+                r.SaveFileDialog2.FileName = Path.GetFullPath("year.doc")
+                Invoke(r, "SaveFileDialog2_FileOk", r, New ComponentModel.CancelEventArgs())
+                Assert.Contains("Кількість проведених моніторингів", File.ReadAllText("year.doc"))
+                Assert.False(main.PictureBox15.Enabled)
+                main.sakr()
+                main.PictureBox15.Enabled = False
+                Pump(1300)
+                Assert.False(r.Visible)
+                Assert.True(main.PictureBox15.Enabled)
             End Sub)
     End Sub
 
