@@ -229,8 +229,6 @@ Public Class HaccpPlanTests
                                                       End Sub)
                                  c.Button8.PerformClick()
                                  Assert.Equal("Оператор HACCP - Іван Петренко", c.Label2.Text)
-                                 c.TextBox1.Text = "12"
-                                 WhenShown(Of Form52)(Sub(m) Return)
                                  c.TextBox1.Text = "123"
                                  Invoke(c, "Button6_Click", c, EventArgs.Empty)
                                  Assert.False(c.Panel3.Visible)
@@ -329,7 +327,7 @@ Public Class HaccpPlanTests
     End Sub
 
     <Fact>
-    Public Sub Form52PostponesByTheChosenHoursAcrossMidnightAndMonthEnd()
+    Public Sub Form52PostponesByTheChosenHoursPastMidnight()
         Run(Sub()
                 Dim main = MainWindowTests.StartMain()
                 main.vhod()

@@ -2001,7 +2001,8 @@ Public Class Form50
 
     ''' <summary>
     ''' Runs only while okot is 0 and stops itself, then scans chart folders 1 to 1000 with okna.
-    ''' The scan leaves early when f52.dm is 1, and only a full pass goes on to Mhrono and Mmerop.
+    ''' The scan leaves early when a 10-minute postponement sets f52.dm to 1 during this pass, and
+    ''' only a full pass goes on to Mhrono and Mmerop.
     ''' The interval is 6000 ms, or 600000 ms when haccp.minut10 is 1.
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
