@@ -50,7 +50,7 @@ Public Class Form35
     Private Masif4 As New List(Of String)()
     Private Masif5 As New List(Of String)()
     Private Masif6 As New List(Of String)()
-    Public obnul As Integer
+    Public obnul As Long
     ''' <summary>
     ''' Long because a ten-digit file name read as a number does not fit in Integer, e.g. 2403151030
     ''' &gt; 2147483647.
@@ -262,6 +262,7 @@ Public Class Form35
 
 
         '----------Принимаем значеие из иден 
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
         nm2 = Masif(ListBox1.SelectedIndex)
         If akt_vibor > 0 Then nm2 = akt_vibor
 
@@ -437,6 +438,7 @@ Public Class Form35
 
         Dim mass1 As String ' путь к файлу для поиска
         Dim nm2 As String
+        numasif = 0
 
         ListBox1.Items.Clear()
         ListBox2.Items.Clear()
@@ -459,9 +461,8 @@ Public Class Form35
 
 
         Next
-        ' There must be at least one module. Setting index 0 on an empty ListBox1 raises
-        ' ArgumentOutOfRangeException.
-        ListBox1.SelectedIndex = 0
+        ' With no module ListBox1 stays empty and nothing is selected.
+        If ListBox1.Items.Count > 0 Then ListBox1.SelectedIndex = 0
 
 
     End Sub
@@ -593,6 +594,10 @@ Public Class Form35
         Else
             nn3 = 0
         End If
+        ' As in Form15: the decision button only for a nonconformity without a decision, the
+        ' measurement table only when a .holod file exists.
+        If nn3 = 1 Then Button2.Size = New Size(297, 23) Else Button2.Size = New Size(0, 0)
+        If My.Computer.FileSystem.FileExists(holod) Then Button1.Size = New Size(217, 23) Else Button1.Size = New Size(0, 0)
         ' L15_pusk is 1 only when both the .n and .r files exist. Otherwise no section 2 row is
         ' added.
         If fol2v Then
@@ -711,7 +716,7 @@ Public Class Form35
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         Dim folderExists As Boolean
         folderExists = My.Computer.FileSystem.FileExists(holod)
@@ -910,8 +915,7 @@ Public Class Form35
         Dim folderExists As Boolean
         folderExists = My.Computer.FileSystem.FileExists("./moduli/obnul.haccp")
         If folderExists Then
-            ' Assigning the text to an Integer converts it, so the file must hold only a number
-            ' within Integer range.
+            ' Assigning the text to a Long converts it, so the file must hold only a number.
             obnul = My.Computer.FileSystem.ReadAllText("./moduli/obnul.haccp") 'Читаем минуты\
             obnul = Trim(obnul)
         End If
@@ -924,12 +928,12 @@ Public Class Form35
         ' icon and closes itself.
         If haccp.baga35 = 7 Then
             Timer1.Stop()
-            haccp.PictureBox4.Enabled = True
+            haccp.PictureBox9.Enabled = True
             Me.Close()
         End If
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         '----------Обеспечиваем возможность ручного ввода ------------------
         GroupBox4.Size = New Size(866, 176)
         GroupBox4.Location = New Point(96, 168)

@@ -147,10 +147,9 @@ Public Class Form38
                 numasif = numasif + 1
             End If
         Next i
-        ' Requires at least one enabled activity: with an empty list, index 0 raises
-        ' ArgumentOutOfRangeException. Setting the index raises SelectedIndexChanged, which
-        ' already runs pola.
-        ListBox1.SelectedIndex = 0
+        ' With no enabled activity the list stays without a selection. Setting the index raises
+        ' SelectedIndexChanged, which already runs pola.
+        If ListBox1.Items.Count > 0 Then ListBox1.SelectedIndex = 0
         Call pola()
         ' 600000 ms is 10 minutes. Otherwise the first scan comes after the 6000 ms set in the
         ' designer.
@@ -160,6 +159,7 @@ Public Class Form38
     End Sub
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
 
         ' Timer2 stays stopped while f39 is open modally. WinForms timers still tick during
         ' ShowDialog, and calling f39.ShowDialog on the already shown form raises
@@ -197,7 +197,8 @@ Public Class Form38
         Monit11a = ""
 
         datamon = "Протоколювання не проводилося"
-        ' Requires a selection, since SelectedIndex -1 would index Masif at -1.
+        ' With no selection (no enabled activity) the fields stay empty and the limits button hidden.
+        If ListBox1.SelectedIndex < 0 Then Button1.Size = Me.MaximumSize : Exit Sub
         Dim nm As Integer = Masif(ListBox1.SelectedIndex)
 
         mod3 = "./moduli/moduli3/mod" & nm & "/forma1.haccp"
@@ -567,6 +568,7 @@ Public Class Form38
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
         Dim bus As Boolean
         vibor2 = Masif(ListBox1.SelectedIndex)
         Dim pathfile As String
@@ -1049,6 +1051,7 @@ monor:
     End Sub
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
         Call pb_vkl()
         PictureBox10.Location = New Point(447, 286)
         PictureBox10.Size = New System.Drawing.Size(35, 39)
@@ -1126,7 +1129,7 @@ HITTI:
                 numasif = numasif + 1
             End If
         Next i3
-        ListBox1.SelectedIndex = 0
+        If ListBox1.Items.Count > 0 Then ListBox1.SelectedIndex = 0
         Call pola()
         GroupBox1.Location = New Point(0, 0)
         GroupBox1.Size = New System.Drawing.Size(0, 0)
@@ -1145,8 +1148,8 @@ HITTI:
         PictureBox9.Size = New System.Drawing.Size(0, 0)
         Panel2.Visible = False
         haccp.GroupBox3.Visible = True
-        ' Disabling the only entry is refused by hiding the command.
-        If ListBox1.Items.Count = 1 Then
+        ' Disabling the only entry (or none) is refused by hiding the command.
+        If ListBox1.Items.Count < 2 Then
             Button7.Visible = False
             Label17.Text = "Не можна відключити останне"
         Else
@@ -1196,7 +1199,7 @@ HITTI:
                     numasif = numasif + 1
                 End If
             Next i3
-            ListBox1.SelectedIndex = 0
+            If ListBox1.Items.Count > 0 Then ListBox1.SelectedIndex = 0
             Call vostanovfile()
             Call pola()
             GroupBox2.Location = New Point(0, 0)
@@ -1317,7 +1320,7 @@ HITTI:
                     numasif = numasif + 1
                 End If
             Next i3
-            ListBox1.SelectedIndex = 0
+            If ListBox1.Items.Count > 0 Then ListBox1.SelectedIndex = 0
             Call pola()
         End If
 
@@ -1341,6 +1344,7 @@ HITTI:
         gorn = 0
         f39.WindowState = FormWindowState.Normal
         f39.ShowDialog()
+        Call pola()
     End Sub
 
 
@@ -1389,6 +1393,7 @@ HITTI:
         End If
     End Sub
     Private Sub Button12_Click(sender As System.Object, e As System.EventArgs) Handles Button12.Click
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
 
         Call pb_vkl()
         PictureBox10.Location = New Point(447, 286)
@@ -1428,7 +1433,7 @@ HITTI:
                 numasif = numasif + 1
             End If
         Next i3
-        ListBox1.SelectedIndex = 0
+        If ListBox1.Items.Count > 0 Then ListBox1.SelectedIndex = 0
         Call pola()
 
         ListBox2.Location = New Point(0, 0)
@@ -1544,6 +1549,7 @@ HITTI:
     End Sub
 
     Private Sub Button13_Click_1(sender As System.Object, e As System.EventArgs) Handles Button13.Click
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
         Timer2.Stop()
         nmm = Masif(ListBox1.SelectedIndex)
         Call okna2()
@@ -1564,6 +1570,7 @@ HITTI:
 
 
     Private Sub ListBox1_SelectedIndexChanged2(sender As System.Object, e As System.EventArgs) Handles ListBox1.DoubleClick
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
 
         Timer2.Stop()
         nmm = Masif(ListBox1.SelectedIndex)
@@ -1592,6 +1599,7 @@ HITTI:
 
 
     Private Sub Label11_Click(sender As System.Object, e As System.EventArgs) Handles Label11.Click
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
         ' f8 gets the activity folder; its result comes back through t10 and t11, read by Timer3
         ' after the dialog closes.
         file_lebel11 = "./moduli/moduli3/mod" & Masif(ListBox1.SelectedIndex)
@@ -1826,13 +1834,14 @@ HITTI:
             novaa = "Новий захід"
         End If
         nomer_nov = ListBox1.SelectedIndex
-        nomer_protocol = Masif(nomer_nov)
+        If nomer_nov >= 0 Then nomer_protocol = Masif(nomer_nov)
         Dim protok = ListBox1.Items.Count
 
 
         ' New activities are copied from the template folder mod_reserv, not from the selection.
         shlyah = "./moduli/moduli3/mod_reserv"
-        nomer_is = posl_mon + 1
+        ' With no enabled activity posl_mon is 0: numbering starts at 1001.
+        nomer_is = Math.Max(posl_mon + 1, 1001)
 NOMER_IS:
         shlyah2 = "./moduli/moduli3/mod" & nomer_is
         result1 = My.Computer.FileSystem.DirectoryExists(shlyah2)

@@ -71,7 +71,7 @@ Public Class Form40
     Private Masif4 As New List(Of String)
     Private Masif5 As New List(Of String)
     Private Masif6 As New List(Of String)
-    Public obnul As Integer
+    Public obnul As Long
     Private datfil As Long
     Private AO As String
     Private A3 As String
@@ -253,8 +253,7 @@ Public Class Form40
         L9 = ""
         Dim obj_akt As Integer
         ' Masif is filled in ListBox1 order by monia, so row i gives the object number at
-        ' Masif(i). numasif is reset only in forma, and later monia runs append after the first
-        ' set. The first entries still line up while the set of object folders is unchanged.
+        ' Masif(i). Every monia run refills it from index 0.
         obj_akt = Masif(ListBox1.SelectedIndex)
 
         If akt_vibor > 0 Then
@@ -467,6 +466,7 @@ Public Class Form40
         Dim fle As String
         Dim i As Integer
         Dim objekt As String
+        numasif = 0
         i = 1
         Do
             objekt = 1000 + i
@@ -483,10 +483,9 @@ Public Class Form40
             End If
             i = i + 1
         Loop Until i > 1000
-        ' If no object folder was found, ListBox1 is empty and this assignment throws
-        ' ArgumentOutOfRangeException. Otherwise the index moves from -1 to 0, which runs
-        ' ListBox1_SelectedIndexChanged.
-        ListBox1.SelectedIndex = 0
+        ' With no object folder ListBox1 stays empty. Otherwise the index moves from -1 to 0,
+        ' which runs ListBox1_SelectedIndexChanged.
+        If ListBox1.Items.Count > 0 Then ListBox1.SelectedIndex = 0
     End Sub
 
     Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
@@ -501,7 +500,7 @@ Public Class Form40
         Dim min As String
         Dim nstrok As Integer
         Dim fln As String
-        Dim ln As Integer
+        Dim dln As Integer
         Dim vkln As Boolean
         Dim vklr As Boolean
         Dim fln2 As String
@@ -616,6 +615,10 @@ Public Class Form40
         Else
             nstrok = 0
         End If
+        ' As in Form15: the decision button only for a nonconformity without a decision, the
+        ' measurement table only when a .holod file exists.
+        If nstrok = 1 Then Button2.Size = New Size(297, 23) Else Button2.Size = New Size(0, 0)
+        If My.Computer.FileSystem.FileExists(holod) Then Button1.Size = New Size(217, 23) Else Button1.Size = New Size(0, 0)
 
         If vkln = True Then
             If vklr = True Then
@@ -656,9 +659,9 @@ Public Class Form40
         tb5 = instru
 
         protolab = Trim(protolab)
-        ln = protolab.Length
+        dln = protolab.Length
         ' A paper-file code of one character or less hides both this row and the L17/L18 row.
-        If ln > 1 Then
+        If dln > 1 Then
             DataGridView1.Rows.Add("Номер (код) файлу (папки), де зберігається відповідний пакет документів на паперових носіях:", protolab)
             A3 = A3 + fro1 + "Номер (код) файлу (папки), де зберігається відповідний пакет документів на паперових носіях:" + fro2 + protolab + fro3
             tb6 = protolab
@@ -698,10 +701,10 @@ Public Class Form40
         ' A3 now holds the full HTML protocol. The browser view, the Word export and
         ' SaveFileDialog1 all use this string as last built.
         A3 = A3 + "</table><br>" + fr2
-        ln = Trim(tb1).Length
+        dln = Trim(tb1).Length
         ' tb1 holds the rebuilt name here, at least ten digits plus ".haccp", so the export icons
         ' are enabled whenever parsing got this far.
-        If ln > 6 Then
+        If dln > 6 Then
             GroupBox3.Enabled = True
         End If
 
@@ -709,7 +712,7 @@ Public Class Form40
 
     Private Sub ToolTip1_Popup(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PopupEventArgs)
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim vkl As Boolean
         vkl = My.Computer.FileSystem.FileExists(holod)
         If vkl = True Then
@@ -734,6 +737,7 @@ Public Class Form40
         Dim naimen As String
         Dim obj_akt As Integer
         Dim kolo As Integer
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
         obj_akt = Masif(ListBox1.SelectedIndex)
         If akt_vibor > 0 Then
             obj_akt = akt_vibor
@@ -889,8 +893,8 @@ Public Class Form40
         Dim vkl As Boolean
         vkl = My.Computer.FileSystem.FileExists("./moduli/obnul.haccp")
         If vkl = True Then
-            ' The text is converted to Integer, and text that is not a number throws
-            ' InvalidCastException. Without the file, obnul stays 0 and any file with a positive
+            ' The text is converted to Long (stamps pass Integer range), and text that is not a
+            ' number throws InvalidCastException. Without the file, obnul stays 0 and any file with a positive
             ' numeric name passes.
             obnul = My.Computer.FileSystem.ReadAllText("./moduli/obnul.haccp")
             obnul = Trim(obnul)
@@ -901,12 +905,12 @@ Public Class Form40
         ' baga40 to 7.
         If haccp.baga40 = 7 Then
             Timer1.Stop()
-            haccp.PictureBox4.Enabled = True
+            haccp.PictureBox10.Enabled = True
             Me.Close()
         End If
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         GroupBox4.Size = New Size(866, 176)
         GroupBox4.Location = New Point(96, 168)
     End Sub
