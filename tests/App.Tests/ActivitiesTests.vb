@@ -7,6 +7,8 @@ Public Class ActivitiesTests
 
     ''' <summary>Opens Form38 as haccp.PictureBox_11 does and returns it.</summary>
     Private Shared Function OpenForm38(main As haccp) As Form38
+        ' Timer100 keeps okot (1 while a reminder shows); an earlier test may have left it at 1.
+        okot = 0
         main.PictureBox_11()
         Pump(50)
         Return main.MdiChildren.OfType(Of Form38)().Single()
