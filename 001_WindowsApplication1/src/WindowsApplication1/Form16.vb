@@ -139,17 +139,8 @@ Public Class Form16
         ' In network mode what was written goes to the same path under the server folder too.
         S_pusk = 0
         For Each fail In {imya & ".haccp", imya & ".detal", imya & ".n", imya & ".r", imya & ".holod", papka & "1.haccp", papka & "otlog.haccp"}
-            If My.Computer.FileSystem.FileExists(fail) Then na_server(fail)
+            If My.Computer.FileSystem.FileExists(fail) Then sapis_set_fail(fail, "moduli\moduli")
         Next
-    End Sub
-
-    ''' <summary>Hands one written file of the monitoring to sapis_set (Module1), as Form52 does.</summary>
-    Sub na_server(fail As String)
-        S_otlog = "moduli\server.haccp" : S_katala = "moduli\moduli"
-        S_katalog = fail.Substring(2, fail.LastIndexOf("/") - 2)
-        S_file = fail.Substring(fail.LastIndexOf("/") + 1)
-        S_user_put = fail : S_sapis = My.Computer.FileSystem.ReadAllText(fail)
-        sapis_set()
     End Sub
 
     ' Postpones the monitoring: otlog.haccp gets the yyMMddHHmm stamp of now plus the hours chosen.

@@ -98,6 +98,11 @@ Public Class Form39
         If Trim(TextBox5.Text) <> "" Then My.Computer.FileSystem.WriteAllText(osn & ".n", Trim(TextBox5.Text), True)
         If Trim(TextBox6.Text) <> "" Then My.Computer.FileSystem.WriteAllText(osn & ".r", Trim(TextBox6.Text), True)
         If Trim(TextBox7.Text) <> "" Then My.Computer.FileSystem.WriteAllText(osn & ".detal", Trim(TextBox7.Text), False)
+        ' In network mode what was written goes to the same path under the server folder too.
+        S_pusk = 0
+        For Each fail In {osn & ".haccp", osn & ".n", osn & ".r", osn & ".detal", otdir & "1.haccp", otdir & "otlog.haccp"}
+            If My.Computer.FileSystem.FileExists(fail) Then sapis_set_fail(fail, katalog.Substring(2, katalog.LastIndexOf("/") - 2))
+        Next
         Close()
     End Sub
 

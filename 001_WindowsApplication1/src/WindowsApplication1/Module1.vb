@@ -732,6 +732,17 @@ Module Module1
             End If
         End If
     End Sub
+    ''' <summary>
+    ''' Hands one file just written under ./moduli to sapis_set, for the same path under the server
+    ''' folder (katala: the tree that must exist there), as Form52 does file by file.
+    ''' </summary>
+    Public Sub sapis_set_fail(fail As String, katala As String)
+        S_otlog = "moduli\server.haccp" : S_katala = katala
+        S_katalog = fail.Substring(2, fail.LastIndexOf("/") - 2)
+        S_file = fail.Substring(fail.LastIndexOf("/") + 1)
+        S_user_put = fail : S_sapis = My.Computer.FileSystem.ReadAllText(fail)
+        sapis_set()
+    End Sub
     ' ------------------------------------------------------------------------------
     Public Sub sapis_set1()
         ' sapis_set1 writes the server copy and the local copy (S_priam_filename) together, and
