@@ -355,9 +355,6 @@ Public Class HaccpPlanTests
                 main.vhod()
                 Chart(1)
                 Chart(2)
-                ' Mono's SoundPlayer waits forever when the machine has no sound card: give it ALSA's null device.
-                File.WriteAllText("asound.conf", "pcm.!default { type null }")
-                Environment.SetEnvironmentVariable("ALSA_CONFIG_PATH", Path.GetFullPath("asound.conf"))
                 File.WriteAllBytes("moduli/1.wav", {82, 73, 70, 70, 36, 0, 0, 0, 87, 65, 86, 69, 102, 109, 116, 32, 16, 0, 0, 0, 1, 0, 1, 0, 64, 31, 0, 0, 64, 31, 0, 0, 1, 0, 8, 0, 100, 97, 116, 97, 0, 0, 0, 0})
                 Dim f = Plan(main)
                 Dim shown As New List(Of String)
