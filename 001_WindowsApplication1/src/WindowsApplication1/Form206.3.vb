@@ -46,9 +46,10 @@ Partial Public Class Form206
         ' item's notes on screen.
         Text1 = ""
         Text2 = ""
+        normat = ""
         ' Matching is by exact string, so "1.1.1" never matches "1.1.10". Each code appears once,
         ' so at most one of these assignments fires. A code with no line here, such as "1.1.4" or
-        ' "1.2.9", leaves normat holding whatever it held before.
+        ' "1.2.9", leaves normat empty.
         If filmon = "1.1.1" Then normat = "Підпункт 2.5.2 пункту 2.5 розділу ІІ наказу № 590"
         If filmon = "1.1.2" Then normat = "Підпункт 2.5.3 пункту 2.5 розділу ІІ наказу № 590;пункт 2 частини першої статті 41 ЗУ № 771"
         If filmon = "1.1.3" Then normat = "Підпункти 2.5.4 – 2.5.6 пункту 2.5 розділу ІІ наказу № 590"
@@ -121,11 +122,9 @@ Partial Public Class Form206
         ' string, so it displays the same way as the combined entries.
         If filmon = "3.3" Then normat = "Стаття 22 ЗУ № 771"
         If filmon = "3.4" Then normat = "Пункт 7 частини другої статті 20 ЗУ № 771"
-        ' The heading is prepended to whatever normat holds, including a value carried over from
-        ' an earlier item when the code has no entry above.
+        ' The heading is prepended to whatever normat holds (nothing when the code has no entry
+        ' above).
         normat = "НОРМАТИВНЕ ОБҐРУНТУВАННЯ: " + normat
-
-        normat = ""
 
         ' Label72 always shows the raw code, whether or not a reference entry exists for it.
         Label72.Text = filmon
@@ -137,7 +136,7 @@ Partial Public Class Form206
     ''' order (Label10 is 1.1.1, Label8 is 1.1.3), so find a handler by its filmon value, not its
     ''' label number.
     ''' </summary>
-    Private Sub Label10_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label10_Click(sender As System.Object, e As System.EventArgs) Handles Label10.Click
         ' filmon must be assigned before the calls because they act on the current selection.
         filmon = "1.1.1"
         Call srift()
@@ -147,321 +146,321 @@ Partial Public Class Form206
         ' changes.
         Label10.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label9_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label9_Click(sender As System.Object, e As System.EventArgs) Handles Label9.Click
         filmon = "1.1.2"
         Call srift()
         Call akt()
         Label9.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label8_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label8_Click(sender As System.Object, e As System.EventArgs) Handles Label8.Click
         filmon = "1.1.3"
         Call srift()
         Call akt()
         Label8.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label88_Click(sender As System.Object, e As System.EventArgs)
-        ' Norm has no reference entry for this code. The reference line therefore holds whatever
-        ' normat already held.
+    Private Sub Label88_Click(sender As System.Object, e As System.EventArgs) Handles Label88.Click
+        ' Norm has no reference entry for this code. The reference line therefore holds only its
+        ' heading.
         filmon = "1.1.4"
         Call srift()
         Call akt()
         Label88.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label89_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label89_Click(sender As System.Object, e As System.EventArgs) Handles Label89.Click
         filmon = "1.1.5"
         Call srift()
         Call akt()
         Label89.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label13_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label13_Click(sender As System.Object, e As System.EventArgs) Handles Label13.Click
         filmon = "1.2.1"
         Call srift()
         Call akt()
         Label13.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label12_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label12_Click(sender As System.Object, e As System.EventArgs) Handles Label12.Click
         filmon = "1.2.2"
         Call srift()
         Call akt()
         Label12.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label11_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label11_Click(sender As System.Object, e As System.EventArgs) Handles Label11.Click
         filmon = "1.2.3"
         Call srift()
         Call akt()
         Label11.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label50_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label50_Click(sender As System.Object, e As System.EventArgs) Handles Label50.Click
         filmon = "1.2.4"
         Call srift()
         Call akt()
         Label50.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label51_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label51_Click(sender As System.Object, e As System.EventArgs) Handles Label51.Click
         filmon = "1.2.5"
         Call srift()
         Call akt()
         Label51.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label52_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label52_Click(sender As System.Object, e As System.EventArgs) Handles Label52.Click
         filmon = "1.2.6"
         Call srift()
         Call akt()
         Label52.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label53_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label53_Click(sender As System.Object, e As System.EventArgs) Handles Label53.Click
         filmon = "1.2.7"
         Call srift()
         Call akt()
         Label53.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label54_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label54_Click(sender As System.Object, e As System.EventArgs) Handles Label54.Click
         filmon = "1.2.8"
         Call srift()
         Call akt()
         Label54.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label92_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label92_Click(sender As System.Object, e As System.EventArgs) Handles Label92.Click
         ' Norm has no reference entry for this code either.
         filmon = "1.2.9"
         Call srift()
         Call akt()
         Label92.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label16_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label16_Click(sender As System.Object, e As System.EventArgs) Handles Label16.Click
         filmon = "1.3.1"
         Call srift()
         Call akt()
         Label16.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label15_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label15_Click(sender As System.Object, e As System.EventArgs) Handles Label15.Click
         filmon = "1.3.2"
         Call srift()
         Call akt()
         Label15.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label14_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label14_Click(sender As System.Object, e As System.EventArgs) Handles Label14.Click
         filmon = "1.3.3"
         Call srift()
         Call akt()
         Label14.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label55_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label55_Click(sender As System.Object, e As System.EventArgs) Handles Label55.Click
         filmon = "1.3.4"
         Call srift()
         Call akt()
         Label55.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label94_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label94_Click(sender As System.Object, e As System.EventArgs) Handles Label94.Click
         ' No reference entry exists in Norm for 1.3.5 or 1.3.6.
         filmon = "1.3.5"
         Call srift()
         Call akt()
         Label94.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label95_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label95_Click(sender As System.Object, e As System.EventArgs) Handles Label95.Click
         filmon = "1.3.6"
         Call srift()
         Call akt()
         Label95.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label19_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label19_Click(sender As System.Object, e As System.EventArgs) Handles Label19.Click
         filmon = "1.4.1"
         Call srift()
         Call akt()
         Label19.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label18_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label18_Click(sender As System.Object, e As System.EventArgs) Handles Label18.Click
         filmon = "1.4.2"
         Call srift()
         Call akt()
         Label18.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label17_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label17_Click(sender As System.Object, e As System.EventArgs) Handles Label17.Click
         filmon = "1.4.3"
         Call srift()
         Call akt()
         Label17.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label97_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label97_Click(sender As System.Object, e As System.EventArgs) Handles Label97.Click
         ' Codes 1.4.4 to 1.4.7 have no reference entry in Norm.
         filmon = "1.4.4"
         Call srift()
         Call akt()
         Label97.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label98_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label98_Click(sender As System.Object, e As System.EventArgs) Handles Label98.Click
         filmon = "1.4.5"
         Call srift()
         Call akt()
         Label98.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label99_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label99_Click(sender As System.Object, e As System.EventArgs) Handles Label99.Click
         filmon = "1.4.6"
         Call srift()
         Call akt()
         Label99.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label100_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label100_Click(sender As System.Object, e As System.EventArgs) Handles Label100.Click
         filmon = "1.4.7"
         Call srift()
         Call akt()
         Label100.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label22_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label22_Click(sender As System.Object, e As System.EventArgs) Handles Label22.Click
         filmon = "1.5.1"
         Call srift()
         Call akt()
         Label22.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label21_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label21_Click(sender As System.Object, e As System.EventArgs) Handles Label21.Click
         filmon = "1.5.2"
         Call srift()
         Call akt()
         Label21.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label20_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label20_Click(sender As System.Object, e As System.EventArgs) Handles Label20.Click
         filmon = "1.5.3"
         Call srift()
         Call akt()
         Label20.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label56_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label56_Click(sender As System.Object, e As System.EventArgs) Handles Label56.Click
         filmon = "1.5.4"
         Call srift()
         Call akt()
         Label56.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label57_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label57_Click(sender As System.Object, e As System.EventArgs) Handles Label57.Click
         filmon = "1.5.5"
         Call srift()
         Call akt()
         Label57.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label102_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label102_Click(sender As System.Object, e As System.EventArgs) Handles Label102.Click
         ' Codes 1.5.6 and 1.5.7 have no reference entry in Norm.
         filmon = "1.5.6"
         Call srift()
         Call akt()
         Label102.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label103_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label103_Click(sender As System.Object, e As System.EventArgs) Handles Label103.Click
         filmon = "1.5.7"
         Call srift()
         Call akt()
         Label103.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label1_Click(sender As System.Object, e As System.EventArgs) Handles Label1.Click
         filmon = "1.6.1"
         Call srift()
         Call akt()
         Label1.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label2_Click(sender As System.Object, e As System.EventArgs) Handles Label2.Click
         filmon = "1.6.2"
         Call srift()
         Call akt()
         Label2.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label3_Click(sender As System.Object, e As System.EventArgs) Handles Label3.Click
         filmon = "1.6.3"
         Call srift()
         Call akt()
         Label3.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label4_Click(sender As System.Object, e As System.EventArgs) Handles Label4.Click
         filmon = "1.6.4"
         Call srift()
         Call akt()
         Label4.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label105_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label105_Click(sender As System.Object, e As System.EventArgs) Handles Label105.Click
         ' Code 1.6.5 has no reference entry in Norm.
         filmon = "1.6.5"
         Call srift()
         Call akt()
         Label105.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label25_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label25_Click(sender As System.Object, e As System.EventArgs) Handles Label25.Click
         filmon = "1.7.1"
         Call srift()
         Call akt()
         Label25.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label24_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label24_Click(sender As System.Object, e As System.EventArgs) Handles Label24.Click
         filmon = "1.7.2"
         Call srift()
         Call akt()
         Label24.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label23_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label23_Click(sender As System.Object, e As System.EventArgs) Handles Label23.Click
         filmon = "1.7.3"
         Call srift()
         Call akt()
         Label23.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label58_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label58_Click(sender As System.Object, e As System.EventArgs) Handles Label58.Click
         filmon = "1.7.4"
         Call srift()
         Call akt()
         Label58.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label107_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label107_Click(sender As System.Object, e As System.EventArgs) Handles Label107.Click
         ' Codes 1.7.5 and 1.7.6 have no reference entry in Norm.
         filmon = "1.7.5"
         Call srift()
         Call akt()
         Label107.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label108_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label108_Click(sender As System.Object, e As System.EventArgs) Handles Label108.Click
         filmon = "1.7.6"
         Call srift()
         Call akt()
         Label108.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label28_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label28_Click(sender As System.Object, e As System.EventArgs) Handles Label28.Click
         filmon = "1.8.1"
         Call srift()
         Call akt()
         Label28.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label27_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label27_Click(sender As System.Object, e As System.EventArgs) Handles Label27.Click
         filmon = "1.8.2"
         Call srift()
         Call akt()
         Label27.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label26_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label26_Click(sender As System.Object, e As System.EventArgs) Handles Label26.Click
         filmon = "1.8.3"
         Call srift()
         Call akt()
         Label26.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label59_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label59_Click(sender As System.Object, e As System.EventArgs) Handles Label59.Click
         filmon = "1.8.4"
         Call srift()
         Call akt()
         Label59.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label60_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label60_Click(sender As System.Object, e As System.EventArgs) Handles Label60.Click
         filmon = "1.8.5"
         Call srift()
         Call akt()
         Label60.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label31_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label31_Click(sender As System.Object, e As System.EventArgs) Handles Label31.Click
         filmon = "1.9.1"
         Call srift()
         Call akt()
         Label31.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label30_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label30_Click(sender As System.Object, e As System.EventArgs) Handles Label30.Click
         filmon = "1.9.2"
         Call srift()
         Call akt()
         Label30.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
     End Sub
-    Private Sub Label29_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label29_Click(sender As System.Object, e As System.EventArgs) Handles Label29.Click
         filmon = "1.9.3"
         Call srift()
         ' In this handler the label is bolded before akt runs, so a font akt sets on Label29 would
@@ -469,7 +468,7 @@ Partial Public Class Form206
         Label29.Font = New Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Bold)
         Call akt()
     End Sub
-    Private Sub Label34_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Label34_Click(sender As System.Object, e As System.EventArgs) Handles Label34.Click
         ' Two-level codes like this sort next to three-level ones only as strings, and Norm
         ' matches them exactly, so "1.10.1" is distinct from "1.1.0" or "1.10".
         filmon = "1.10.1"

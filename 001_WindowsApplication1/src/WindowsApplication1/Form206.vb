@@ -15,8 +15,8 @@ Partial Public Class Form206
     Friend WithEvents Button6 As System.Windows.Forms.Button
     Friend WithEvents Button7 As System.Windows.Forms.Button
 
-    Public f7 As Form7
-    Public f56 As Form56
+    Public f7 As New Form7
+    Public f56 As New Form56
 
     Public vibor As Integer
     Public nenastr As Integer
@@ -36,6 +36,23 @@ Partial Public Class Form206
     Private perenos2 As String
     Private perenos1 As String
     Private storinka As String
+
+    ''' <summary>
+    ''' Shows the item labels of the heading haccp.predumov (Panel1-15) under its title
+    ''' haccp.derg_oglav, on page 1, with the item view still empty.
+    ''' </summary>
+    Private Sub Form206_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Me.WindowState = FormWindowState.Maximized
+        Me.Text = haccp.derg_oglav
+        Dim panel As Control = Controls("Panel" & haccp.predumov)
+        If panel IsNot Nothing Then panel.Visible = True
+        vzip = ""
+        storinka = "стр.1"
+        For Each c As Control In {Button1, Button2, Button3, Button4, Button5, Button6, Button7, Label5, Label7, Label72}
+            c.Visible = False
+        Next
+        Timer2.Start()
+    End Sub
 
     ''' <summary>
     ''' Builds the readable procedure record for values of sapis2 below 3. It only does anything
@@ -431,7 +448,7 @@ Partial Public Class Form206
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The chosen procedure number and this form's number (206) are stored in haccp before this
         ' form closes, so the next form can use them.
         haccp.Akt_dps = vibor
@@ -478,7 +495,7 @@ Partial Public Class Form206
     End Sub
 
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' f7 must be assigned before this runs. It edits the header file (.haccp1), and akt then
         ' rebuilds the display from the saved file.
         f7.otkr_file = film & "1"
@@ -489,7 +506,7 @@ Partial Public Class Form206
         akt()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' This edits the footer file (.haccp2), then rebuilds the display.
         f7.otkr_file = film & "2"
         f7.tekst_file = Text2
@@ -511,7 +528,7 @@ Partial Public Class Form206
         My.Computer.FileSystem.WriteAllText(filename_tmp, napravlen, False)
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
 
         ' For example, vibor 1005 gives module number 4.
