@@ -40,13 +40,13 @@ Partial Class Form62
         Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.Label2.Location = New System.Drawing.Point(12, 44)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(476, 110)
+        Me.Label2.Size = New System.Drawing.Size(476, 150)
         Me.Label2.TabIndex = 1
         Me.Label2.Text = "Перелік питань, які перевіряє Держпродспоживслужба: програми-передумови 1.1 - 1.13, постійно діючі процедури, засновані на принципах системи НАССР (розділ ІІ), та процедури, які забезпечують її ефективне функціонування (розділ ІІІ)." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Оберіть розділ, потім пункт: програма покаже нормативне обґрунтування і процедуру, яка його виконує, та відкриє її протоколи."
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(368, 162)
+        Me.Button1.Location = New System.Drawing.Point(368, 202)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(120, 30)
         Me.Button1.TabIndex = 2
@@ -59,7 +59,7 @@ Partial Class Form62
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
-        Me.ClientSize = New System.Drawing.Size(500, 204)
+        Me.ClientSize = New System.Drawing.Size(500, 244)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
