@@ -222,6 +222,13 @@ Public Class ActivitiesTests
                 Assert.True(File.Exists("moduli/moduli2/mod1001/" & stamp.Substring(0, 2) & "/" & stamp & ".haccp"))
                 Assert.NotEqual("Протоколювання не проводилося", f24.Label6.Text)
 
+                ' The results screen shows the event in its year and month.
+                main.fo35()
+                Pump(50)
+                Dim f35 = main.MdiChildren.OfType(Of Form35)().Single()
+                Assert.Equal(1, f35.ListBox2.Items.Count)
+                Assert.Equal("1", f35.LabelB13.Text)
+
                 ' Another screen opening sets baga24 = 7: Form24 closes itself.
                 main.sakr()
                 Pump(1200)
