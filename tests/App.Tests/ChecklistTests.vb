@@ -95,6 +95,7 @@ Public Class ChecklistTests
     <Fact>
     Public Sub AnItemConfiguredWithForm56ToAPart2MonitoringShowsItsRecord()
         Run(Sub()
+                Directory.Delete("moduli/moduli/mod1001", True)
                 Modul("moduli/moduli")
                 Dim f = Open206(2)
                 Click(f, "Label11_Click")
