@@ -767,7 +767,7 @@ Public Class Form100
             Text3 = vd
             Dim god2 As String = vd.Substring(6, 4)
             Dim god_val2 As Integer = Val(god2) + 1
-
+            Text4 = vd.Replace(god2, god_val2)
             parol = f11.f11parol
             oper = f11.f11oper
             GroupBox2.Size = New Size(851, 130)
@@ -821,7 +821,7 @@ Public Class Form100
         S_priam_False = False
         S_pusk = 0
         S_file = "power.haccp"
-        S_katalog = "moduli/power"
+        S_katalog = "moduli/power2"
         S_sapis = S_priam_Text
         sapis_set1()
         sagrus()

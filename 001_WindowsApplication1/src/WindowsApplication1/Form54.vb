@@ -453,10 +453,6 @@ Public Class Form54
     End Sub
 
     Sub analis2()
-        FRAGMENT = " "
-
-        numo = 0
-
         For bh As Long = 1 To 1000
             nasv = ""
             kolvo = "0"
@@ -470,7 +466,8 @@ Public Class Form54
 
             Dim e As Boolean = My.Computer.FileSystem.DirectoryExists(mog)
             If e = True Then
-
+                FRAGMENT = " "
+                numo = 0
 
                 For hg As Long = 1 To 30
 
@@ -532,9 +529,9 @@ Public Class Form54
 
 
 
-                ' A block's table is added only when numo exceeds 1, that is, when at least two
-                ' KTK folders had counted entries since numo was last reset.
-                If numo > 1 Then
+                ' A block's table is added when at least one of its KTK folders had counted
+                ' entries.
+                If numo > 0 Then
                     numo = 0
 
                     GLTABL = GLTABL & NASVMONIT1 & nasvamon & NASVMONIT2 & TABL1 & FRAGMENT & TABL2 & "<br><br>"

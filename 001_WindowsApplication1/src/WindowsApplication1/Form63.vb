@@ -260,7 +260,7 @@ Public Class Form63
                 S11 = S11.Replace(" 89  ", "")
 
                 S11 = S11.Replace(" 90 ", "")
-                S11 = S11.Replace(" 99 ", "")
+                S11 = S11.Replace(" 91 ", "")
                 S11 = S11.Replace(" 92 ", "")
                 S11 = S11.Replace(" 93 ", "")
                 S11 = S11.Replace(" 94 ", "")

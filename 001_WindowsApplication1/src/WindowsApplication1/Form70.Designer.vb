@@ -21,7 +21,20 @@ Partial Class Form70
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.Button1 = New System.Windows.Forms.Button()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.Name = "Label1"
+        Me.Label1.Location = New System.Drawing.Point(12, 12)
+        Me.Label1.Size = New System.Drawing.Size(376, 90)
+        Me.Label1.Text = "Оновлюю реєстри з локального сервера" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "не відключайте"
+        '
+        'Timer1
+        '
+        Me.Timer1.Interval = 300
         '
         'Button1
         '
@@ -37,6 +50,7 @@ Partial Class Form70
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(400, 150)
         Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Label1)
         Me.Name = "Form70"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Оновлення реєстрів"
@@ -45,5 +59,7 @@ Partial Class Form70
 
     End Sub
     Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
 End Class
 End Namespace

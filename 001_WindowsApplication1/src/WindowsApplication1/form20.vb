@@ -164,11 +164,15 @@ Public Class Form20
         My.Computer.FileSystem.WriteAllText(tet4, tet2, False)
     End Sub
 
+    Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
+        MessageBox.Show("Для того щоб роздрукувати документ, його потрібно спочатку відкрити в текстовому редакторі Microsoft Word. Для цього клікніть сусідній значок -W-, далі для виклику друку використовуйте інтерфейс Microsoft Word.", "Як роздрукувати протокол.")
+    End Sub
+
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' Timer1 ticks every 1000 ms and closes this form once haccp.baga20 reaches 7.
         If haccp.baga20 = 7 Then
             Timer1.Stop()
-            haccp.PictureBox4.Enabled = True
+            haccp.PictureBox7.Enabled = True
             Me.Close()
         End If
     End Sub
