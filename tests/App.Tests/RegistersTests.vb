@@ -383,6 +383,7 @@ Public Class RegistersTests
     Public Sub Form63SummarisesChartsAndProgrammesAndInTrialShowsForm91()
         Run(Sub()
                 Chart(1, "Схема випічки")
+                Directory.Delete("moduli/moduli/mod1001", True)
                 Monitoring("moduli", "24", "Температура")
                 Dim main = MainWindowTests.StartMain()
                 Dim f As New Form63
