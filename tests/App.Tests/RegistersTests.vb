@@ -397,7 +397,8 @@ Public Class RegistersTests
                                          shown += 1
                                          n.Button1.PerformClick()
                                      End Sub)
-                Invoke(f, "PictureBox2_Click", f.PictureBox2, EventArgs.Empty)
+                main.dovidka_aktsvazia = 0
+                WithMessages(Sub(msgs) Invoke(f, "PictureBox2_Click", f.PictureBox2, EventArgs.Empty))
                 Assert.Equal(1, shown)
             End Sub)
     End Sub
