@@ -7,7 +7,7 @@ Public Class HaccpPlanTests
     Const Z As String = "#12131415161718#"
 
     ''' <summary>Chart 1 with step 1 (name, hazard) as Form44 writes it, and a KTK in slot 1 linked to it.</summary>
-    Private Shared Sub Chart(Optional n As Integer = 1, Optional ktk As Boolean = True)
+    Friend Shared Sub Chart(Optional n As Integer = 1, Optional ktk As Boolean = True)
         Dim f As New List(Of String)
         For i = 1 To 100
             f.Add(String.Format("{0:D20}{1:D6}", 0, i) & If(i = 1, "1. Приймання сировини", ""))
@@ -27,7 +27,7 @@ Public Class HaccpPlanTests
         File.WriteAllText("moduli/oper/oper.haccp", "Іван Петренко" & Z & "123" & Z)
     End Sub
 
-    Private Shared Function Plan(main As haccp) As Form50
+    Friend Shared Function Plan(main As haccp) As Form50
         Dim f As New Form50 With {.MdiParent = main}
         f.Show()
         f.Timer2.Stop()
@@ -220,7 +220,7 @@ Public Class HaccpPlanTests
     End Sub
 
     ''' <summary>Runs a check of KTK 1 from Form50 (Button6) as operator Іван Петренко; answer acts once signed in.</summary>
-    Private Shared Sub Check(f As Form50, answer As Action(Of Form52))
+    Friend Shared Sub Check(f As Form50, answer As Action(Of Form52))
         Oper()
         WhenShown(Of Form52)(Sub(c)
                                  WhenShown(Of Form11)(Sub(o)

@@ -96,6 +96,27 @@ Public Class NetworkModeTests
     End Sub
 
     <Fact>
+    Public Sub AControlPointCheckLandsInBothTrees()
+        Run(Sub()
+                Dim server = ServerMode()
+                Dim main = MainWindowTests.StartMain()
+                main.vhod()
+                HaccpPlanTests.Chart()
+                Dim f = HaccpPlanTests.Plan(main)
+                Dim saved = ""
+                HaccpPlanTests.Check(f, Sub(c)
+                                            WhenShown(Of Form109)(Sub(n) n.Button1.PerformClick())
+                                            WhenMessage(Sub(t) saved = t)
+                                            c.Button1.PerformClick()
+                                        End Sub)
+                Dim yy = Date.Now.ToString("yy")
+                Dim rec = Directory.GetFiles("moduli/shem/1blok/1/" & yy, "*.haccp").Single()
+                Assert.Equal(File.ReadAllText(rec), File.ReadAllText(server & "/moduli/shem/1blok/1/" & yy & "/" & Path.GetFileName(rec)))
+                Assert.Contains(Path.GetFileName(rec), saved)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AClientRefusesEditsWithItsMessage()
         Run(Sub()
                 ServerMode()
