@@ -11,7 +11,8 @@ Public Class Form26
     Dim BODI, BODI_ud, BODI2, hacsagolj, NASVMONIT1, NASVMONIT2, TABL1, TABL1a, TABL2, GLTABL As String
     Dim GLTABL1, GLTABL2, GLTABL3, GLTABLp, FRAGMENT, SAGOLOV, REESTR, shem, zit1 As String
     Dim TR1, TR2, TD, T, TD1, TD2, TD3, TD4, A, nasvamon, nasv As String
-    Dim kolvo, nesootv, risenie, gugaus, nm, bukf, dv As Integer
+    Dim kolvo, nesootv, risenie, gugaus, nm, bukf As Integer
+    Dim dv As Long
     Dim sapis, mod2, mod3 As String
     Dim files As ReadOnlyCollection(Of String)
     Dim god, god2, put, vd, vd_sohr, vd_sohr2, filename_tmp, Tex As String
@@ -1220,7 +1221,7 @@ met2, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.n")
         Masif.Clear()
 
         For i As Integer = 0 To files.Count - 1
-            dv = CInt(Val(My.Computer.FileSystem.GetName(files.Item(i)).Substring(0, 10)))
+            dv = CLng(Val(My.Computer.FileSystem.GetName(files.Item(i)).Substring(0, 10)))
             If dv > obnul Then
                 Masif.Add(files.Item(i))
 

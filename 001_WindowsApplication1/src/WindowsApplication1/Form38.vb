@@ -95,7 +95,7 @@ Public Class Form38
         haccp.ПротоколированиеМероприятийToolStripMenuItem.Enabled = False
         haccp.Panel1.Size = New System.Drawing.Size(0, 0)
         obnulen = 0
-        ' With no obnul.haccp the threshold stays 0. The file text is converted to Integer, so
+        ' With no obnul.haccp the threshold stays 0. The file text is converted to Long, so
         ' non-numeric text raises InvalidCastException.
         fileExists = My.Computer.FileSystem.FileExists("./moduli/moduli3/obnul.haccp")
         If fileExists Then
