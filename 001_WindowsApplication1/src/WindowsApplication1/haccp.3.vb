@@ -747,6 +747,20 @@ Partial Public Class haccp
     End Sub
 
     ''' <summary>
+    ''' Readies a due screen as the launchers do, with its own due scan (t2) to run at once, and
+    ''' keeps the main window in front (Timer3). The caller sets the screen's flag and shows it.
+    ''' </summary>
+    Private Sub srok(f As Form, t2 As Timer)
+        svotkl = 1
+        Timer3.Start()
+        f.MdiParent = Me
+        f.ShowIcon = True
+        f.ShowInTaskbar = True
+        t2.Interval = 1
+        sakr()
+    End Sub
+
+    ''' <summary>
     ''' The due check: unless a dialog is open, opens the first that is due of the HACCP plan
     ''' checks (Mktk), the monitorings (Mhrono) and the measures (Mmerop), as Form38 and Form50 do.
     ''' </summary>
@@ -754,14 +768,8 @@ Partial Public Class haccp
         If okot <> 0 Then Return
         Mktk()
         If Mktk_A = 1 Then
-            svotkl = 1
-            Timer3.Start()
             Dim f50 As New Form50
-            f50.MdiParent = Me
-            f50.ShowIcon = True
-            f50.ShowInTaskbar = True
-            f50.Timer2.Interval = 1
-            sakr()
+            srok(f50, f50.Timer2)
             baga50 = 1
             f50.Show()
             Timer1.Start()
@@ -769,14 +777,8 @@ Partial Public Class haccp
         End If
         Mhrono()
         If Mhrono_A = 1 Then
-            svotkl = 1
-            Timer3.Start()
             Dim f1 As New Form1
-            f1.MdiParent = Me
-            f1.ShowIcon = True
-            f1.ShowInTaskbar = True
-            f1.Timer2.Interval = 1
-            sakr()
+            srok(f1, f1.Timer2)
             baga = 1
             f1.Show()
             Timer1.Start()
@@ -784,14 +786,8 @@ Partial Public Class haccp
         End If
         Mmerop()
         If Mmerop_A = 1 Then
-            svotkl = 1
-            Timer3.Start()
             Dim f38 As New Form38
-            f38.MdiParent = Me
-            f38.ShowIcon = True
-            f38.ShowInTaskbar = True
-            f38.Timer2.Interval = 1
-            sakr()
+            srok(f38, f38.Timer2)
             baga38 = 1
             f38.Show()
             Timer1.Start()
