@@ -33,7 +33,7 @@ Public Module Ui
                          Try
                              Environment.CurrentDirectory = NewData()
                              ' Module1 keeps the network mode once read; each test starts without it.
-                             S_vkl = 0 : S_pusk = 0
+                             S_vkl = 0 : S_pusk = 0 : S_katala = Nothing
                              body()
                          Catch ex As Exception
                              failure = ex
