@@ -33,7 +33,10 @@ Public Class ActivitiesTests
         Return Function() shows
     End Function
 
-    ''' <summary>Takes the operator through Form11 and the password, then fills the record.</summary>
+    ''' <summary>
+    ''' Takes the operator through Form11 and the password, then fills the record; a what of
+    ''' Nothing leaves "Що зроблено" as the dialog prefilled it.
+    ''' </summary>
     Private Shared Sub Record(d As Form39, what As String, Optional nonconformity As String = "", Optional measures As String = "")
         WhenShown(Of Form11)(Sub(o)
                                  o.f11oper = "Іваненко І.І."
@@ -44,7 +47,7 @@ Public Class ActivitiesTests
         d.TextBox1.Text = "77"
         Invoke(d, "Button6_Click", Nothing, EventArgs.Empty)
         Assert.True(d.Panel1.Enabled)
-        d.TextBox2.Text = what
+        If what IsNot Nothing Then d.TextBox2.Text = what
         d.TextBox3.Text = "П-7"
         d.TextBox5.Text = nonconformity
         d.TextBox6.Text = measures
@@ -88,6 +91,19 @@ Public Class ActivitiesTests
                 Assert.Equal("Пляма", File.ReadAllText(osn & ".n"))
                 Assert.Equal("Перемито", File.ReadAllText(osn & ".r"))
                 Assert.NotEqual("Протоколювання не проводилося", f38.Label13.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnUntouchedWhatWasDoneOfEmptyTemplatesIsRecordedEmpty()
+        Run(Sub()
+                Dim f38 = OpenForm38(MainWindowTests.StartMain())
+                CreateActivity(f38, "Дезінфекція")
+                Answer(f38.f39, Sub(d) Record(d, Nothing))
+                f38.Button13.PerformClick()
+                Dim stamp = File.ReadAllText("moduli/moduli3/mod1001/1.haccp")
+                Dim pola = File.ReadAllText("moduli/moduli3/mod1001/" & stamp.Substring(0, 2) & "/" & stamp & ".haccp").Split({Razd}, StringSplitOptions.None)
+                Assert.Equal("", pola(2))
             End Sub)
     End Sub
 

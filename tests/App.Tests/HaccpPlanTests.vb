@@ -6,17 +6,20 @@ Public Class HaccpPlanTests
 
     Const Z As String = "#12131415161718#"
 
-    ''' <summary>Chart 1 with step 1 (name, hazard) as Form44 writes it, and a KTK in slot 1 linked to it.</summary>
-    Friend Shared Sub Chart(Optional n As Integer = 1, Optional ktk As Boolean = True)
+    ''' <summary>
+    ''' Chart n with steps 1 to points (name, hazard) as Form44 writes them, and a KTK in each of
+    ''' slots 1 to points linked to its step.
+    ''' </summary>
+    Friend Shared Sub Chart(Optional n As Integer = 1, Optional ktk As Boolean = True, Optional points As Integer = 1)
         Dim f As New List(Of String)
         For i = 1 To 100
-            f.Add(String.Format("{0:D20}{1:D6}", 0, i) & If(i = 1, "1. Приймання сировини", ""))
-            f.AddRange(If(i = 1, {"Мікробіологічна", "Аналіз", "Контроль"}, {"", "", ""}))
+            f.Add(String.Format("{0:D20}{1:D6}", 0, i) & If(i = 1, "1. Приймання сировини", If(i <= points, i & ". Охолодження", "")))
+            f.AddRange(If(i <= points, {"Мікробіологічна", "Аналіз", "Контроль"}, {"", "", ""}))
         Next
         f.Add("Схема " & n)
         File.WriteAllText($"moduli/shem/{n}.blok", String.Join("########", f))
         Dim k = String.Concat(Enumerable.Repeat("  ######## ", 270))
-        If ktk Then k = "t≤5°C ######## Автоматизований протокол ######## Утилізація ######## Перевірка ######## Температура ######## Термометр ######## х ######## Технолог ######## 1  " & n & ".blok ######## " & String.Concat(Enumerable.Repeat("  ######## ", 261))
+        If ktk Then k = String.Concat(Enumerable.Range(1, points).Select(Function(i) "t≤5°C ######## Автоматизований протокол ######## Утилізація ######## Перевірка ######## Температура ######## Термометр ######## х ######## Технолог ######## " & i & "  " & n & ".blok ######## ")) & String.Concat(Enumerable.Repeat("  ######## ", 270 - 9 * points))
         File.WriteAllText($"moduli/shem/{n}.blok_ktk", k)
         My.Computer.FileSystem.CopyDirectory("moduli/shem/rezerv", $"moduli/shem/{n}blok", True)
         File.WriteAllText($"moduli/shem/{n}blok/1/1cas.haccp", "1")
@@ -198,6 +201,24 @@ Public Class HaccpPlanTests
     End Sub
 
     <Fact>
+    Public Sub Form50TablesAPlanOfTwoControlPointsAndHandsItToWord()
+        Run(Sub()
+                Dim main = MainWindowTests.StartMain()
+                main.vhod()
+                Chart(points:=2)
+                Dim f = Plan(main)
+                f.Button3.PerformClick()
+                Dim html = File.ReadAllText("moduli/monit.htm")
+                Assert.Contains("KTK № 1", html)
+                Assert.Contains("2. Охолодження", html)
+                Assert.Contains("KTK № 2", html)
+                Invoke(f, "PictureBox3_Click", f, EventArgs.Empty)
+                Dim word = Application.OpenForms.Cast(Of Form)().Single(Function(x) x.GetType() Is GetType(Form))
+                Assert.Contains("KTK № 2", word.Controls(0).Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Form51SetsTheFrequencyOfAControlPointWithoutAPostponementFile()
         Run(Sub()
                 Dim main = MainWindowTests.StartMain()
@@ -290,6 +311,33 @@ Public Class HaccpPlanTests
                 Pump(1300)
                 Assert.False(r.Visible)
                 Assert.True(main.PictureBox15.Enabled)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PictureBox15OpensForm53WithTheChecksOfBothControlPointsPastACutOff()
+        Run(Sub()
+                Dim main = MainWindowTests.StartMain()
+                main.vhod()
+                Chart(points:=2)
+                ' A cut-off stamp of yesterday, past Integer range as every stamp is.
+                File.WriteAllText("moduli/obnul.haccp", Date.Now.AddDays(-1).ToString("yyMMddHHmm"))
+                For k = 1 To 2
+                    Dim dir = $"moduli/shem/1blok/{k}/" & Date.Now.ToString("yy")
+                    Directory.CreateDirectory(dir)
+                    File.WriteAllText(dir & "/" & Date.Now.ToString("yyMMddHHmm") & ".haccp", "КТК №" & k & Z)
+                    File.WriteAllText(dir & "/" & Date.Now.AddDays(-2).ToString("yyMMddHHmm") & ".haccp", "КТК №" & k & Z)
+                Next
+                Invoke(main.PictureBox15, "OnClick", EventArgs.Empty)
+                ' With AutoSize and AutoScroll together, Mono's MDI layout never returned here.
+                Pump()
+                Dim r = main.MdiChildren.OfType(Of Form53)().Single()
+                r.ListBox1.SelectedIndex = 0
+                Assert.Equal({"КТК № 1", "КТК № 2"}, r.ListBox2.Items.Cast(Of String)())
+                For k = 0 To 1
+                    r.ListBox2.SelectedIndex = k
+                    Assert.Equal("1", r.LabelB13.Text)
+                Next
             End Sub)
     End Sub
 

@@ -335,6 +335,21 @@ Public Class MainWindowJobsTests
     End Sub
 
     <Fact>
+    Public Sub TheDueCheckOpensOneForm1ForADueProgrammeHoweverOftenItTicks()
+        Run(Sub()
+                Dim main = Opened()
+                MakeDue("mod")
+                okot = 0 ' as an earlier test's reminder may have left it
+                ' Two ticks of the timer: the second comes only while it runs.
+                For tick = 1 To 2
+                    If main.Timer1.Enabled Then Invoke(main, "Timer1_Tick", Nothing, EventArgs.Empty)
+                    Pump()
+                Next
+                Assert.Equal(1, Children(main, "Form1"))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheDueCheckWaitsWhileADialogIsOpen()
         Run(Sub()
                 Dim main = Opened()

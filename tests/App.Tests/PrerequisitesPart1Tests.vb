@@ -120,6 +120,23 @@ Public Class PrerequisitesPart1Tests
     End Sub
 
     <Fact>
+    Public Sub ARunCountsAReadingThatForm5RoundsOntoALimitAsANonconformity()
+        Run(Sub()
+                Dim f = OpenForm1()
+                CreateFromTemplate(f, "Холод")
+                Invoke(f, "Button2_Click", Nothing, EventArgs.Empty)
+                f.TextBox4.Text = "Петренко"
+                f.DataGridView1.Rows.Add("Камера 1", "0", "4", "3.5")
+                Invoke(f, "Button15_Click", Nothing, EventArgs.Empty)
+                Dim rec = Directory.GetFiles(Directory.GetDirectories("moduli/mod1001").Single(), "*.haccp").Single()
+                Assert.True(File.Exists(Path.ChangeExtension(rec, ".n")))
+                Dim f5 As New Form5 With {.holod_file = Path.ChangeExtension(rec, ".holod")}
+                f5.Show()
+                Assert.Equal("Невідповідність", f5.DataGridView1.Rows(0).Cells(4).Value)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Timer2OpensTheRunOfADueProgrammeAsMhronoFindsIt()
         Run(Sub()
                 Dim f = OpenForm1()

@@ -177,6 +177,37 @@ Public Class PrerequisitesPart2Tests
     End Sub
 
     <Fact>
+    Public Sub ARunJudgesEachReadingAsForm5Does()
+        Run(Sub()
+                Dim f14 = OpenForm14()
+                Dim dir = "moduli/moduli/mod1001/"
+                File.WriteAllText(dir & "sameri.haccp", "1")
+                For n = 1 To 3
+                    File.WriteAllText(dir & "t" & n & ".haccp", "6") : File.WriteAllText(dir & "k" & n & ".haccp", "Камера " & n)
+                    File.WriteAllText(dir & "kn" & n & ".haccp", "0") : File.WriteAllText(dir & "kv" & n & ".haccp", "4")
+                Next
+                RunMonitoring(f14, Sub(f)
+                                       ' Form5 rounds 3.5 to 4, the upper limit, which it counts as a nonconformity.
+                                       Dim pok = {"3.5", "2", "4"}
+                                       For i = 0 To 2
+                                           f.DataGridView1.Rows(i).Cells(3).Value = pok(i)
+                                       Next
+                                       f.Button2.PerformClick()
+                                   End Sub)
+                Dim stamp = File.ReadAllText(dir & "1.haccp")
+                Dim rec = dir & stamp.Substring(0, 2) & "/" & stamp
+                Dim nevid = File.ReadAllText(rec & ".n")
+                Dim f5 As New Form5 With {.holod_file = rec & ".holod"}
+                f5.Show()
+                Dim verdicts = f5.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(x) Not x.IsNewRow).ToDictionary(Function(x) CStr(x.Cells(0).Value), Function(x) CStr(x.Cells(4).Value))
+                Assert.Equal({"Невідповідність", "Норма", "Невідповідність"}, verdicts.Values)
+                For Each v In verdicts
+                    Assert.Equal(v.Value = "Невідповідність", nevid.Contains(v.Key & ":"))
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AnOperatorWithAWrongPasswordCannotEnterAResult()
         Run(Sub()
                 Dim f14 = OpenForm14()

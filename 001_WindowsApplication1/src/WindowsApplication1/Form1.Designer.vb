@@ -83,7 +83,7 @@ Partial Class Form1
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(12, 9)
+        Me.Label1.Location = New System.Drawing.Point(152, 9)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(600, 24)
         Me.Label1.TabIndex = 0
@@ -92,14 +92,14 @@ Partial Class Form1
         '
         'ListBox1
         '
-        Me.ListBox1.Location = New System.Drawing.Point(12, 40)
+        Me.ListBox1.Location = New System.Drawing.Point(152, 40)
         Me.ListBox1.Name = "ListBox1"
         Me.ListBox1.Size = New System.Drawing.Size(340, 394)
         Me.ListBox1.TabIndex = 1
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(12, 440)
+        Me.Button2.Location = New System.Drawing.Point(152, 440)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(165, 30)
         Me.Button2.TabIndex = 2
@@ -108,7 +108,7 @@ Partial Class Form1
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(187, 440)
+        Me.Button3.Location = New System.Drawing.Point(327, 440)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(165, 30)
         Me.Button3.TabIndex = 3
@@ -117,7 +117,7 @@ Partial Class Form1
         '
         'Button8
         '
-        Me.Button8.Location = New System.Drawing.Point(12, 476)
+        Me.Button8.Location = New System.Drawing.Point(152, 476)
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(165, 30)
         Me.Button8.TabIndex = 4
@@ -126,7 +126,7 @@ Partial Class Form1
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(187, 476)
+        Me.Button4.Location = New System.Drawing.Point(327, 476)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(165, 30)
         Me.Button4.TabIndex = 5
@@ -135,7 +135,7 @@ Partial Class Form1
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(12, 512)
+        Me.Button5.Location = New System.Drawing.Point(152, 512)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(165, 30)
         Me.Button5.TabIndex = 6
@@ -144,7 +144,7 @@ Partial Class Form1
         '
         'Button6
         '
-        Me.Button6.Location = New System.Drawing.Point(187, 512)
+        Me.Button6.Location = New System.Drawing.Point(327, 512)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(165, 30)
         Me.Button6.TabIndex = 7
@@ -153,7 +153,7 @@ Partial Class Form1
         '
         'Button7
         '
-        Me.Button7.Location = New System.Drawing.Point(12, 548)
+        Me.Button7.Location = New System.Drawing.Point(152, 548)
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(165, 30)
         Me.Button7.TabIndex = 8
@@ -162,7 +162,7 @@ Partial Class Form1
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(187, 548)
+        Me.Button1.Location = New System.Drawing.Point(327, 548)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(165, 30)
         Me.Button1.TabIndex = 9
@@ -171,7 +171,7 @@ Partial Class Form1
         '
         'Label2
         '
-        Me.Label2.Location = New System.Drawing.Point(370, 40)
+        Me.Label2.Location = New System.Drawing.Point(510, 40)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(700, 18)
         Me.Label2.TabIndex = 10
@@ -179,7 +179,7 @@ Partial Class Form1
         '
         'RichTextBox1
         '
-        Me.RichTextBox1.Location = New System.Drawing.Point(370, 60)
+        Me.RichTextBox1.Location = New System.Drawing.Point(510, 60)
         Me.RichTextBox1.Name = "RichTextBox1"
         Me.RichTextBox1.Size = New System.Drawing.Size(700, 150)
         Me.RichTextBox1.TabIndex = 11
@@ -188,7 +188,7 @@ Partial Class Form1
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(370, 218)
+        Me.Label3.Location = New System.Drawing.Point(510, 218)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(700, 18)
         Me.Label3.TabIndex = 12
@@ -196,7 +196,7 @@ Partial Class Form1
         '
         'RichTextBox2
         '
-        Me.RichTextBox2.Location = New System.Drawing.Point(370, 238)
+        Me.RichTextBox2.Location = New System.Drawing.Point(510, 238)
         Me.RichTextBox2.Name = "RichTextBox2"
         Me.RichTextBox2.Size = New System.Drawing.Size(700, 60)
         Me.RichTextBox2.TabIndex = 13
@@ -205,7 +205,7 @@ Partial Class Form1
         '
         'Label4
         '
-        Me.Label4.Location = New System.Drawing.Point(370, 306)
+        Me.Label4.Location = New System.Drawing.Point(510, 306)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(700, 18)
         Me.Label4.TabIndex = 14
@@ -213,7 +213,7 @@ Partial Class Form1
         '
         'RichTextBox3
         '
-        Me.RichTextBox3.Location = New System.Drawing.Point(370, 326)
+        Me.RichTextBox3.Location = New System.Drawing.Point(510, 326)
         Me.RichTextBox3.Name = "RichTextBox3"
         Me.RichTextBox3.Size = New System.Drawing.Size(700, 130)
         Me.RichTextBox3.TabIndex = 15
@@ -222,7 +222,7 @@ Partial Class Form1
         '
         'Label6
         '
-        Me.Label6.Location = New System.Drawing.Point(370, 466)
+        Me.Label6.Location = New System.Drawing.Point(510, 466)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(145, 20)
         Me.Label6.TabIndex = 16
@@ -230,7 +230,7 @@ Partial Class Form1
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(520, 466)
+        Me.Label7.Location = New System.Drawing.Point(660, 466)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(550, 20)
         Me.Label7.TabIndex = 17
@@ -240,7 +240,7 @@ Partial Class Form1
         '
         'Label8
         '
-        Me.Label8.Location = New System.Drawing.Point(370, 492)
+        Me.Label8.Location = New System.Drawing.Point(510, 492)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(145, 20)
         Me.Label8.TabIndex = 18
@@ -248,7 +248,7 @@ Partial Class Form1
         '
         'Label9
         '
-        Me.Label9.Location = New System.Drawing.Point(520, 492)
+        Me.Label9.Location = New System.Drawing.Point(660, 492)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(550, 20)
         Me.Label9.TabIndex = 19
@@ -257,7 +257,7 @@ Partial Class Form1
         '
         'Label10
         '
-        Me.Label10.Location = New System.Drawing.Point(370, 518)
+        Me.Label10.Location = New System.Drawing.Point(510, 518)
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(700, 20)
         Me.Label10.TabIndex = 20
@@ -269,7 +269,7 @@ Partial Class Form1
         Me.GroupBox1.Controls.Add(Me.TextBox1)
         Me.GroupBox1.Controls.Add(Me.Button10)
         Me.GroupBox1.Controls.Add(Me.Button11)
-        Me.GroupBox1.Location = New System.Drawing.Point(370, 150)
+        Me.GroupBox1.Location = New System.Drawing.Point(510, 150)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(500, 120)
         Me.GroupBox1.TabIndex = 21
@@ -305,7 +305,7 @@ Partial Class Form1
         Me.GroupBox2.Controls.Add(Me.ListBox2)
         Me.GroupBox2.Controls.Add(Me.Button12)
         Me.GroupBox2.Controls.Add(Me.Button13)
-        Me.GroupBox2.Location = New System.Drawing.Point(370, 100)
+        Me.GroupBox2.Location = New System.Drawing.Point(510, 100)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(500, 320)
         Me.GroupBox2.TabIndex = 25
@@ -357,7 +357,7 @@ Partial Class Form1
         Me.GroupBox3.Controls.Add(Me.ComboBox1)
         Me.GroupBox3.Controls.Add(Me.Label17)
         Me.GroupBox3.Controls.Add(Me.Button17)
-        Me.GroupBox3.Location = New System.Drawing.Point(360, 30)
+        Me.GroupBox3.Location = New System.Drawing.Point(500, 30)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(730, 570)
         Me.GroupBox3.TabIndex = 29
@@ -559,7 +559,7 @@ Partial Class Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1100, 610)
+        Me.ClientSize = New System.Drawing.Size(1240, 610)
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox1)

@@ -30,6 +30,7 @@ Public Class Form1
         haccp.Label12.Text = "Управління програмами передумов ч.1"
         haccp.GroupBox3.Visible = False
         haccp.Panel1.Size = New Size(0, 0)
+        haccp.Timer1.Stop()
         haccp.PictureBox1.Enabled = False
         haccp.ToolStripButton1.Enabled = False
         haccp.ХронологическимиМониторингамиToolStripMenuItem.Enabled = False
@@ -302,7 +303,7 @@ Public Class Form1
             If r.IsNewRow OrElse br(CStr(r.Cells(0).Value)) = "" Then Continue For
             Dim niz As String = br(CStr(r.Cells(1).Value)), verh As String = br(CStr(r.Cells(2).Value)), pok As String = br(CStr(r.Cells(3).Value))
             holod = holod & br(CStr(r.Cells(0).Value)) & razd & niz & razd & verh & razd & pok & razd
-            If Val(pok) <= Val(niz) OrElse Val(pok) >= Val(verh) Then poza = True
+            If CInt(Val(pok)) <= CInt(Val(niz)) OrElse CInt(Val(pok)) >= CInt(Val(verh)) Then poza = True
         Next
         If holod <> "" Then My.Computer.FileSystem.WriteAllText(god & "/" & stamp & ".holod", holod, False)
         Dim opis As String = Trim(TextBox5.Text)

@@ -49,9 +49,9 @@ Public Class Form16
         Return Trim(My.Computer.FileSystem.ReadAllText(papka & imya).Replace("<br>", vbCrLf).Replace("<b>", "").Replace("</b>", ""))
     End Function
 
-    ' A number typed or stored with a decimal comma (uk-UA) or point.
-    Function chislo(v As Object) As Double
-        Return Val(CStr(v).Replace(",", "."))
+    ' A reading or limit as Form5 judges it: Val, rounded to a whole number.
+    Function chislo(v As Object) As Integer
+        Return Val(CStr(v))
     End Function
 
     ' The operator chooses himself in the operators register.
@@ -82,7 +82,8 @@ Public Class Form16
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         Dim nevid As String = ""
         Dim holod As String = ""
-        ' Each reading is checked against its limits: one outside them is a nonconformity.
+        ' Each reading is checked against its limits as Form5 does: one at or outside them is a
+        ' nonconformity.
         For Each r As DataGridViewRow In DataGridView1.Rows
             Dim pok As String = Trim(CStr(r.Cells(3).Value))
             If pok = "" Then
@@ -90,7 +91,7 @@ Public Class Form16
                 Exit Sub
             End If
             holod = holod & r.Cells(0).Value & razd & r.Cells(1).Value & razd & r.Cells(2).Value & razd & pok & razd
-            If chislo(pok) < chislo(r.Cells(1).Value) OrElse chislo(pok) > chislo(r.Cells(2).Value) Then
+            If chislo(pok) <= chislo(r.Cells(1).Value) OrElse chislo(pok) >= chislo(r.Cells(2).Value) Then
                 nevid = nevid & r.Cells(0).Value & ": " & pok & " (норма " & r.Cells(1).Value & " - " & r.Cells(2).Value & ")" & vbCrLf
             End If
         Next

@@ -26,7 +26,7 @@ Public Class Form39
         otdir = katalog & numerato & "/"
         Label1.Text = Chitaj("protokol.haccp")
         RichTextBox1.Text = Chitaj("instrukcia.haccp")
-        TextBox2.Text = Trim(Chitaj("forma1.haccp") & vbCrLf & Chitaj("forma2.haccp"))
+        TextBox2.Text = (Chitaj("forma1.haccp") & vbCrLf & Chitaj("forma2.haccp")).Trim()
         TextBox1.Text = ""
         TextBox3.Text = ""
         TextBox5.Text = ""

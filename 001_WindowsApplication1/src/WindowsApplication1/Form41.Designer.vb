@@ -40,7 +40,7 @@ Partial Class Form41
         'Label1
         '
         Me.Label1.Name = "Label1"
-        Me.Label1.Location = New System.Drawing.Point(12, 9)
+        Me.Label1.Location = New System.Drawing.Point(152, 9)
         Me.Label1.Size = New System.Drawing.Size(760, 24)
         Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold)
         Me.Label1.Text = "Оператори ХАССП (фахівці, які проводять моніторинги та записи)"
@@ -57,7 +57,7 @@ Partial Class Form41
         Me.DataGridView1.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
         Me.DataGridView1.DefaultCellStyle.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1})
-        Me.DataGridView1.Location = New System.Drawing.Point(12, 40)
+        Me.DataGridView1.Location = New System.Drawing.Point(152, 40)
         Me.DataGridView1.Size = New System.Drawing.Size(420, 400)
         '
         'Column1
@@ -69,48 +69,48 @@ Partial Class Form41
         'Label2
         '
         Me.Label2.Name = "Label2"
-        Me.Label2.Location = New System.Drawing.Point(450, 40)
+        Me.Label2.Location = New System.Drawing.Point(590, 40)
         Me.Label2.Size = New System.Drawing.Size(320, 18)
         Me.Label2.Text = "Прізвище, ім'я, по батькові, посада"
         '
         'TextBox1
         '
         Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Location = New System.Drawing.Point(450, 60)
+        Me.TextBox1.Location = New System.Drawing.Point(590, 60)
         Me.TextBox1.Multiline = True
         Me.TextBox1.Size = New System.Drawing.Size(320, 60)
         '
         'Label3
         '
         Me.Label3.Name = "Label3"
-        Me.Label3.Location = New System.Drawing.Point(450, 130)
+        Me.Label3.Location = New System.Drawing.Point(590, 130)
         Me.Label3.Size = New System.Drawing.Size(320, 18)
         Me.Label3.Text = "Пароль оператора"
         '
         'TextBox2
         '
         Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Location = New System.Drawing.Point(450, 150)
+        Me.TextBox2.Location = New System.Drawing.Point(590, 150)
         Me.TextBox2.Size = New System.Drawing.Size(320, 20)
         '
         'Label4
         '
         Me.Label4.Name = "Label4"
-        Me.Label4.Location = New System.Drawing.Point(450, 185)
+        Me.Label4.Location = New System.Drawing.Point(590, 185)
         Me.Label4.Size = New System.Drawing.Size(320, 32)
         Me.Label4.Text = "Чинний пароль обраного оператора (для зміни чи видалення)"
         '
         'TextBox3
         '
         Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.Location = New System.Drawing.Point(450, 220)
+        Me.TextBox3.Location = New System.Drawing.Point(590, 220)
         Me.TextBox3.Size = New System.Drawing.Size(320, 20)
         Me.TextBox3.UseSystemPasswordChar = True
         '
         'Button2
         '
         Me.Button2.Name = "Button2"
-        Me.Button2.Location = New System.Drawing.Point(450, 255)
+        Me.Button2.Location = New System.Drawing.Point(590, 255)
         Me.Button2.Size = New System.Drawing.Size(100, 28)
         Me.Button2.Text = "Додати"
         Me.Button2.UseVisualStyleBackColor = True
@@ -118,7 +118,7 @@ Partial Class Form41
         'Button3
         '
         Me.Button3.Name = "Button3"
-        Me.Button3.Location = New System.Drawing.Point(560, 255)
+        Me.Button3.Location = New System.Drawing.Point(700, 255)
         Me.Button3.Size = New System.Drawing.Size(100, 28)
         Me.Button3.Text = "Змінити"
         Me.Button3.UseVisualStyleBackColor = True
@@ -126,7 +126,7 @@ Partial Class Form41
         'Button4
         '
         Me.Button4.Name = "Button4"
-        Me.Button4.Location = New System.Drawing.Point(670, 255)
+        Me.Button4.Location = New System.Drawing.Point(810, 255)
         Me.Button4.Size = New System.Drawing.Size(100, 28)
         Me.Button4.Text = "Видалити"
         Me.Button4.UseVisualStyleBackColor = True
@@ -134,7 +134,7 @@ Partial Class Form41
         'Button1
         '
         Me.Button1.Name = "Button1"
-        Me.Button1.Location = New System.Drawing.Point(670, 412)
+        Me.Button1.Location = New System.Drawing.Point(810, 412)
         Me.Button1.Size = New System.Drawing.Size(100, 28)
         Me.Button1.Text = "Закрити"
         Me.Button1.UseVisualStyleBackColor = True
@@ -147,7 +147,7 @@ Partial Class Form41
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(790, 455)
+        Me.ClientSize = New System.Drawing.Size(930, 455)
         Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Button2)

@@ -15,8 +15,8 @@ Public Class Form50
     Dim sele As String
     Dim mod2 As String
     ''' <summary>
-    ''' Serves as the loop counter in pola, ktkm, Timer2_Tick and Button3_Click_1, and as the step
-    ''' offset set in ListBox2_SelectedIndexChanged and plan.
+    ''' Serves as the loop counter in pola, ktkm and Timer2_Tick, and as the step offset set in
+    ''' ListBox2_SelectedIndexChanged and plan.
     ''' </summary>
     Dim Zstr As Integer
     Dim odin As Integer
@@ -2431,10 +2431,10 @@ Public Class Form50
                 End While
             End Using
             If fields2.Length > 239 Then
-                For Zstr = 1 To 30
+                For nomer As Integer = 1 To 30
                     napis = Trim(fields2(kone))
                     If napis.Length > 2 Then
-                        ktk = Zstr
+                        ktk = nomer
                         plan()
                         linel()
                     End If

@@ -268,7 +268,7 @@ Partial Public Class Form53
   Dim obnulen As Integer
   Dim gorn As Integer
   Dim datfil As Long
-  Public obnul As Integer
+  Public obnul As Long
   Dim vibor3r As String
   Dim kolon1 As String
   Dim kolon2 As String

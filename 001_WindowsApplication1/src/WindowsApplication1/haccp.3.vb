@@ -763,6 +763,7 @@ Partial Public Class haccp
     ''' <summary>
     ''' The due check: unless a dialog is open, opens the first that is due of the HACCP plan
     ''' checks (Mktk), the monitorings (Mhrono) and the measures (Mmerop), as Form38 and Form50 do.
+    ''' The screen it opens stops this timer, so the due check opens it once.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         If okot <> 0 Then Return
@@ -772,7 +773,6 @@ Partial Public Class haccp
             srok(f50, f50.Timer2)
             baga50 = 1
             f50.Show()
-            Timer1.Start()
             Return
         End If
         Mhrono()
@@ -781,7 +781,6 @@ Partial Public Class haccp
             srok(f1, f1.Timer2)
             baga = 1
             f1.Show()
-            Timer1.Start()
             Return
         End If
         Mmerop()
@@ -790,7 +789,6 @@ Partial Public Class haccp
             srok(f38, f38.Timer2)
             baga38 = 1
             f38.Show()
-            Timer1.Start()
         End If
     End Sub
 
