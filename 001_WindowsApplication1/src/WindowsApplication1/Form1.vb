@@ -303,7 +303,7 @@ Public Class Form1
             If r.IsNewRow OrElse br(CStr(r.Cells(0).Value)) = "" Then Continue For
             Dim niz As String = br(CStr(r.Cells(1).Value)), verh As String = br(CStr(r.Cells(2).Value)), pok As String = br(CStr(r.Cells(3).Value))
             holod = holod & br(CStr(r.Cells(0).Value)) & razd & niz & razd & verh & razd & pok & razd
-            If CInt(Val(pok)) <= CInt(Val(niz)) OrElse CInt(Val(pok)) >= CInt(Val(verh)) Then poza = True
+            If poza_norm(pok, niz, verh) Then poza = True
         Next
         If holod <> "" Then My.Computer.FileSystem.WriteAllText(god & "/" & stamp & ".holod", holod, False)
         Dim opis As String = Trim(TextBox5.Text)

@@ -49,11 +49,6 @@ Public Class Form16
         Return Trim(My.Computer.FileSystem.ReadAllText(papka & imya).Replace("<br>", vbCrLf).Replace("<b>", "").Replace("</b>", ""))
     End Function
 
-    ' A reading or limit as Form5 judges it: Val, rounded to a whole number.
-    Function chislo(v As Object) As Integer
-        Return Val(CStr(v))
-    End Function
-
     ' The operator chooses himself in the operators register.
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         f11.f11oper = "" : f11.f11parol = ""
@@ -91,7 +86,7 @@ Public Class Form16
                 Exit Sub
             End If
             holod = holod & r.Cells(0).Value & razd & r.Cells(1).Value & razd & r.Cells(2).Value & razd & pok & razd
-            If chislo(pok) <= chislo(r.Cells(1).Value) OrElse chislo(pok) >= chislo(r.Cells(2).Value) Then
+            If poza_norm(pok, CStr(r.Cells(1).Value), CStr(r.Cells(2).Value)) Then
                 nevid = nevid & r.Cells(0).Value & ": " & pok & " (норма " & r.Cells(1).Value & " - " & r.Cells(2).Value & ")" & vbCrLf
             End If
         Next

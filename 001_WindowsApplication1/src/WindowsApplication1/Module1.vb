@@ -733,6 +733,16 @@ Module Module1
         End If
     End Sub
     ''' <summary>
+    ''' Form5's rule for a measurement, which the runs of Form1 and Form16 follow: the reading and
+    ''' the limits are taken with Val into whole numbers, and a reading at or outside a limit is a
+    ''' nonconformity.
+    ''' </summary>
+    Public Function poza_norm(pok As String, niz As String, verh As String) As Boolean
+        Dim p As Integer = Val(pok), n As Integer = Val(niz), v As Integer = Val(verh)
+        Return p <= n OrElse p >= v
+    End Function
+
+    ''' <summary>
     ''' Hands one file just written under ./moduli to sapis_set, for the same path under the server
     ''' folder (katala: the tree that must exist there), as Form52 does file by file.
     ''' </summary>
