@@ -168,12 +168,12 @@ namespace HACCP
                     {
                         testLabel.Text = args.ToString();
 
-                        // A reading such as "38.5°F" splits into "38.5" and "F". A number part of
-                        // one character, e.g. "5°C", is shown in testLabel but is neither stored
+                        // A reading such as "38.5°F" splits into "38.5" and "F". An empty number
+                        // part is shown in testLabel but is neither stored
                         // nor coloured.
                         string[] bluetoothTempVal = args.ToString().Split('°');
 
-                        if (bluetoothTempVal != null && bluetoothTempVal.Length > 1 && bluetoothTempVal[0].Length > 1)
+                        if (bluetoothTempVal != null && bluetoothTempVal.Length > 1 && bluetoothTempVal[0].Length > 0)
                         {
                             testLabel.Text = args.ToString();
                             ((HACCP.Core.QuestionViewModel)sender).RecordResponse.DisplayRecordedTempText = args;
