@@ -25,6 +25,7 @@ namespace HACCP
         public NumericQuestionLayout()
         {
             InitializeComponent();
+            viewCell = this;
 
             var toggleImageGesture = new TapGestureRecognizer();
             toggleImageGesture.Tapped += (s, e) =>
