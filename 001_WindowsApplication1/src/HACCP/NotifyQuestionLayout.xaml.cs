@@ -31,6 +31,7 @@ namespace HACCP
         public NotifyQuestionLayout()
         {
             InitializeComponent();
+            viewCell = this;
             #region NACheckBox Clicked
             NACheckBox.CheckedChanged += NACheckBox_Changed;
             #endregion
