@@ -1,5 +1,5 @@
 ''' <summary>
-''' HACCP plan (issue 8): charts (Form43, Form44, Form47), control points (Form49, Form50, Form51,
+''' HACCP plan: charts (Form43, Form44, Form47), control points (Form49, Form50, Form51,
 ''' Form46), checks (Form52 with Form11 and Form109) and their results (Form53).
 ''' </summary>
 Public Class HaccpPlanTests

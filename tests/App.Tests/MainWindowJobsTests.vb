@@ -1,4 +1,4 @@
-''' <summary>The launchers, menu items, panels and timers of the main window (issue 3).</summary>
+''' <summary>The launchers, menu items, panels and timers of the main window.</summary>
 Public Class MainWindowJobsTests
 
     ''' <summary>The main window behind the activation check, menus and panels shown.</summary>
@@ -20,7 +20,7 @@ Public Class MainWindowJobsTests
 
     ''' <summary>
     ''' Runs a launcher. Under Mono a fault in a screen's Load goes to Application.ThreadException;
-    ''' screens whose data belong to other issues may fault there: that is not the launcher's job.
+    ''' screens whose data belong to other jobs may fault there: that is not the launcher's job.
     ''' </summary>
     Private Shared Sub Launch(action As Action)
         Dim tolerate As Threading.ThreadExceptionEventHandler = Sub(s, e) Console.WriteLine("screen fault: " & e.Exception.Message)

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>Registers and reports (issue 9): Form41, Form19, Form100, Form70, Form20, Form54, Form71, Form63.</summary>
+''' <summary>Registers and reports: Form41, Form19, Form100, Form70, Form20, Form54, Form71, Form63.</summary>
 Public Class RegistersTests
     Const D As String = "#12131415161718#"
 
