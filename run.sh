@@ -3,7 +3,7 @@
 # with the stand-in browser of stubs/ first on PATH.
 set -e
 cd "$(dirname "$0")"
-dotnet build 001_WindowsApplication1/src/App.vbproj -v q -nologo
-cd 001_WindowsApplication1/src/bin/Debug/net48
+dotnet build WindowsApplication1/src/App.vbproj -v q -nologo
+cd WindowsApplication1/src/bin/Debug/net48
 export PATH="$OLDPWD/stubs:$PATH" LANG=uk_UA.UTF-8 MONO_IOMAP=all
 if [ -n "${DISPLAY:-}" ]; then exec mono App.exe; else exec xvfb-run -a mono App.exe; fi
