@@ -145,7 +145,7 @@ Partial Public Class Form15
 
         AO = fr1 + frp1 + "Протокол ХАССП процесуальний №" + frp2 + filename + frp3
 
-        f18.nnn_file = filename
+        f5.nnn_file = filename
 
         tb1 = filename
 
@@ -223,11 +223,11 @@ Partial Public Class Form15
         ' Button1 appears only when the file exists, but the file is checked again before it is
         ' edited.
         If pr Then
-            f18.Label2.Text = tb2
-            f18.holod_file = holod
-            f18.WindowState = FormWindowState.Normal
-            f18.Label1.Text = "Зафіксовані показання приладів " + tb3 + " № " + tb1
-            f18.ShowDialog()
+            f5.Label2.Text = tb2
+            f5.holod_file = holod
+            f5.WindowState = FormWindowState.Normal
+            f5.Label1.Text = "Зафіксовані показання приладів " + tb3 + " № " + tb1
+            f5.ShowDialog()
         End If
     End Sub
 

@@ -55,7 +55,7 @@ Partial Public Class Form15
     ''' its own Form5 and Form7 even if they are never shown. These instances are Public, so other
     ''' forms can reach them through the Form15 reference.
     ''' </summary>
-    Public f18 As New Form5
+    Public f5 As New Form5
     Public f7 As New Form7
     Dim L1 As String, L2 As String, L3 As String, L9 As String, L13 As String, L15 As String
     Dim L17 As String, L18 As String, Ln As String

@@ -31,7 +31,7 @@ Public Class Form35
     Private Masif(1000) As String
     Private numasif As Integer
     Private sss As Integer
-    Public f18 As New Form5
+    Public f5 As New Form5
     Private L1, L2, L3 As String  ' название журнала 1,2,3
     Private L9, L13, L15, L17, L18, Ln As String
     Private L15_pusk As Integer
@@ -624,7 +624,7 @@ Public Class Form35
         AO = fr1 & frp1 & "Протокол №" & frp2 & fil_v4 & frp3
 
         'Строки для окна документы
-        f18.nnn_file = fil_v4
+        f5.nnn_file = fil_v4
         tb1 = fil_v4
 
         '--------------- А1 ----------
@@ -722,12 +722,12 @@ Public Class Form35
         folderExists = My.Computer.FileSystem.FileExists(holod)
         If folderExists Then
 
-            f18.Label2.Text = tb2
-            f18.holod_file = holod
-            f18.WindowState = FormWindowState.Normal
-            f18.Label1.Text = "Зафиксированные показания приборов " & tb3 & " № " & tb1
+            f5.Label2.Text = tb2
+            f5.holod_file = holod
+            f5.WindowState = FormWindowState.Normal
+            f5.Label1.Text = "Зафиксированные показания приборов " & tb3 & " № " & tb1
 
-            f18.ShowDialog()
+            f5.ShowDialog()
         End If
     End Sub
 

@@ -28,7 +28,7 @@ Public Class Form40
     Private Masif() As String = New String(1000) {}
     Private numasif As Integer
     Private sss As Integer
-    Public f18 As New Form5
+    Public f5 As New Form5
     Public f7 As New Form7
     Private L1 As String
     Private L2 As String
@@ -637,7 +637,7 @@ Public Class Form40
         DataGridView1.Rows.Add("Протоколювання подій №", stri)
         AO = fr1 + frp1 + "Протокол №" + frp2 + stri + frp3
 
-        f18.nnn_file = stri
+        f5.nnn_file = stri
 
         tb1 = stri
 
@@ -716,11 +716,11 @@ Public Class Form40
         Dim vkl As Boolean
         vkl = My.Computer.FileSystem.FileExists(holod)
         If vkl = True Then
-            f18.Label2.Text = tb2
-            f18.holod_file = holod
-            f18.WindowState = FormWindowState.Normal
-            f18.Label1.Text = "Зафіксовані показання приладів " + tb3 + " № " + tb1
-            f18.ShowDialog()
+            f5.Label2.Text = tb2
+            f5.holod_file = holod
+            f5.WindowState = FormWindowState.Normal
+            f5.Label1.Text = "Зафіксовані показання приладів " + tb3 + " № " + tb1
+            f5.ShowDialog()
         End If
     End Sub
 

@@ -25,11 +25,11 @@ Public Class Form52
     Dim fileContents3, fileContents2 As String
     Dim vibor As Integer
     Dim vibor2, vibor3 As String
-    Public f4 As New Form17
+    Public f17 As New Form17
     Public f9 As New Form9
     Public f11 As New Form11
     Public f109 As New Form109
-    Public startf4 As Integer
+    Public startf17 As Integer
     Public sm As Integer
     Public stopN2 As Integer
     Dim Prj As Integer
@@ -176,12 +176,12 @@ Public Class Form52
             GroupBox2.Size = New Size(0, 0)
             parol = 0
             Prj = 0
-            f4.stopN = 0
+            f17.stopN = 0
             stopN2 = 0
             TextBox2.Text = "Характер виявлених порушень:"
             TextBox3.Text = "Заходи вжиті з метою усунення виявлених порушень:"
             sapis5 = ""
-            f4.Nasad = 0
+            f17.Nasad = 0
             Label2.Text = ""
             mod3 = "./moduli/mod" + CStr(numerato) + "/sameri.haccp"
             moduleExists = My.Computer.FileSystem.FileExists(mod3)
@@ -284,10 +284,10 @@ Public Class Form52
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
-        f4.stopN = 0
+        f17.stopN = 0
         stopN2 = 0
-        f4.Holod_str2 = ""
-        ' Started before the password check, so Timer1 keeps polling f4 even after a rejected
+        f17.Holod_str2 = ""
+        ' Started before the password check, so Timer1 keeps polling f17 even after a rejected
         ' password.
         Timer1.Start()
         vibor3 = TextBox1.Text
@@ -512,7 +512,7 @@ Public Class Form52
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Timer1.Stop()
-        f4.Timer1.Stop()
+        f17.Timer1.Stop()
         Button1.Size = New Size(191, 23)
         Panel1.Visible = True
         Button9.Visible = True
@@ -550,10 +550,10 @@ Public Class Form52
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
-        ' Polls f4 while monitoring runs. Any Nasad > 0 switches to the deviation layout, and
+        ' Polls f17 while monitoring runs. Any Nasad > 0 switches to the deviation layout, and
         ' Nasad = 2 also enlarges the measures box.
-        stopN2 = f4.stopN
-        If f4.Nasad > 0 Then
+        stopN2 = f17.stopN
+        If f17.Nasad > 0 Then
             Button1.Size = MinimumSize
             Panel1.Visible = False
             Button9.Visible = False
@@ -565,7 +565,7 @@ Public Class Form52
 
             Label2.Text = ""
         End If
-        If f4.Nasad = 2 Then
+        If f17.Nasad = 2 Then
             TextBox3.Size = New Size(691, 268)
             TextBox3.Location = New System.Drawing.Point(38, 148)
         End If
@@ -714,7 +714,7 @@ Public Class Form52
 
         Baton()
         Timer1.Stop()
-        f4.Timer1.Stop()
+        f17.Timer1.Stop()
         Button1.Size = New Size(191, 23)
         Panel1.Visible = True
         Button9.Visible = True
@@ -733,9 +733,9 @@ Public Class Form52
         ' The dialog closes here, but the text already read from TextBox2 and the writes below
         ' still go ahead.
         Me.CancelButton.PerformClick()
-        ' With f4.Nasad > 0, the description length is forced past the threshold, so the protocol
+        ' With f17.Nasad > 0, the description length is forced past the threshold, so the protocol
         ' is written even with TextBox2 left at its prompt.
-        If f4.Nasad > 0 Then dlina_Nestor2 = 8
+        If f17.Nasad > 0 Then dlina_Nestor2 = 8
 
         ' With the prompt removed, the description must be longer than 6 characters. Otherwise
         ' nothing is written and only informa runs.
@@ -830,10 +830,10 @@ Public Class Form52
 
             Nestor = TextBox2.Text
             Nestor = Trim(Nestor)
-            ' With f4.Nasad > 0, the text comes from f4.Holod_str instead of TextBox2.
-            If f4.Nasad > 0 Then Nestor = f4.Holod_str
+            ' With f17.Nasad > 0, the text comes from f17.Holod_str instead of TextBox2.
+            If f17.Nasad > 0 Then Nestor = f17.Holod_str
             mod7 = mod6 + "/" + sap + ".n"
-            ' A positive stopN2, copied from f4.stopN by Timer1, skips the .n file once and clears
+            ' A positive stopN2, copied from f17.stopN by Timer1, skips the .n file once and clears
             ' the flag.
             If stopN2 <= 0 Then
                 ' Appends, so a second save in the same minute adds to the same .n file.
