@@ -379,7 +379,7 @@ Partial Public Class Form14
     End Sub
 
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button24.Click
+    Private Sub Button24_Click(sender As Object, e As EventArgs) Handles Button24.Click
         vibor2 = Masif(ListBox1.SelectedIndex)
         mod3 = "./moduli/moduli/mod" & vibor2 & "/sameri.haccp"
         Dim sameriExists As Boolean

@@ -13,7 +13,7 @@ Public Class Form5
     ''' <summary>
     ''' Builds the table each time the form is shown: its callers keep and reshow one instance.
     ''' </summary>
-    Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+    Private Sub Form5_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
         If Not Visible Then Exit Sub
         AO = ""
         A3 = ""
