@@ -112,8 +112,7 @@ Public Class Form39
         If RadioButton2.Checked Then godin = 3
         If RadioButton3.Checked Then godin = 12
         If RadioButton4.Checked Then godin = 23
-        Dim sap As String = Date.Now.AddHours(godin).ToString("yyMMddHHmm", Globalization.CultureInfo.InvariantCulture)
-        My.Computer.FileSystem.WriteAllText(otdir & "otlog.haccp", sap, False)
+        My.Computer.FileSystem.WriteAllText(otdir & "otlog.haccp", Date.Now.AddHours(godin).ToString("yyMMddHHmm", Globalization.CultureInfo.InvariantCulture), False)
         Close()
     End Sub
 

@@ -640,9 +640,8 @@ Partial Public Class Form53
     ''' </summary>
     Sub doc()
         Dim A As String = "текст"
-        Dim Text As String = fra1 + A1 + fra2 + " " + fra3 + A3a + fra6
         filename_tmp = My.Computer.FileSystem.GetTempFileName
-        My.Computer.FileSystem.WriteAllText(filename_tmp, Text, False)
+        My.Computer.FileSystem.WriteAllText(filename_tmp, fra1 + A1 + fra2 + " " + fra3 + A3a + fra6, False)
     End Sub
     Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox1.Click
         ' Dots are replaced so that the suggested name has only one dot, the one before ".doc".
@@ -769,8 +768,8 @@ Partial Public Class Form53
         Panel7.Visible = False
         otkl()
         If ListBox1.SelectedIndex < 0 Then Exit Sub
-        katename = ".\moduli\shem\" + Masif(ListBox1.SelectedIndex).ToString + "blok"
-        Dim file_kt As String = ".\moduli\shem\" + Masif(ListBox1.SelectedIndex).ToString + ".blok_ktk"
+        katename = ".\moduli\shem\" + Masif(ListBox1.SelectedIndex) + "blok"
+        Dim file_kt As String = ".\moduli\shem\" + Masif(ListBox1.SelectedIndex) + ".blok_ktk"
         If My.Computer.FileSystem.FileExists(file_kt) Then
             If My.Computer.FileSystem.ReadAllText(file_kt).Length > 1000 Then
                 Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(file_kt)

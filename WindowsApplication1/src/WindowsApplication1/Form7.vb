@@ -11,8 +11,7 @@ Public Class Form7
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        Dim s As String = TextBox1.Text.Replace(vbCrLf, "<br>").Replace(vbLf, "<br>")
-        My.Computer.FileSystem.WriteAllText(otkr_file, s, False)
+        My.Computer.FileSystem.WriteAllText(otkr_file, TextBox1.Text.Replace(vbCrLf, "<br>").Replace(vbLf, "<br>"), False)
         obn = 1
         Close()
     End Sub
