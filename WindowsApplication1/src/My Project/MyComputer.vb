@@ -20,7 +20,7 @@ Namespace My
 
     Friend Class PathFileSystem
 
-        Private Shared Function P(path As String) As String
+        Private Shared Function UnixPath(path As String) As String
             If path Is Nothing Then Return Nothing
             Return path.Replace("\", "/")
         End Function
@@ -32,63 +32,63 @@ Namespace My
         End Property
 
         Public Function FileExists(file As String) As Boolean
-            Return VbFs.FileExists(P(file))
+            Return VbFs.FileExists(UnixPath(file))
         End Function
 
         Public Function DirectoryExists(directory As String) As Boolean
-            Return VbFs.DirectoryExists(P(directory))
+            Return VbFs.DirectoryExists(UnixPath(directory))
         End Function
 
         Public Function ReadAllText(file As String) As String
-            Return VbFs.ReadAllText(P(file))
+            Return VbFs.ReadAllText(UnixPath(file))
         End Function
 
         Public Function ReadAllText(file As String, encoding As System.Text.Encoding) As String
-            Return VbFs.ReadAllText(P(file), encoding)
+            Return VbFs.ReadAllText(UnixPath(file), encoding)
         End Function
 
         Public Sub WriteAllText(file As String, text As String, append As Boolean)
-            VbFs.WriteAllText(P(file), text, append)
+            VbFs.WriteAllText(UnixPath(file), text, append)
         End Sub
 
         Public Sub WriteAllText(file As String, text As String, append As Boolean, encoding As System.Text.Encoding)
-            VbFs.WriteAllText(P(file), text, append, encoding)
+            VbFs.WriteAllText(UnixPath(file), text, append, encoding)
         End Sub
 
         Public Sub CreateDirectory(directory As String)
-            VbFs.CreateDirectory(P(directory))
+            VbFs.CreateDirectory(UnixPath(directory))
         End Sub
 
         Public Sub DeleteDirectory(directory As String, onDirectoryNotEmpty As Microsoft.VisualBasic.FileIO.DeleteDirectoryOption)
-            VbFs.DeleteDirectory(P(directory), onDirectoryNotEmpty)
+            VbFs.DeleteDirectory(UnixPath(directory), onDirectoryNotEmpty)
         End Sub
 
         Public Sub DeleteDirectory(directory As String, showUI As Microsoft.VisualBasic.FileIO.UIOption, recycle As Microsoft.VisualBasic.FileIO.RecycleOption)
-            VbFs.DeleteDirectory(P(directory), showUI, recycle)
+            VbFs.DeleteDirectory(UnixPath(directory), showUI, recycle)
         End Sub
 
         Public Sub CopyDirectory(sourceDirectoryName As String, destinationDirectoryName As String)
-            VbFs.CopyDirectory(P(sourceDirectoryName), P(destinationDirectoryName))
+            VbFs.CopyDirectory(UnixPath(sourceDirectoryName), UnixPath(destinationDirectoryName))
         End Sub
 
         Public Sub CopyFile(sourceFileName As String, destinationFileName As String)
-            VbFs.CopyFile(P(sourceFileName), P(destinationFileName))
+            VbFs.CopyFile(UnixPath(sourceFileName), UnixPath(destinationFileName))
         End Sub
 
         Public Sub RenameFile(file As String, newName As String)
-            VbFs.RenameFile(P(file), newName)
+            VbFs.RenameFile(UnixPath(file), newName)
         End Sub
 
         Public Sub RenameDirectory(directory As String, newName As String)
-            VbFs.RenameDirectory(P(directory), newName)
+            VbFs.RenameDirectory(UnixPath(directory), newName)
         End Sub
 
         Public Function GetName(path As String) As String
-            Return VbFs.GetName(P(path))
+            Return VbFs.GetName(UnixPath(path))
         End Function
 
         Public Function GetParentPath(path As String) As String
-            Return VbFs.GetParentPath(P(path))
+            Return VbFs.GetParentPath(UnixPath(path))
         End Function
 
         Public Function GetTempFileName() As String
@@ -96,11 +96,11 @@ Namespace My
         End Function
 
         Public Function GetFiles(directory As String) As System.Collections.ObjectModel.ReadOnlyCollection(Of String)
-            Return VbFs.GetFiles(P(directory))
+            Return VbFs.GetFiles(UnixPath(directory))
         End Function
 
         Public Function GetFiles(directory As String, searchType As Microsoft.VisualBasic.FileIO.SearchOption, ParamArray wildcards As String()) As System.Collections.ObjectModel.ReadOnlyCollection(Of String)
-            Return VbFs.GetFiles(P(directory), searchType, wildcards)
+            Return VbFs.GetFiles(UnixPath(directory), searchType, wildcards)
         End Function
 
         ''' <summary>
@@ -108,7 +108,7 @@ Namespace My
         ''' "\", as Windows gives them (Form54 looks for "\moduli\..." in them).
         ''' </summary>
         Public Function GetDirectories(directory As String, searchType As Microsoft.VisualBasic.FileIO.SearchOption, ParamArray wildcards As String()) As System.Collections.ObjectModel.ReadOnlyCollection(Of String)
-            Dim found = VbFs.GetDirectories(P(directory), searchType, wildcards)
+            Dim found = VbFs.GetDirectories(UnixPath(directory), searchType, wildcards)
             If directory Is Nothing OrElse Not directory.Contains("\") Then Return found
             Dim windowsStyle As New List(Of String)
             For Each d In found
