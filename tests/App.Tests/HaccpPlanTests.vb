@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class HaccpPlanTests
 
-    Const Z As String = "#12131415161718#"
+    Const Razd As String = "#12131415161718#"
 
     ''' <summary>
     ''' Chart n with steps 1 to points (name, hazard) as Form44 writes them, and a KTK in each of
@@ -27,7 +27,7 @@ Public Class HaccpPlanTests
 
     Private Shared Sub Oper()
         Directory.CreateDirectory("moduli/oper")
-        File.WriteAllText("moduli/oper/oper.haccp", "Іван Петренко" & Z & "123" & Z)
+        File.WriteAllText("moduli/oper/oper.haccp", "Іван Петренко" & Razd & "123" & Razd)
     End Sub
 
     Friend Shared Function Plan(main As haccp) As Form50
@@ -267,14 +267,14 @@ Public Class HaccpPlanTests
                 Dim f = Plan(main)
                 Check(f, Sub(c)
                              WhenShown(Of Form109)(Sub(n)
-                                                       n.TextBox1.Text = "партія 7" & vbCrLf & Z
+                                                       n.TextBox1.Text = "партія 7" & vbCrLf & Razd
                                                        n.Button1.PerformClick()
                                                    End Sub)
                              c.Button1.PerformClick()
                          End Sub)
                 Dim yy = Date.Now.ToString("yy")
                 Dim rec = Directory.GetFiles("moduli/shem/1blok/1/" & yy, "*.haccp").Single()
-                Dim p = File.ReadAllText(rec).Split({Z}, StringSplitOptions.None)
+                Dim p = File.ReadAllText(rec).Split({Razd}, StringSplitOptions.None)
                 Assert.Equal("КТК №1партія 7  ", p(0))
                 Assert.Equal("Іван Петренко", p(5))
                 Assert.Equal(Path.GetFileNameWithoutExtension(rec), File.ReadAllText("moduli/shem/1blok/1/1.haccp"))
@@ -325,8 +325,8 @@ Public Class HaccpPlanTests
                 For k = 1 To 2
                     Dim dir = $"moduli/shem/1blok/{k}/" & Date.Now.ToString("yy")
                     Directory.CreateDirectory(dir)
-                    File.WriteAllText(dir & "/" & Date.Now.ToString("yyMMddHHmm") & ".haccp", "КТК №" & k & Z)
-                    File.WriteAllText(dir & "/" & Date.Now.AddDays(-2).ToString("yyMMddHHmm") & ".haccp", "КТК №" & k & Z)
+                    File.WriteAllText(dir & "/" & Date.Now.ToString("yyMMddHHmm") & ".haccp", "КТК №" & k & Razd)
+                    File.WriteAllText(dir & "/" & Date.Now.AddDays(-2).ToString("yyMMddHHmm") & ".haccp", "КТК №" & k & Razd)
                 Next
                 Invoke(main.PictureBox15, "OnClick", EventArgs.Empty)
                 ' With AutoSize and AutoScroll together, Mono's MDI layout never returned here.

@@ -193,7 +193,6 @@ Public Class PrerequisitesPart1Tests
         Run(Sub()
                 Directory.CreateDirectory("moduli/mod1001")
                 File.WriteAllText("moduli/mod1001/protokol.haccp", "Прибирання")
-                ' Year 2020: obnul is read into an Integer, which later years' stamps overflow.
                 Dim yy = "20"
                 Dim dir = "moduli/mod1001/" & yy
                 WriteRecord(dir, yy & "01051030")

@@ -1,6 +1,6 @@
 ''' <summary>Part 2 of the prerequisite programmes: Form14 with Form16/Form7/Form9/Form6, and Form15.</summary>
 Public Class PrerequisitesPart2Tests
-    Private Const D As String = "#12131415161718#"
+    Private Const Razd As String = "#12131415161718#"
 
     ''' <summary>The main window behind the activation check with Form14 opened as PictureBox3 does.</summary>
     Private Shared Function OpenForm14() As Form14
@@ -100,7 +100,7 @@ Public Class PrerequisitesPart2Tests
                                         f.Button2.PerformClick()
                                     End Sub)
                 Invoke(f14, "RichTextBox2_TextChanged", Nothing, EventArgs.Empty)
-                Assert.Equal("Брудно<br>на підлозі" & D & "Опишіть заходи" & D & "Пил" & D & "Прибрати" & D,
+                Assert.Equal("Брудно<br>на підлозі" & Razd & "Опишіть заходи" & Razd & "Пил" & Razd & "Прибрати" & Razd,
                              File.ReadAllText("moduli/moduli/mod1001/tabl.haccp"))
                 Pump(400)
                 Assert.Contains("Прибрати", f14.RichTextBox2.Text)
@@ -150,13 +150,13 @@ Public Class PrerequisitesPart2Tests
                 Assert.Matches("^\d{10}$", stamp)
                 Assert.Equal("", File.ReadAllText(dir & "otlog.haccp"))
                 Dim rec = dir & stamp.Substring(0, 2) & "/" & stamp
-                Dim fields = File.ReadAllText(rec & ".haccp").Split({D}, StringSplitOptions.None)
+                Dim fields = File.ReadAllText(rec & ".haccp").Split({Razd}, StringSplitOptions.None)
                 Assert.Equal(9, fields.Length)
                 Assert.Equal("Візуальний контроль", fields(0))
                 Assert.Equal(stamp.Substring(4, 2) & "." & stamp.Substring(2, 2) & "." & stamp.Substring(0, 2) & "   в " & stamp.Substring(6, 2) & ":" & stamp.Substring(8, 2), fields(1))
                 Assert.Equal("Опишіть, що і як перевіряється", fields(2))
                 Assert.Equal({"-", "П-7", "Іваненко", "Примітка:", "", ""}, fields.Skip(3))
-                Assert.Equal("Камера 1" & D & "2" & D & "6" & D & "9" & D, File.ReadAllText(rec & ".holod"))
+                Assert.Equal("Камера 1" & Razd & "2" & Razd & "6" & Razd & "9" & Razd, File.ReadAllText(rec & ".holod"))
                 Assert.Contains("Камера 1: 9", File.ReadAllText(rec & ".n"))
                 Assert.Equal("Відрегульовано", File.ReadAllText(rec & ".r"))
                 Assert.Equal("Програма передумов 1", File.ReadAllText(rec & ".detal"))
@@ -310,7 +310,7 @@ Public Class PrerequisitesPart2Tests
                 Dim dir = "moduli/moduli/mod1001/21/"
                 Directory.CreateDirectory(dir)
                 For Each n In {"2102011000", "2104011000", "2104151200", "2111301800"}
-                    File.WriteAllText(dir & n & ".haccp", "Вид" & D & "x" & D & "i" & D & "-" & D & "" & D & "Оп" & D & "" & D & "" & D)
+                    File.WriteAllText(dir & n & ".haccp", "Вид" & Razd & "x" & Razd & "i" & Razd & "-" & Razd & "" & Razd & "Оп" & Razd & "" & Razd & "" & Razd)
                 Next
                 File.WriteAllText(dir & "2104151200.n", "Брудно")
                 File.WriteAllText("moduli/obnul.haccp", "2103010000")

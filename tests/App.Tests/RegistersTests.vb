@@ -2,7 +2,7 @@ Imports System.Reflection
 
 ''' <summary>Registers and reports: Form41, Form19, Form100, Form70, Form20, Form54, Form71, Form63.</summary>
 Public Class RegistersTests
-    Const D As String = "#12131415161718#"
+    Const Razd As String = "#12131415161718#"
 
     ''' <summary>Runs body while every message box that shows is closed at once; body gets their captions.</summary>
     Private Shared Sub WithMessages(body As Action(Of List(Of String)))
@@ -62,7 +62,7 @@ Public Class RegistersTests
                 f.TextBox1.Text = "Коваль Олена"
                 f.TextBox2.Text = "777"
                 f.Button2.PerformClick()
-                Assert.Equal("Петренко Іван<br>технолог" & D & "555" & D & "Коваль Олена" & D & "777" & D,
+                Assert.Equal("Петренко Іван<br>технолог" & Razd & "555" & Razd & "Коваль Олена" & Razd & "777" & Razd,
                              File.ReadAllText("moduli/oper/oper.haccp"))
 
                 Dim f11 As New Form11
@@ -89,7 +89,7 @@ Public Class RegistersTests
     <Fact>
     Public Sub Form41ChangesOrRemovesAnOperatorOnlyWithItsPassword()
         Run(Sub()
-                File.WriteAllText("moduli/oper/oper.haccp", "Коваль Олена" & D & "777" & D & "Петренко Іван" & D & "555" & D)
+                File.WriteAllText("moduli/oper/oper.haccp", "Коваль Олена" & Razd & "777" & Razd & "Петренко Іван" & Razd & "555" & Razd)
                 Dim main = MainWindowTests.StartMain()
                 main.vhod()
                 Dim f = Child(Of Form41)(main)
@@ -107,13 +107,13 @@ Public Class RegistersTests
                                  f.TextBox2.Text = "556"
                                  f.TextBox3.Text = "555"
                                  f.Button3.PerformClick()
-                                 Assert.Equal("Коваль Олена" & D & "777" & D & "Петренко Іван Петрович" & D & "556" & D,
+                                 Assert.Equal("Коваль Олена" & Razd & "777" & Razd & "Петренко Іван Петрович" & Razd & "556" & Razd,
                                               File.ReadAllText("moduli/oper/oper.haccp"))
 
                                  Invoke(f, "DataGridView1_CellClick", f.DataGridView1, New DataGridViewCellEventArgs(0, 0))
                                  f.TextBox3.Text = "777"
                                  f.Button4.PerformClick()
-                                 Assert.Equal("Петренко Іван Петрович" & D & "556" & D, File.ReadAllText("moduli/oper/oper.haccp"))
+                                 Assert.Equal("Петренко Іван Петрович" & Razd & "556" & Razd, File.ReadAllText("moduli/oper/oper.haccp"))
                                  Assert.Equal(1, msgs.Count)
                              End Sub)
             End Sub)
@@ -124,7 +124,7 @@ Public Class RegistersTests
     <Fact>
     Public Sub Form19AddsARecordWithTheChosenOperatorAndMarksExpiredOnes()
         Run(Sub()
-                File.WriteAllText("moduli/power/power.haccp", "Температура" & D & "Термометр № 7" & D & "01.02.2020" & D & "01.02.2021" & D & "Коваль" & D)
+                File.WriteAllText("moduli/power/power.haccp", "Температура" & Razd & "Термометр № 7" & Razd & "01.02.2020" & Razd & "01.02.2021" & Razd & "Коваль" & Razd)
                 Dim main = MainWindowTests.StartMain()
                 main.vhod()
                 Dim f = Child(Of Form19)(main)
@@ -149,7 +149,7 @@ Public Class RegistersTests
                                  Assert.Single(msgs)
                              End Sub)
                 Dim nextYear = Today().Replace(Date.Now.Year.ToString(), (Date.Now.Year + 1).ToString())
-                Assert.StartsWith("Вологість зерна" & D & "Вологомір № 12" & D & Today() & D & nextYear & D & "Петренко" & D & "Температура" & D,
+                Assert.StartsWith("Вологість зерна" & Razd & "Вологомір № 12" & Razd & Today() & Razd & nextYear & Razd & "Петренко" & Razd & "Температура" & Razd,
                                   File.ReadAllText("moduli/power/power.haccp"))
                 Assert.Equal(2, Records(f.DataGridView1))
                 Assert.Equal(nextYear, f.DataGridView1.Rows(0).Cells(3).Value)
@@ -160,7 +160,7 @@ Public Class RegistersTests
     <Fact>
     Public Sub Form100AddsThenUpdatesAVerificationAndMarksExpiredOnes()
         Run(Sub()
-                File.WriteAllText("moduli/power2/power.haccp", "ДП Стандарт" & D & "Ваги електронні № 3" & D & "01.02.2020" & D & "01.02.2021" & D & "Свідоцтво от 01.02.2020 № 5" & D)
+                File.WriteAllText("moduli/power2/power.haccp", "ДП Стандарт" & Razd & "Ваги електронні № 3" & Razd & "01.02.2020" & Razd & "01.02.2021" & Razd & "Свідоцтво от 01.02.2020 № 5" & Razd)
                 Dim main = MainWindowTests.StartMain()
                 main.vhod()
                 Dim f = Child(Of Form100)(main)
@@ -184,7 +184,7 @@ Public Class RegistersTests
                                  Pump(1500)
                              End Sub)
                 Dim nextYear = Today().Replace(Date.Now.Year.ToString(), (Date.Now.Year + 1).ToString())
-                Assert.Equal("ДП Стандарт" & D & "Ваги електронні № 3" & D & Today() & D & nextYear & D & "Свідоцтво от " & Today() & " № 9" & D,
+                Assert.Equal("ДП Стандарт" & Razd & "Ваги електронні № 3" & Razd & Today() & Razd & nextYear & Razd & "Свідоцтво от " & Today() & " № 9" & Razd,
                              File.ReadAllText("moduli/power2/power.haccp"))
                 Assert.Equal("", File.ReadAllText("moduli/power/power.haccp"))
             End Sub)
@@ -196,7 +196,7 @@ Public Class RegistersTests
                 Dim server = Path.Combine(Environment.CurrentDirectory, "server")
                 Directory.CreateDirectory(Path.Combine(server, "moduli", "power"))
                 Directory.CreateDirectory(Path.Combine(server, "moduli", "power2"))
-                Dim rec = "ДП Стандарт" & D & "Ваги електронні № 3" & D & "01.02.2020" & D & "01.02.2021" & D & "Свідоцтво" & D
+                Dim rec = "ДП Стандарт" & Razd & "Ваги електронні № 3" & Razd & "01.02.2020" & Razd & "01.02.2021" & Razd & "Свідоцтво" & Razd
                 File.WriteAllText(Path.Combine(server, "moduli", "power2", "power.haccp"), rec)
                 File.WriteAllText(Path.Combine(server, "moduli", "power", "power.haccp"), "")
                 File.WriteAllText("moduli/set.txt", server)
@@ -225,7 +225,7 @@ Public Class RegistersTests
                                  End Sub)
                     Assert.Equal("", File.ReadAllText(Path.Combine(server, "moduli", "power", "power.haccp")))
                     Dim onServer = File.ReadAllText(Path.Combine(server, "moduli", "power2", "power.haccp"))
-                    Assert.StartsWith("ДП Стандарт" & D & "Ваги електронні № 3" & D & Today(), onServer)
+                    Assert.StartsWith("ДП Стандарт" & Razd & "Ваги електронні № 3" & Razd & Today(), onServer)
                     Assert.Equal(onServer, File.ReadAllText("moduli/power2/power.haccp"))
                 Finally
                     SetModule("S_vkl", 0)
@@ -238,12 +238,12 @@ Public Class RegistersTests
         Run(Sub()
                 Dim server = Path.Combine(Environment.CurrentDirectory, "server")
                 Directory.CreateDirectory(Path.Combine(server, "moduli", "power2"))
-                File.WriteAllText(Path.Combine(server, "moduli", "power2", "power.haccp"), "з сервера" & D)
-                File.WriteAllText("moduli/power/power.haccp", "місцевий" & D)
+                File.WriteAllText(Path.Combine(server, "moduli", "power2", "power.haccp"), "з сервера" & Razd)
+                File.WriteAllText("moduli/power/power.haccp", "місцевий" & Razd)
                 Dim f As New Form70 With {.S_put = server, .vibor_obnov = 2}
                 f.ShowDialog()
-                Assert.Equal("з сервера" & D, File.ReadAllText("moduli/power2/power.haccp"))
-                Assert.Equal("місцевий" & D, File.ReadAllText("moduli/power/power.haccp"))
+                Assert.Equal("з сервера" & Razd, File.ReadAllText("moduli/power2/power.haccp"))
+                Assert.Equal("місцевий" & Razd, File.ReadAllText("moduli/power/power.haccp"))
             End Sub)
     End Sub
 
