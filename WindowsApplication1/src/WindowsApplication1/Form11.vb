@@ -99,11 +99,12 @@ Public Class Form11
     End Sub
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         'намічаємо, що в списку є переміщення курсору
         Me.otmsob = 1
         ' Grid rows are added in the same order as Masif2 and Masif, and users cannot add or
         ' delete rows, so the row index selects the matching name and password.
-        Me.nS = Me.DataGridView1.CurrentCell.RowIndex
+        Me.nS = e.RowIndex
         Me.f11oper = Me.Masif2(Me.nS)
         Me.f11parol = Me.Masif(Me.nS)
         ' CancelButton is Button1, which closes the form. The dialog result is Cancel even after a
