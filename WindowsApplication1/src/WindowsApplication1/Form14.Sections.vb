@@ -262,7 +262,7 @@ Partial Public Class Form14
             My.Computer.FileSystem.CreateDirectory(mod_put)
             ' The copy is flat: each file is copied by name from the top of the source folder into
             ' the top of the new one.
-            For Each foundFile As String In My.Computer.FileSystem.GetFiles(all_mod, FileIO.SearchOption.SearchAllSubDirectories, "*.*")
+            For Each foundFile As String In My.Computer.FileSystem.GetFiles(all_mod, FileIO.SearchOption.SearchTopLevelOnly, "*.*")
                 Dim fileName As String = My.Computer.FileSystem.GetName(foundFile)
                 If My.Computer.FileSystem.FileExists(all_mod & "/" & fileName) Then
                     My.Computer.FileSystem.CopyFile(all_mod & "/" & fileName, mod_put & "/" & fileName)
