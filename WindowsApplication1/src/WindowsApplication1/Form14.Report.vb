@@ -216,7 +216,7 @@ Partial Public Class Form14
         End If
         ' -------------------- поиск номера мотнитора в листбоксе -------------------
         Dim numer_moni, kolicho_elementov, shag As Integer
-        numer_moni = ListBox1.SelectedIndex : source_folder = Masif(numer_moni)
+        numer_moni = ListBox1.SelectedIndex : If numer_moni >= 0 Then source_folder = Masif(numer_moni)
         kolicho_elementov = ListBox1.Items.Count
         source_folder = "./moduli/moduli/mod_reserv"
         If RadioButton2.Checked Then
@@ -243,10 +243,8 @@ Partial Public Class Form14
 
         ' ------------------    Обход копирование файлов в директории исходного файла -------------------------------------
 
-        For Each myFile As String In My.Computer.FileSystem.GetFiles(source_folder, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.*")
-            ' GetFiles also returns files in subfolders, but the copy takes a file by name from
-            ' the top level of source_folder. A file found only in a subfolder fails the check and
-            ' is skipped.
+        For Each myFile As String In My.Computer.FileSystem.GetFiles(source_folder, Microsoft.VisualBasic.FileIO.SearchOption.SearchTopLevelOnly, "*.*")
+            ' The copy is flat: each file is copied by name from the top level of source_folder.
             Dim nazva As String = My.Computer.FileSystem.GetName(myFile)
             If My.Computer.FileSystem.FileExists(source_folder + "/" + nazva) Then   ' проверка на наличие файла
                 My.Computer.FileSystem.CopyFile(source_folder + "/" + nazva, dest_folder + "/" + nazva)
