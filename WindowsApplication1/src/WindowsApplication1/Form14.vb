@@ -413,6 +413,7 @@ Partial Public Class Form14
                 currentRow = parser.ReadFields
                 sk = currentRow.Length
                 sk = sk - 1
+                dny = 0
 
                 ' The last field, after the trailing delimiter, is skipped. Each field is "dd.MM"
                 ' and becomes grafik_god + month + day + "0000". Example: if grafik_god is "24",
@@ -459,6 +460,7 @@ Partial Public Class Form14
                 currentRow = parser.ReadFields
                 sk = currentRow.Length
                 sk = sk - 1
+                dny = 0
 
                 For i = 1 To sk
                     grafik_data = currentRow(dny)
@@ -520,9 +522,12 @@ Partial Public Class Form14
         Dim p, pa, pp, p_adr As String
         p = Masif(pol)
         pa = "./moduli/moduli/mod" + p
-        ' A copy gets the number after the highest folder found. A copy above 2000 would fall
-        ' outside the scan range and not be listed.
+        ' A copy gets the first free number after the highest active folder. A copy above 2000
+        ' would fall outside the scan range and not be listed.
         pp = posl_mon + 1
+        Do While My.Computer.FileSystem.DirectoryExists("./moduli/moduli/mod" & pp)
+            pp = CStr(CInt(pp) + 1)
+        Loop
         p_adr = "./moduli/moduli/mod" + pp
 
 
