@@ -75,6 +75,7 @@ Public Class Form17
         ' cas, min and sek are Strings, so each tick they are rebuilt by threshold chains and
         ' later used in arithmetic through late-bound conversion. For example, ostat = 3725 gives
         ' cas 01, gk 125, min 02 and chetko 5, shown as 01:02:05.
+        ostat = ostat + 1
         If ostat > 3600 Then cas = "01"
         If ostat > 3600 * 2 Then cas = "02"
         If ostat > 3600 * 3 Then cas = "03"
@@ -100,9 +101,11 @@ Public Class Form17
         If ostat > 3600 * 21 Then cas = 21
         If ostat > 3600 * 22 Then cas = 22
         If ostat > 3600 * 23 Then cas = 23
+        ostat = ostat - 1
 
 
         gk = ostat - 3600 * cas
+        gk = gk + 1
         If gk > 60 Then min = "01"
         If gk > 60 * 2 Then min = "02"
         If gk > 60 * 3 Then min = "03"
@@ -164,6 +167,7 @@ Public Class Form17
         If gk > 60 * 57 Then min = 57
         If gk > 60 * 58 Then min = 58
         If gk > 60 * 59 Then min = 59
+        gk = gk - 1
 
         chetko = gk - 60 * min
         sek = chetko
