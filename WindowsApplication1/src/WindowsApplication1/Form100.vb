@@ -132,9 +132,9 @@ Public Class Form100
                 End If
             End If
 
-            If S_put.Substring(S_put.Length - 1) = "\" Then
+            If Not String.IsNullOrEmpty(S_put) AndAlso S_put.Substring(S_put.Length - 1) = "\" Then
                 S_put = S_put.Substring(0, S_put.Length - 1)
-            ElseIf S_put.Substring(S_put.Length - 1) = "/" Then
+            ElseIf Not String.IsNullOrEmpty(S_put) AndAlso S_put.Substring(S_put.Length - 1) = "/" Then
                 S_put = S_put.Substring(0, S_put.Length - 1)
             End If
 

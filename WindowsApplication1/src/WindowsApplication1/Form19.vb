@@ -108,9 +108,9 @@ Public Class Form19
             End If
             ' Removes a trailing slash so that appending "\moduli\power" does not double it. For
             ' example, "D:\data\" becomes "D:\data".
-            If S_put.Substring(S_put.Length - 1) = "\" Then
+            If Not String.IsNullOrEmpty(S_put) AndAlso S_put.Substring(S_put.Length - 1) = "\" Then
                 S_put = S_put.Substring(0, S_put.Length - 1)
-            ElseIf S_put.Substring(S_put.Length - 1) = "/" Then
+            ElseIf Not String.IsNullOrEmpty(S_put) AndAlso S_put.Substring(S_put.Length - 1) = "/" Then
                 S_put = S_put.Substring(0, S_put.Length - 1)
             End If
 

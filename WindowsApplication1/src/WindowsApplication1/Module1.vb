@@ -696,11 +696,10 @@ Module Module1
                 ' S_put keeps its previous value.
                 If S_put.IndexOf(vbCrLf) > -1 Then S_put = Trim(S_put.Substring(0, S_put.IndexOf(vbCrLf)))
             End If
-            ' Strips one trailing slash so the paths below get a single separator. S_put must be
-            ' non-empty here, because an empty or unset path makes Substring throw.
-            If S_put.Substring(S_put.Length - 1) = "\" Then
+            ' Strips one trailing slash so the paths below get a single separator.
+            If Not String.IsNullOrEmpty(S_put) AndAlso S_put.Substring(S_put.Length - 1) = "\" Then
                 S_put = S_put.Substring(0, S_put.Length - 1)
-            ElseIf S_put.Substring(S_put.Length - 1) = "/" Then
+            ElseIf Not String.IsNullOrEmpty(S_put) AndAlso S_put.Substring(S_put.Length - 1) = "/" Then
                 S_put = S_put.Substring(0, S_put.Length - 1)
             End If
             If S_pusk = 0 Then
@@ -764,9 +763,9 @@ Module Module1
                 S_put = Trim(My.Computer.FileSystem.ReadAllText("moduli\set.txt"))
                 If S_put.IndexOf(vbCrLf) > -1 Then S_put = Trim(S_put.Substring(0, S_put.IndexOf(vbCrLf)))
             End If
-            If S_put.Substring(S_put.Length - 1) = "\" Then
+            If Not String.IsNullOrEmpty(S_put) AndAlso S_put.Substring(S_put.Length - 1) = "\" Then
                 S_put = S_put.Substring(0, S_put.Length - 1)
-            ElseIf S_put.Substring(S_put.Length - 1) = "/" Then
+            ElseIf Not String.IsNullOrEmpty(S_put) AndAlso S_put.Substring(S_put.Length - 1) = "/" Then
                 S_put = S_put.Substring(0, S_put.Length - 1)
             End If
             If S_pusk = 0 Then
@@ -868,9 +867,9 @@ Module Module1
                 S_put = Trim(My.Computer.FileSystem.ReadAllText("moduli\set.txt"))
                 If S_put.IndexOf(vbCrLf) > -1 Then S_put = Trim(S_put.Substring(0, S_put.IndexOf(vbCrLf)))
             End If
-            If S_put.Substring(S_put.Length - 1) = "\" Then
+            If Not String.IsNullOrEmpty(S_put) AndAlso S_put.Substring(S_put.Length - 1) = "\" Then
                 S_put = S_put.Substring(0, S_put.Length - 1)
-            ElseIf S_put.Substring(S_put.Length - 1) = "/" Then
+            ElseIf Not String.IsNullOrEmpty(S_put) AndAlso S_put.Substring(S_put.Length - 1) = "/" Then
                 S_put = S_put.Substring(0, S_put.Length - 1)
             End If
             ' All three queue files must exist, since ReadAllText throws otherwise. More than
