@@ -317,11 +317,10 @@ Partial Public Class Form206
                         j = result.Length - 1
                         i1 = 0
                         i2 = 0
-                        ' "/" gives a Double, which is rounded to the nearest even number when
-                        ' stored in the Integer j. A row of two pairs ending with the delimiter
-                        ' has 5 fields, so j = 4 / 2 = 2 pairs and the empty last field is
-                        ' skipped. A row of 4 fields gives 3 / 2 = 1.5, which rounds to 2 pairs.
-                        j = j / 2
+                        ' "\" divides whole numbers and drops the remainder. A row of two pairs
+                        ' ending with the delimiter has 5 fields, so j = (4 + 1) \ 2 = 2 pairs and
+                        ' the empty last field is skipped. A row of 4 fields gives (3 + 1) \ 2 = 2 pairs.
+                        j = (j + 1) \ 2
                         For i = 1 To j
                             ' Fields are read in pairs: the even index holds the non-conformity
                             ' and the next odd index holds its measures.
@@ -542,9 +541,9 @@ Partial Public Class Form206
                         j = result.Length - 1
                         i1 = 0
                         i2 = 0
-                        ' Same pair count as in akt2. 5 fields give 4 / 2 = 2 pairs; 4 fields give
-                        ' 1.5, which rounds to 2.
-                        j = j / 2
+                        ' Same pair count as in akt2. 5 fields give (4 + 1) \ 2 = 2 pairs; 4 fields
+                        ' give (3 + 1) \ 2 = 2.
+                        j = (j + 1) \ 2
                         For i = 1 To j
                             S1 = result(i1)
                             s9a = S1
