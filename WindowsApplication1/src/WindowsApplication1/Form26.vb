@@ -299,6 +299,7 @@ Public Class Form26
             kolkz = myDirectories.Count
             Dim kz = (myDirectories.Count)
             For jj As Integer = 0 To kolkz - 1
+                pro_ched = gag
                 pro_den = 0
                 metka = 0
                 vyp = "0"
@@ -485,6 +486,8 @@ Public Class Form26
                         If Val(vyp) <= 0 Then
                             mss = "Жодного разу не проводилося"
                             prostr = "&nbsp;"
+                        Else
+                            mss = "20" & al & "." & am & "." & ak & " в " & aj & ":" & an
                         End If
                         If mop = 0 Then
                             FRAGMENTp = FRAGMENTp & "<tr><td><p style='font-size: 10pt'><b>" & tren & "</b>" & zadiz & "</font></td><td><p style='font-size: 10pt'>" & mss & "</font></td><td><p style='font-size: 10pt'>" & nap & "</font></td><td><p style='font-size: 10pt'>" & prostr & "</font></td></tr>"
@@ -714,6 +717,8 @@ Public Class Form26
                                                     If Val(vyp) <= 0 Then
                                                         mss = "Жодного разу не проводилося"
                                                         prostr = "&nbsp;"
+                                                    Else
+                                                        mss = "20" & al & "." & am & "." & ak & " в " & aj & ":" & an
                                                     End If
 
                                                     FRAGMENTp = FRAGMENTp & "<tr><td><p style='font-size: 10pt'>" & tren & zadiz & "</font></td><td><p style='font-size: 10pt'>" & mss & "</font></td><td><p style='font-size: 10pt'>" & nap & "</font></td><td><p style='font-size: 10pt'>" & prostr & "</font></td></tr>"
@@ -1139,11 +1144,15 @@ mod3, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.hacc
             Dim put2, met2 As String
             put2 = ".\moduli\shem\" & jj & "blok\"
             If My.Computer.FileSystem.DirectoryExists(put2) Then
+                FRAGMENT = " "
                 Dim jjj As Integer = 1
                 Dim sel_shem As Boolean
 
                 Do
                     met2 = ".\moduli\shem\" & jj & "blok\" & jjj & "\" & god
+                    kolvo = "0"
+                    nesootv = "0"
+                    risenie = "0"
                     shem = ".\moduli\shem\" & jj & ".blok"
 
 
@@ -1200,9 +1209,9 @@ met2, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.n")
                     jjj = jjj + 1
                 Loop Until jjj > 30
 
-                ' The table is added only once numo exceeds 1, and numo is reset only here. Its
+                ' The table is added only once numo exceeds 0, and numo is reset only here. Its
                 ' title is field 400 of the block's .blok file.
-                If numo > 1 Then
+                If numo > 0 Then
                     numo = 0
                     GLTABL = GLTABL & NASVMONIT1 & nasvamon & NASVMONIT2 & TABL1 & FRAGMENT & TABL2 & "<br><br>"
                 End If
@@ -1271,11 +1280,11 @@ met2, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.n")
                         End While
                         ' Конец. Цикл по строкам файла ZRP 
                     End Using
+                    op1 = Trim(fields3(met2 - 4))
+                    ' Drops the first 26 characters, so the field must be at least 26 characters long.
+                    op1 = op1.Substring(26)
+                    op1 = Replace(op1, "<br>", vbCrLf)
                 End If
-                op1 = Trim(fields3(met2 - 4))
-                ' Drops the first 26 characters, so the field must be at least 26 characters long.
-                op1 = op1.Substring(26)
-                op1 = Replace(op1, "<br>", vbCrLf)
 
             End If
         End If
