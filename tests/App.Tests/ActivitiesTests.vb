@@ -184,6 +184,7 @@ Public Class ActivitiesTests
                 Assert.Equal(2, f40.ListBox2.Items.Count)
                 Invoke(f40, "LabelA3_Click", Nothing, EventArgs.Empty)
                 Assert.Equal({"05.03.25    в 08:00"}, f40.ListBox2.Items.Cast(Of String)().ToArray())
+                Assert.Equal(0, f40.ListBox2.SelectedIndex)
                 Assert.Contains("2031", f40.ComboBox1.Items.Cast(Of String)())
                 Assert.Equal(f40.ComboBox1.Items.Count, f40.ComboBox1.Items.Cast(Of String)().Distinct().Count())
             End Sub)

@@ -252,10 +252,11 @@ Partial Public Class Form15
         ' for every protocol file in this folder.
         katalog_rab = mod3
         result = My.Computer.FileSystem.DirectoryExists(mod3)
+        ListBox2.Items.Clear()
+        If Mes <> 13 Then Label4.Text = "0"
         If result Then
             Dim colPaths As System.Collections.ObjectModel.ReadOnlyCollection(Of String)
             colPaths = My.Computer.FileSystem.GetFiles(mod3, FileIO.SearchOption.SearchAllSubDirectories, "*.haccp")
-            ListBox2.Items.Clear()
 
             Dim p As Integer : p = 0
 
@@ -277,15 +278,13 @@ Partial Public Class Form15
                 ' handler parses exactly this string.
                 fullde = godd + "." + mecass + "." + myesac + "    в " + chasoved + ":" + mineet
 
-                ' Mes = 13 lists every month. Label4 shows the count of all .haccp files in the
-                ' year, not only the matches.
-                If Mes1 = Mes Then ListBox2.Items.Add(fullde) : Label4.Text = colPaths.Count
+                ' Mes = 13 lists every month. Label4 shows the count of the month's records.
+                If Mes1 = Mes Then ListBox2.Items.Add(fullde) : Label4.Text = ListBox2.Items.Count
 
                 If Mes = 13 Then ListBox2.Items.Add(fullde)
 
-                ' Setting SelectedIndex raises the selection handler, which loads that protocol. A
-                ' single match is not auto-selected.
-                If ListBox2.Items.Count > 1 Then ListBox2.SelectedIndex = 0
+                ' Setting SelectedIndex raises the selection handler, which loads that protocol.
+                If ListBox2.Items.Count > 0 Then ListBox2.SelectedIndex = 0
 
             Loop
         Else

@@ -30,14 +30,14 @@ Partial Public Class Form3
         katalog_rab = mod3
 
         est = My.Computer.FileSystem.DirectoryExists(mod3)
+        ListBox2.Items.Clear()
+        If Mes <> 13 Then Label4.Text = "0"
         If est = True Then
 
             ' Subfolders are searched too, so records one level down also appear in the list.
             gkol = My.Computer.FileSystem.GetFiles(mod3, FileIO.SearchOption.SearchAllSubDirectories, "*.haccp")
-            ListBox2.Items.Clear()
 
-            ' If the folder is missing, this loop never runs and ListBox2 keeps the previous
-            ' listing.
+            ' If the folder is missing, this loop never runs and ListBox2 stays empty.
             For i = 0 To gkol.Count - 1
                 ebat = gkol.Item(i)
                 stroka = My.Computer.FileSystem.GetName(ebat)
@@ -59,16 +59,13 @@ Partial Public Class Form3
                 Dim stroka3 As String = dd & "." & mm & "." & yyy & "    в " & ss & ":" & mm1
                 If mes_dat = Mes Then
                     ListBox2.Items.Add(stroka3)
-                    ' This is the count of all matched files in every month. It is set only when
-                    ' some record falls in the chosen month.
-                    Label4.Text = gkol.Count
+                    ' This is the count of records listed for the chosen month.
+                    Label4.Text = ListBox2.Items.Count
                 End If
                 If Mes = 13 Then
                     ListBox2.Items.Add(stroka3)
                 End If
-                ' A single entry is left unselected; the first entry is selected only when there
-                ' are two or more.
-                If ListBox2.Items.Count > 1 Then ListBox2.SelectedIndex = 0
+                If ListBox2.Items.Count > 0 Then ListBox2.SelectedIndex = 0
             Next
         Else
             stroka = ""

@@ -747,10 +747,11 @@ Public Class Form40
         mod3 = "./moduli/moduli3/mod" + CStr(obj_akt) + "/" + godd
         katalog_rab = mod3
         vkl = My.Computer.FileSystem.DirectoryExists(mod3)
+        ListBox2.Items.Clear()
+        If Mes <> 13 Then Label4.Text = "0"
         If vkl = True Then
             Dim filescollection As System.Collections.ObjectModel.ReadOnlyCollection(Of String)
             filescollection = My.Computer.FileSystem.GetFiles(mod3, FileIO.SearchOption.SearchAllSubDirectories, "*.haccp")
-            ListBox2.Items.Clear()
             Dim i As Integer = 0
             For i = 0 To filescollection.Count - 1
                 fle = filescollection(i)
@@ -767,17 +768,14 @@ Public Class Form40
                 ' ListBox1_SelectedIndexChanged, no obnul cut-off is applied here.
                 If kolo = Mes Then
                     ListBox2.Items.Add(naimen)
-                    ' Label4 is updated only on a month match, so with Mes 13 it keeps its
-                    ' previous value.
-                    Label4.Text = filescollection.Count
+                    ' Label4 counts the month's records; with Mes 13 it keeps the year's count.
+                    Label4.Text = ListBox2.Items.Count
                 End If
                 If Mes = 13 Then
                     ListBox2.Items.Add(naimen)
                 End If
 
-                ' A single listed file is not selected automatically. Index 0 is selected only
-                ' when two or more files are listed.
-                If ListBox2.Items.Count > 1 Then
+                If ListBox2.Items.Count > 0 Then
                     ListBox2.SelectedIndex = 0
                 End If
 

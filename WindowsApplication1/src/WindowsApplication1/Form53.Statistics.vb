@@ -391,8 +391,8 @@ Partial Public Class Form53
 
         mod3 = dirkt
         fex = My.Computer.FileSystem.DirectoryExists(mod3)
+        ListBox3.Items.Clear()
         If fex = True Then
-            ListBox3.Items.Clear()
             For Each foundFile As String In My.Computer.FileSystem.GetFiles _
             (mod3, FileIO.SearchOption.SearchAllSubDirectories, "*.haccp")
                 fn = foundFile
@@ -411,9 +411,7 @@ Partial Public Class Form53
                 If Mes = 13 Then
                     ListBox3.Items.Add(t)
                 End If
-                ' The first item is selected only once there are two or more. With a single record
-                ' nothing gets selected.
-                If ListBox3.Items.Count > 1 Then
+                If ListBox3.Items.Count > 0 Then
                     ListBox3.SelectedIndex = 0
                 End If
             Next
