@@ -475,7 +475,6 @@ Public Class Form35
 
         GroupBox3.Enabled = False
         obnulfile()
-        doc()
         Dim nn4, nn5, nn6, nn7, nn8, detal_fil As String
         Dim nn3, nn9, L5, L7, L11, L12, L14, L16, L0 As Integer
         Dim Labl_mas() As String
@@ -753,11 +752,12 @@ Public Class Form35
         mod3 = "./moduli/moduli2/mod" & nm2 & "/" & nm3 ' назва папки з журналами 
         katalog_rab = mod3
         folderExists = My.Computer.FileSystem.DirectoryExists(mod3)
+        ListBox2.Items.Clear()
+        If Mes <> 13 Then Label4.Text = "0"
         If folderExists Then
             Dim n6, n7, n8, n9 As String
             Dim spisok As System.Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles( _
         mod3, FileIO.SearchOption.SearchAllSubDirectories, "*.haccp")    ' назва файла с Журналами
-            ListBox2.Items.Clear()
             For Each foundFile As String In spisok
                 mass1 = foundFile
                 nm3o = My.Computer.FileSystem.GetName(mass1)
@@ -771,11 +771,11 @@ Public Class Form35
                 s_cl = n9 & "." & n7 & "." & n6 & "    в " & n8 & ":" & nm3
                 If mesac = Me.Mes Then
                     ListBox2.Items.Add(s_cl)
-                    Label4.Text = spisok.Count
+                    Label4.Text = ListBox2.Items.Count
                 End If
                 ' 13 is the "Всього" column, so every file is listed regardless of month.
                 If Mes = 13 Then ListBox2.Items.Add(s_cl)
-                If ListBox2.Items.Count > 1 Then ListBox2.SelectedIndex = 0
+                If ListBox2.Items.Count > 0 Then ListBox2.SelectedIndex = 0
             Next
         Else : nm3o = ""
         End If
@@ -954,6 +954,7 @@ Public Class Form35
         Else
             ' Appends to the .r file of the protocol last selected in ListBox2. vibor3r holds the
             ' full path only after that handler has run.
+            If My.Computer.FileSystem.FileExists(vibor3r) Then tbs = vbCrLf & tbs
             My.Computer.FileSystem.WriteAllText(vibor3r, tbs, True)
             GroupBox4.Size = New Size(0, 0) ' закрыли панель для ведения нового значения 
             GroupBox4.Location = New Point(0, 0)

@@ -923,9 +923,10 @@ Public Class Form40
         If fl1 < 6 Then
             MessageBox.Show("Введіть рішення по невідповідності", "Повідомлення")
         Else
-            ' The file is opened in append mode, so a later decision is added to the end of the
-            ' existing .r text with no separator. vibor3r must already hold the full path set in
+            ' The file is opened in append mode, so a later decision is added on a new line at the
+            ' end of the existing .r text. vibor3r must already hold the full path set in
             ' ListBox2_SelectedIndexChanged.
+            If My.Computer.FileSystem.FileExists(vibor3r) Then Ln3 = vbCrLf & Ln3
             My.Computer.FileSystem.WriteAllText(vibor3r, Ln3, True)
             GroupBox4.Size = New Size(0, 0)
             GroupBox4.Location = New Point(0, 0)
