@@ -44,6 +44,7 @@ Public Class Form36
         ' Matches the browser's own error page text, not a server reply.
         If WebBrowser1.DocumentText.IndexOf("не может отобразить эту веб-страницу") > -1 Then
             WebBrowser1.Navigate(Application.StartupPath & "\moduli\1.htm")
+            Timer1.Stop()
             MessageBox.Show("Операция не выполнена, проблемы на сервере", "Сообщение")
             Close()
         End If
@@ -62,6 +63,7 @@ Public Class Form36
             Close()
             Dim newf36 As New Form36
             newf36.ShowDialog()
+            newf36.Dispose()
         End If
     End Sub
 
