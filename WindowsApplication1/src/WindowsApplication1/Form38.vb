@@ -940,6 +940,7 @@ monor:
                 .SetDelimiters(XX2)
                 While Not .EndOfData
                     XXX2 = .ReadFields
+                    indeks = 0
                     kol2 = XXX2.Length
                     kol2 = kol2 - 1
                     ' Runs over the field count minus one, so the text after the last delimiter is
@@ -980,6 +981,7 @@ monor:
                 .SetDelimiters(XX2)
                 While Not .EndOfData
                     XXX2 = .ReadFields
+                    indeks = 0
                     kol2 = XXX2.Length
                     kol2 = kol2 - 1
                     For i2 = 1 To kol2

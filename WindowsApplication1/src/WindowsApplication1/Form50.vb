@@ -1915,6 +1915,7 @@ Public Class Form50
             While Not MyReader.EndOfData
                 currentRow = MyReader.ReadFields()
                 godrafik = currentRow
+                ind = 0
                 counter = godrafik.Length
                 counter = counter - 1
                 For ii = 1 To counter
@@ -1949,6 +1950,7 @@ Public Class Form50
             While Not MyReader.EndOfData
                 currentRow = MyReader.ReadFields()
                 godrafik = currentRow
+                ind = 0
                 counter = godrafik.Length
                 counter = counter - 1
                 For ii = 1 To counter
