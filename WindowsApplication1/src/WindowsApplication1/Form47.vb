@@ -112,7 +112,7 @@ Public Class Form47
                         bek = 1
                     ElseIf T1.Length < 2 Then
                         bek = 1
-                    ElseIf T1.Length > 2 Then
+                    Else
 
                         ' The added space lets an entry that starts with its number match: "3.
                         ' Сировина" becomes " 3. Сировина", which contains " 3. ". The leading
@@ -386,7 +386,7 @@ Public Class Form47
         numersk = " 25. " : obr()
         numersk = " 26. " : obr()
         numersk = " 27. " : obr()
-        numersk = "28. " : obr()
+        numersk = " 28. " : obr()
         numersk = " 29. " : obr()
         numersk = " 30. " : obr()
         numersk = " 31. " : obr()
