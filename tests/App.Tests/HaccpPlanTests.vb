@@ -142,7 +142,7 @@ Public Class HaccpPlanTests
                                          For Each b In {w.TextBox3, w.TextBox5, w.TextBox6, w.TextBox7, w.TextBox8, w.TextBox9, w.TextBox11}
                                              b.Text = "значення " & b.Name
                                          Next
-                                         Pump(300)
+                                         ' Saved at once, before Form49's timer has copied the boxes.
                                          w.Button1.PerformClick()
                                      End Sub)
                 e.Button3.PerformClick()

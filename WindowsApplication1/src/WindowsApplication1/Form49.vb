@@ -1238,38 +1238,39 @@ Public Class Form49
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         polnota = 0
-        If Trim(TextBox1.Text.Length) < 3 Then
+        If Trim(TextBox1.Text).Length < 3 Then
             polnota = 1
         End If
-        If Trim(TextBox2.Text.Length) < 3 Then
+        If Trim(TextBox2.Text).Length < 3 Then
             polnota = 1
         End If
-        If Trim(TextBox3.Text.Length) < 3 Then
+        If Trim(TextBox3.Text).Length < 3 Then
             polnota = 1
         End If
-        If Trim(TextBox4.Text.Length) < 3 Then
+        If Trim(TextBox4.Text).Length < 3 Then
             polnota = 1
         End If
-        If Trim(TextBox5.Text.Length) < 3 Then
+        If Trim(TextBox5.Text).Length < 3 Then
             polnota = 1
         End If
-        If Trim(TextBox6.Text.Length) < 3 Then
+        If Trim(TextBox6.Text).Length < 3 Then
             polnota = 1
         End If
-        If Trim(TextBox7.Text.Length) < 3 Then
+        If Trim(TextBox7.Text).Length < 3 Then
             polnota = 1
         End If
-        If Trim(TextBox8.Text.Length) < 3 Then
+        If Trim(TextBox8.Text).Length < 3 Then
             polnota = 1
         End If
-        If Trim(TextBox9.Text.Length) < 3 Then
+        If Trim(TextBox9.Text).Length < 3 Then
             polnota = 1
         End If
-        If Trim(TextBox11.Text.Length) < 3 Then
+        If Trim(TextBox11.Text).Length < 3 Then
             polnota = 1
         End If
 
         If polnota = 0 Then
+            Timer1_Tick(Timer1, EventArgs.Empty)
             sohr()
             Me.Close()
         Else
@@ -1747,6 +1748,7 @@ Public Class Form49
         If TB = 11 Then
             TextBox11.Text = Replace(Form3.RichTextBox1.Text, perenos, vbNewLine)
         End If
+        Form3.Dispose()
     End Sub
 End Class
 End Namespace

@@ -2366,6 +2366,7 @@ Public Class Form50
         If TB = 11 Then
             TextBox11.Text = Replace(forma46.RichTextBox1.Text, perenos, vbNewLine)
         End If
+        forma46.Dispose()
     End Sub
 
 
