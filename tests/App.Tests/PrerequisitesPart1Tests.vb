@@ -120,7 +120,7 @@ Public Class PrerequisitesPart1Tests
     End Sub
 
     <Fact>
-    Public Sub ARunCountsAReadingThatForm5RoundsOntoALimitAsANonconformity()
+    Public Sub ARunCountsAReadingJustInsideALimitAsNormal()
         Run(Sub()
                 Dim f = OpenForm1()
                 CreateFromTemplate(f, "Холод")
@@ -129,10 +129,10 @@ Public Class PrerequisitesPart1Tests
                 f.DataGridView1.Rows.Add("Камера 1", "0", "4", "3.5")
                 Invoke(f, "Button15_Click", Nothing, EventArgs.Empty)
                 Dim rec = Directory.GetFiles(Directory.GetDirectories("moduli/mod1001").Single(), "*.haccp").Single()
-                Assert.True(File.Exists(Path.ChangeExtension(rec, ".n")))
+                Assert.False(File.Exists(Path.ChangeExtension(rec, ".n")))
                 Dim f5 As New Form5 With {.holod_file = Path.ChangeExtension(rec, ".holod")}
                 f5.Show()
-                Assert.Equal("Невідповідність", f5.DataGridView1.Rows(0).Cells(4).Value)
+                Assert.Equal("Норма", f5.DataGridView1.Rows(0).Cells(4).Value)
             End Sub)
     End Sub
 

@@ -187,7 +187,7 @@ Public Class PrerequisitesPart2Tests
                     File.WriteAllText(dir & "kn" & n & ".haccp", "0") : File.WriteAllText(dir & "kv" & n & ".haccp", "4")
                 Next
                 RunMonitoring(f14, Sub(f)
-                                       ' Form5 rounds 3.5 to 4, the upper limit, which it counts as a nonconformity.
+                                       ' 3.5 lies inside 0 to 4; 4 is on the upper limit, which counts as a nonconformity.
                                        Dim pok = {"3.5", "2", "4"}
                                        For i = 0 To 2
                                            f.DataGridView1.Rows(i).Cells(3).Value = pok(i)
@@ -200,7 +200,7 @@ Public Class PrerequisitesPart2Tests
                 Dim f5 As New Form5 With {.holod_file = rec & ".holod"}
                 f5.Show()
                 Dim verdicts = f5.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(x) Not x.IsNewRow).ToDictionary(Function(x) CStr(x.Cells(0).Value), Function(x) CStr(x.Cells(4).Value))
-                Assert.Equal({"Невідповідність", "Норма", "Невідповідність"}, verdicts.Values)
+                Assert.Equal({"Норма", "Норма", "Невідповідність"}, verdicts.Values)
                 For Each v In verdicts
                     Assert.Equal(v.Value = "Невідповідність", nevid.Contains(v.Key & ":"))
                 Next

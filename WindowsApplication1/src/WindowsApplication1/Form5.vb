@@ -83,13 +83,13 @@ Public Class Form5
             Dim s6 As String
             Dim s11 As String
             Dim s4 As String
-            Dim number1, number2, number3 As Integer
+            Dim number1, number2, number3 As Double
             Dim s44 As Integer
             s1 = fields(n)
             n = n + 1
             s2 = fields(n)
-            ' Val reads only the leading number, and a non-numeric field gives 0. The Integer
-            ' assignment rounds fractions, so "7.6" is compared as 8.
+            ' Val reads only the leading number, and a non-numeric field gives 0. Fractions
+            ' are kept, so "7.6" is compared as 7.6.
             number1 = Val(fields(n))
             n = n + 1
             s3 = fields(n)

@@ -733,11 +733,11 @@ Module Module1
     End Sub
     ''' <summary>
     ''' Form5's rule for a measurement, which the runs of Form1 and Form16 follow: the reading and
-    ''' the limits are taken with Val into whole numbers, and a reading at or outside a limit is a
+    ''' the limits are taken with Val, fractions kept, and a reading at or outside a limit is a
     ''' nonconformity.
     ''' </summary>
     Public Function poza_norm(pok As String, niz As String, verh As String) As Boolean
-        Dim p As Integer = Val(pok), n As Integer = Val(niz), v As Integer = Val(verh)
+        Dim p As Double = Val(pok), n As Double = Val(niz), v As Double = Val(verh)
         Return p <= n OrElse p >= v
     End Function
 
