@@ -215,6 +215,13 @@ Public Class HaccpPlanTests
                 Invoke(f, "PictureBox3_Click", f, EventArgs.Empty)
                 Dim word = Application.OpenForms.Cast(Of Form)().Single(Function(x) x.GetType() Is GetType(Form))
                 Assert.Contains("KTK № 2", word.Controls(0).Text)
+                ' Back from the plan, an edit is saved into the control point still shown, not the last one tabled.
+                Invoke(f, "Button19_Click", f, EventArgs.Empty)
+                f.TextBox3.Text = "t≤3°C"
+                Invoke(f, "Button1_Click", f, EventArgs.Empty)
+                Dim k = Fields("moduli/shem/1.blok_ktk")
+                Assert.Equal("t≤3°C", k(0))
+                Assert.Equal("t≤5°C", k(9))
             End Sub)
     End Sub
 

@@ -353,6 +353,9 @@ Public Class Form50
         Dim richt As String
         Dim Tstr6 As String
 
+        If ListBox2.SelectedItem Is Nothing Then
+            Exit Sub
+        End If
         PictureBox5.Visible = False
         PictureBox1.Visible = True
         Button1.Visible = False
@@ -404,8 +407,8 @@ Public Class Form50
 
         ' The ninth field links the CCP to a chart step. If it is longer than six characters, the
         ' first three hold the step number and the rest names another chart file under
-        ' .\moduli\shem\; an empty rest means fields is used. Otherwise the whole field is the
-        ' step number. "005 7.blok" points to step 5 of 7.blok.
+        ' .\moduli\shem\; an empty rest means the selected chart's own file. Otherwise the whole
+        ' field is the step number. "005 7.blok" points to step 5 of 7.blok.
         filestr = fields2(k - 1)
 
         If filestr.Length > 6 Then
@@ -415,9 +418,7 @@ Public Class Form50
             ' 18.
             Zstr = Zstr * 4
             If filestr = "" Then
-                ' fields is written only by pola, so it holds the row of the last chart file over
-                ' 100 characters that pola parsed.
-                fields3 = fields
+                fields3 = chartRow(".\moduli\shem\" + Masif(ListBox1.SelectedIndex).ToString + ".blok")
             Else
 
                 filestr = ".\moduli\shem\" + filestr
@@ -443,7 +444,7 @@ Public Class Form50
             Zstr = Trim(filestr)
             Zstr = Zstr * 4
             filestr = ""
-            fields3 = fields
+            fields3 = chartRow(".\moduli\shem\" + Masif(ListBox1.SelectedIndex).ToString + ".blok")
         End If
         Tstr1 = Trim(fields3(Zstr - 4))
         ' The step title carries a 26-character prefix that is cut off here; a shorter title
@@ -465,6 +466,17 @@ Public Class Form50
         delegat = Replace(delegat, ".\moduli\", "")
         delegat = Replace(delegat, "\", "_")
     End Sub
+
+    Private Function chartRow(ByVal path As String) As String()
+        Dim lastRow As String() = Nothing
+        Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(path)
+            MyReader.SetDelimiters("########")
+            While Not MyReader.EndOfData
+                lastRow = MyReader.ReadFields()
+            End While
+        End Using
+        Return lastRow
+    End Function
 
     ''' <summary>
     ''' Handles Click despite its name, and records which box the large editor opens.
@@ -2463,13 +2475,14 @@ Public Class Form50
 
     ''' <summary>
     ''' Fills pl1 to pl11 for CCP ktk from fields2, with the same offsets as
-    ''' ListBox2_SelectedIndexChanged but in plan column order. It also sets kt, so after the plan
-    ''' is built kt holds the last CCP in the table.
+    ''' ListBox2_SelectedIndexChanged but in plan column order. It sets kt for interval2 and then
+    ''' restores the previous kt.
     ''' </summary>
     Public Sub plan()
         Dim priv As String
         Dim dro, rar As String
         Dim k As Integer
+        Dim ktWas As Integer = kt
         k = Val(ktk)
 
         pl2 = "KTK № " + k.ToString
@@ -2490,7 +2503,7 @@ Public Class Form50
             filestr = Trim(filestr.Substring(3))
             Zstr = Zstr * 4
             If filestr = "" Then
-                fields3 = fields
+                fields3 = chartRow(".\moduli\shem\" + Masif(ListBox1.SelectedIndex).ToString + ".blok")
             Else
 
                 filestr = ".\moduli\shem\" + filestr
@@ -2514,7 +2527,7 @@ Public Class Form50
             Zstr = Trim(filestr)
             Zstr = Zstr * 4
             filestr = ""
-            fields3 = fields
+            fields3 = chartRow(".\moduli\shem\" + Masif(ListBox1.SelectedIndex).ToString + ".blok")
         End If
 
         priv = Trim(fields3(Zstr - 4))
@@ -2530,6 +2543,7 @@ Public Class Form50
         ' editor screen does not show.
         pl3 = dro + vbNewLine + vbNewLine + rar
         interval2()
+        kt = ktWas
 
     End Sub
 
