@@ -472,6 +472,9 @@ Public Class Form54
                 For hg As Long = 1 To 30
 
                     Dim zi2 As String = ".\moduli\shem\" & bh & "blok\" & hg & "\" & god
+                    kolvo = "0"
+                    nesootv = "0"
+                    risenie = "0"
 
                     shem = ".\moduli\shem\" & bh & ".blok"
 
@@ -716,12 +719,12 @@ Public Class Form54
                             fields3 = bm2
                         End While
                     End Using
+                    op1 = Trim(fields3(kt - 4))
+                    ' The first 26 characters are dropped. The field must be at least 26 characters
+                    ' long, or Substring throws.
+                    op1 = op1.Substring(26)
+                    op1 = Replace(op1, "<br>", vbCrLf)
                 End If
-                op1 = Trim(fields3(kt - 4))
-                ' The first 26 characters are dropped. The field must be at least 26 characters
-                ' long, or Substring throws.
-                op1 = op1.Substring(26)
-                op1 = Replace(op1, "<br>", vbCrLf)
 
             End If
         End If
@@ -1051,6 +1054,7 @@ Public Class Form54
                 reco2 = ""
                 inter2 = ""
                 minn = 0
+                otstoit = 0
 
                 c2 = Dir2.Item(i2)
 
@@ -1275,6 +1279,8 @@ Public Class Form54
                                     dnii = "Жодного разу не проводилося"
                                     skoroo = "&nbsp;"
 
+                                Else
+                                    dnii = "20" & tx_todn & "." & tx_tomes & "." & tx_today & " в " & tx_tocas & ":" & tx_tomin
                                 End If
 
 
@@ -1607,6 +1613,8 @@ Public Class Form54
                                                         dnii = "Жодного разу не проводилося"
                                                         skoroo = "&nbsp;"
 
+                                                    Else
+                                                        dnii = "20" & tx_todn & "." & tx_tomes & "." & tx_today & " в " & tx_tocas & ":" & tx_tomin
                                                     End If
 
                                                     tabl2p = tabl2p & "<tr><td><p style='font-size: 10pt'>" & nasv & reco & "</font></td><td><p style='font-size: 10pt'>" & dnii & "</font></td><td><p style='font-size: 10pt'>" & zagl & "</font></td><td><p style='font-size: 10pt'>" & skoroo & "</font></td></tr>"
@@ -1677,6 +1685,7 @@ Public Class Form54
         End If
 
         If WebBrowser1.DocumentText.IndexOf("502") > -1 Then
+            Timer3.Stop()
             WebBrowser1.Navigate(Application.StartupPath & "\" & "moduli\otcet_publik.htm")
             MessageBox.Show("Сервер перегружен, повторите отправку отчета", "Сообщение")
         End If
