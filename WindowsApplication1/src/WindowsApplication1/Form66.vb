@@ -21,9 +21,9 @@ Public Class Form66
             End If
         End If
 
-        If S_put.Substring(S_put.Length - 1) = "\" Then
+        If Not String.IsNullOrEmpty(S_put) AndAlso S_put.Substring(S_put.Length - 1) = "\" Then
             S_put = S_put.Substring(0, S_put.Length - 1)
-        ElseIf S_put.Substring(S_put.Length - 1) = "/" Then
+        ElseIf Not String.IsNullOrEmpty(S_put) AndAlso S_put.Substring(S_put.Length - 1) = "/" Then
             S_put = S_put.Substring(0, S_put.Length - 1)
         End If
 
@@ -153,7 +153,7 @@ Public Class Form66
             sg = vbCrLf & " Обновлено " & nu & " записей за 20" & S_god & "год"
             S_god = S_god + 1
             ' создание в файловом каталоге в S_katalog текущего и за предыдущий год файл фиксирующей обновление на рабочей станции
-            My.Computer.FileSystem.WriteAllText(S_katalog & "\" & S_data.Substring(8, 2) & ".ric", "", True)
+            My.Computer.FileSystem.WriteAllText(S_katalog & "\" & S_god & ".ric", "", True)
 
         End If
 
