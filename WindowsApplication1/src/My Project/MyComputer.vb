@@ -67,6 +67,10 @@ Namespace My
             VbFs.DeleteDirectory(UnixPath(directory), showUI, recycle)
         End Sub
 
+        Public Sub DeleteDirectory(directory As String, showUI As Microsoft.VisualBasic.FileIO.UIOption, recycle As Microsoft.VisualBasic.FileIO.RecycleOption, onUserCancel As Microsoft.VisualBasic.FileIO.UICancelOption)
+            VbFs.DeleteDirectory(UnixPath(directory), showUI, recycle, onUserCancel)
+        End Sub
+
         Public Sub CopyDirectory(sourceDirectoryName As String, destinationDirectoryName As String)
             VbFs.CopyDirectory(UnixPath(sourceDirectoryName), UnixPath(destinationDirectoryName))
         End Sub

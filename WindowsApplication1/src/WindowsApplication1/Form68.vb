@@ -44,11 +44,13 @@ Public Class Form68
             If F45.Dialog = 1 Then
                 My.Computer.FileSystem.DeleteDirectory(".\moduli_s", _
                         Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, _
-                       Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+                       Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin, _
+                       Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                 If My.Computer.FileSystem.DirectoryExists(".\moduli_u") = True Then
                     My.Computer.FileSystem.DeleteDirectory(".\moduli_u", _
                             Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, _
-                           Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+                           Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin, _
+                           Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                 End If
                 Me.Close()
             End If
@@ -65,11 +67,13 @@ Public Class Form68
             If F45.Dialog = 1 Then
                 My.Computer.FileSystem.DeleteDirectory(".\moduli_u", _
                         Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, _
-                       Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+                       Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin, _
+                       Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             End If
             If F45.Dialog = 2 Then
                 Me.Close()
             End If
+            If My.Computer.FileSystem.DirectoryExists(".\moduli_u") = True Then Exit Sub
         End If
         Label2.Visible = True
         Timer1.Start()
