@@ -43,7 +43,8 @@ Public Class Form69
                 If My.Computer.FileSystem.DirectoryExists(".\moduli_u") = True Then
                     My.Computer.FileSystem.DeleteDirectory(".\moduli_u", _
                             Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, _
-                           Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+                           Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin, _
+                           Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                 End If
                 Me.Close()
             End If
