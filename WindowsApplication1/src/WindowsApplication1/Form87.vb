@@ -44,6 +44,7 @@ Public Class Form87
         sohrtabl()
     End Sub
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         nS = DataGridView1.CurrentCell.RowIndex
         nK = DataGridView1.CurrentCell.ColumnIndex
         Button2.Visible = True
@@ -119,6 +120,7 @@ Public Class Form87
         DataGridView1.DefaultCellStyle.WrapMode = DataGridViewTriState.True
         ' Cleared first so changing the year does not mix rows from two files.
         DataGridView1.Rows.Clear()
+        Button2.Visible = False
         Dim re As Boolean = My.Computer.FileSystem.FileExists(mod2)
         If re = True Then
             Dim FileName As String = mod2
