@@ -639,7 +639,7 @@ Public Class Form35
         '----------------- А2 -----------------
 
         DataGridView1.Rows.Add("Дата і час проведення:", L2)
-        A3 = A3 & fro1 & "ДДата і час проведення:" & fro2 & L2 & fro3
+        A3 = A3 & fro1 & "Дата і час проведення:" & fro2 & L2 & fro3
         tb3 = L2
 
         '--------------------------------------------------
@@ -677,7 +677,7 @@ Public Class Form35
             DataGridView1.Rows.Add("Розділ № 1:", Ln)
             '-------------------Формирование протокола № 1
             txt1 = Replace(Ln, vbCrLf, "<br><br>")
-            A3 = A3 & fro1 & "РРозділ № 1:" & fro2 & txt1 & fro3
+            A3 = A3 & fro1 & "Розділ № 1:" & fro2 & txt1 & fro3
             tb8 = Ln
 
         End If

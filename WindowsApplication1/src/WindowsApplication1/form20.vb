@@ -125,7 +125,7 @@ Public Class Form20
                         If files.Count > 0 Then
 
                             DataGridView1.Rows.Add(fileContents, "Процесуальний", "20" + god, files.Count)
-                            A = A + "<tr><td><div align='center'>" + fileContents + "</div></td><td><div align='center'>ППроцесуальний</div></td><td><div align='center'>" + "20" + god + "</div></td><td><div align='center'>" & files.Count & "</div></td></tr>"
+                            A = A + "<tr><td><div align='center'>" + fileContents + "</div></td><td><div align='center'>Процесуальний</div></td><td><div align='center'>" + "20" + god + "</div></td><td><div align='center'>" & files.Count & "</div></td></tr>"
                         End If
                     End If
                 End If
