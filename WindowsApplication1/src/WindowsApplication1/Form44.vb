@@ -28,7 +28,7 @@ Public Class Form44
         Return ".\moduli\shem\" + fileshem.ToString + ".blok" + If(s = 0, "", s.ToString)
     End Function
 
-    Function polja(ByVal fail As String) As String()
+    Shared Function polja(ByVal fail As String) As String()
         If Not My.Computer.FileSystem.FileExists(fail) Then Return Nothing
         If My.Computer.FileSystem.ReadAllText(fail).Length <= 100 Then Return Nothing
         Dim fields() As String = Nothing

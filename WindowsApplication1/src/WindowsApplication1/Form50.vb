@@ -418,7 +418,7 @@ Public Class Form50
             ' 18.
             Zstr = Zstr * 4
             If filestr = "" Then
-                fields3 = chartRow(".\moduli\shem\" + Masif(ListBox1.SelectedIndex).ToString + ".blok")
+                fields3 = Form44.polja(".\moduli\shem\" + Masif(ListBox1.SelectedIndex).ToString + ".blok")
             Else
 
                 filestr = ".\moduli\shem\" + filestr
@@ -444,7 +444,7 @@ Public Class Form50
             Zstr = Trim(filestr)
             Zstr = Zstr * 4
             filestr = ""
-            fields3 = chartRow(".\moduli\shem\" + Masif(ListBox1.SelectedIndex).ToString + ".blok")
+            fields3 = Form44.polja(".\moduli\shem\" + Masif(ListBox1.SelectedIndex).ToString + ".blok")
         End If
         Tstr1 = Trim(fields3(Zstr - 4))
         ' The step title carries a 26-character prefix that is cut off here; a shorter title
@@ -466,17 +466,6 @@ Public Class Form50
         delegat = Replace(delegat, ".\moduli\", "")
         delegat = Replace(delegat, "\", "_")
     End Sub
-
-    Private Function chartRow(ByVal path As String) As String()
-        Dim lastRow As String() = Nothing
-        Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(path)
-            MyReader.SetDelimiters("########")
-            While Not MyReader.EndOfData
-                lastRow = MyReader.ReadFields()
-            End While
-        End Using
-        Return lastRow
-    End Function
 
     ''' <summary>
     ''' Handles Click despite its name, and records which box the large editor opens.
@@ -2503,7 +2492,7 @@ Public Class Form50
             filestr = Trim(filestr.Substring(3))
             Zstr = Zstr * 4
             If filestr = "" Then
-                fields3 = chartRow(".\moduli\shem\" + Masif(ListBox1.SelectedIndex).ToString + ".blok")
+                fields3 = Form44.polja(".\moduli\shem\" + Masif(ListBox1.SelectedIndex).ToString + ".blok")
             Else
 
                 filestr = ".\moduli\shem\" + filestr
@@ -2527,7 +2516,7 @@ Public Class Form50
             Zstr = Trim(filestr)
             Zstr = Zstr * 4
             filestr = ""
-            fields3 = chartRow(".\moduli\shem\" + Masif(ListBox1.SelectedIndex).ToString + ".blok")
+            fields3 = Form44.polja(".\moduli\shem\" + Masif(ListBox1.SelectedIndex).ToString + ".blok")
         End If
 
         priv = Trim(fields3(Zstr - 4))
