@@ -401,6 +401,8 @@ Public Class RegistersTests
                 main.dovidka_aktsvazia = 0
                 WithMessages(Sub(msgs) Invoke(f, "PictureBox2_Click", f.PictureBox2, EventArgs.Empty))
                 Assert.Equal(1, shown)
+                f.Button1.PerformClick()
+                Assert.True(f.WebBrowser1.Visible)
             End Sub)
     End Sub
 End Class

@@ -684,11 +684,9 @@ Public Class Form100
         A2 = ""
         A2 = A2.Replace(vbCrLf, "<br>")
         Dim textstr As String = fr1 + A1 + fr2 + A2 + fr3 + A3 + fr6
-        ' The file is written relative to the current directory but opened through StartupPath.
-        ' The two are the same file only when the program runs from its own folder.
         My.Computer.FileSystem.WriteAllText("moduli\monit.htm", textstr, False)
         Panel7.Visible = True
-        WebBrowser1.Navigate(Application.StartupPath & "\" & "moduli\monit.htm")
+        WebBrowser1.Navigate(CurDir() & "\" & "moduli\monit.htm")
 
     End Sub
 

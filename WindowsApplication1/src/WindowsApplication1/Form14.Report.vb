@@ -78,13 +78,11 @@ Partial Public Class Form14
         ' --------- ------------------------------------------------------------ 
         sapis = sapis.Replace(Chr(13) + Chr(10), "<br>")
         sapis = sapis.Replace(Chr(10), "<br>")
-        ' The file is written with a relative path but browsed by StartupPath. Both name the same
-        ' file only while the working directory is the startup folder.
         My.Computer.FileSystem.WriteAllText("moduli\monit.htm", sapis, False)
         ' ------------------- вывод окна просмотра  (webbrowser) -------------------------
         Panel3.BringToFront()
         Panel3.Visible = True
-        WebBrowser1.Navigate(Application.StartupPath + "\moduli\monit.htm")
+        WebBrowser1.Navigate(CurDir() + "\moduli\monit.htm")
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click

@@ -511,12 +511,10 @@ Partial Public Class Form15
         Dim text2 As String
         text2 = A3
 
-        ' The file is written relative to the current directory, but Navigate uses StartupPath.
-        ' Both paths match only when the two folders are the same.
         My.Computer.FileSystem.WriteAllText("moduli\monit.htm", text2, False)
         Panel7.Visible = True
 
-        WebBrowser1.Navigate(System.Windows.Forms.Application.StartupPath + "\moduli\monit.htm")
+        WebBrowser1.Navigate(CurDir() + "\moduli\monit.htm")
 
     End Sub
 
@@ -550,7 +548,7 @@ Partial Public Class Form15
 
         Panel7.Visible = True
 
-        WebBrowser1.Navigate(System.Windows.Forms.Application.StartupPath + "\moduli\monit.htm")
+        WebBrowser1.Navigate(CurDir() + "\moduli\monit.htm")
 
     End Sub
 End Class

@@ -610,7 +610,7 @@ Osob_kib & "</td>" &
         My.Computer.FileSystem.WriteAllText("moduli\monit.htm", S_prot2, False)
 
         Panel7.Visible = True
-        WebBrowser1.Navigate(Application.StartupPath & "\moduli\monit.htm")
+        WebBrowser1.Navigate(CurDir() & "\moduli\monit.htm")
 
 
     End Sub

@@ -324,12 +324,10 @@ Partial Public Class Form3
         PictureBox8.Visible = False
         raw = fr1 + tb1 + fr2 + tb2 + fr3 + tb3 + fr4 + tb4 + fr5 + tb5 + fr6 + tb6 + fr7 + tb7 + fr8 + tb8 + fr9 + tb9 + fr10
 
-        ' Written relative to the current directory but opened via StartupPath. Both must be the
-        ' same folder for the browser to show this file.
         My.Computer.FileSystem.WriteAllText("moduli" + "\monit.htm", raw, False)
 
         Panel7.Visible = True
-        WebBrowser1.Navigate(Application.StartupPath & "\moduli\monit.htm")
+        WebBrowser1.Navigate(CurDir() & "\moduli\monit.htm")
 
     End Sub
 
@@ -436,7 +434,7 @@ Partial Public Class Form3
         My.Computer.FileSystem.WriteAllText("moduli" + "\monit.htm", sapis, False)
 
         Panel7.Visible = True
-        WebBrowser1.Navigate(Application.StartupPath & "\moduli\monit.htm")
+        WebBrowser1.Navigate(CurDir() & "\moduli\monit.htm")
 
     End Sub
 

@@ -987,12 +987,10 @@ Public Class Form35
         PictureBox8.Visible = False
 
         html_text7 = A3
-        ' The file is written relative to the current directory but opened relative to
-        ' StartupPath, so both must be the same folder.
         My.Computer.FileSystem.WriteAllText("moduli\monit.htm", html_text7, False) ' записали 
         Panel7.Visible = True
 
-        WebBrowser1.Navigate(Application.StartupPath & "\" & "moduli\monit.htm")
+        WebBrowser1.Navigate(CurDir() & "\" & "moduli\monit.htm")
 
     End Sub
 
@@ -1025,7 +1023,7 @@ Public Class Form35
         My.Computer.FileSystem.WriteAllText("moduli\monit.htm", sapis, False) ' записали 
         Panel7.Visible = True
 
-        WebBrowser1.Navigate(Application.StartupPath & "\" & "moduli\monit.htm")
+        WebBrowser1.Navigate(CurDir() & "\" & "moduli\monit.htm")
 
 
     End Sub

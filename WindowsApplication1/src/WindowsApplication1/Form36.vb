@@ -21,7 +21,7 @@ Public Class Form36
         Timer1.Start()
         WebBrowser1.Navigate(Application.StartupPath & "\moduli\1.htm")
 
-        If My.Computer.FileSystem.FileExists(".\moduli\otcet_publik.htm") Then WebBrowser1.Navigate(Application.StartupPath & "\moduli\otcet_publik.htm")
+        If My.Computer.FileSystem.FileExists(".\moduli\otcet_publik.htm") Then WebBrowser1.Navigate(CurDir() & "\moduli\otcet_publik.htm")
 
     End Sub
 
@@ -54,9 +54,9 @@ Public Class Form36
             Timer2.Start()
         End If
 
-        ' Any "502" anywhere in the page counts; the retry opens a new Form36 modally, which
-        ' reloads and resubmits.
-        If WebBrowser1.DocumentText.IndexOf("502") > -1 Then
+        ' A "502" in the page title marks the server's overload page; the report page and its data
+        ' are not matched. The retry opens a new Form36 modally, which reloads and resubmits.
+        If WebBrowser1.DocumentTitle.IndexOf("502") > -1 Then
             Timer1.Stop()
             MessageBox.Show("Сервер перегружен, повторите отправку отчета", "Сообщение")
             Me.Visible = False

@@ -308,7 +308,7 @@ Partial Public Class Form37
         My.Computer.FileSystem.WriteAllText("moduli\monit.htm", sapis, False)
         Panel3.Visible = True
         Panel3.BringToFront()
-        WebBrowser1.Navigate(Application.StartupPath & "\moduli\monit.htm")
+        WebBrowser1.Navigate(CurDir() & "\moduli\monit.htm")
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click

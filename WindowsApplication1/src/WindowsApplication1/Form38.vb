@@ -1701,11 +1701,9 @@ HITTI:
         ' Line breaks become <br> after assembly, so breaks inside the label texts are converted
         ' too.
         sapis = sapis.Replace(vbCrLf, "<br>")
-        ' Written relative to the current directory but opened from Application.StartupPath; both
-        ' must name the same folder.
         My.Computer.FileSystem.WriteAllText("moduli\monit.htm", sapis, False)
         Panel3.Visible = True
-        WebBrowser1.Navigate(Application.StartupPath & "\moduli\monit.htm")
+        WebBrowser1.Navigate(CurDir() & "\moduli\monit.htm")
     End Sub
 
     Private Sub Button19_Click(sender As System.Object, e As System.EventArgs) Handles Button19.Click

@@ -952,11 +952,9 @@ Public Class Form40
         PictureBox8.Visible = False
         Dim tl As String
         tl = A3
-        ' The file is written relative to the current directory but read from StartupPath. Both
-        ' must name the same folder, or the browser shows an old or missing file.
         My.Computer.FileSystem.WriteAllText("moduli\monit.htm", tl, False)
         Panel7.Visible = True
-        WebBrowser1.Navigate(Application.StartupPath & "\moduli\monit.htm")
+        WebBrowser1.Navigate(CurDir() & "\moduli\monit.htm")
 
     End Sub
 
@@ -999,7 +997,7 @@ Public Class Form40
 
         My.Computer.FileSystem.WriteAllText("moduli\monit.htm", sapis, False)
         Panel7.Visible = True
-        WebBrowser1.Navigate(Application.StartupPath & "\moduli\monit.htm")
+        WebBrowser1.Navigate(CurDir() & "\moduli\monit.htm")
     End Sub
 
     Private Sub PictureBox5_Click(sender As Object, e As EventArgs) Handles PictureBox5.Click

@@ -88,6 +88,8 @@ Public Class Form43
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         ' Handle ListBox1.SelectedIndexChanged
+        ' Clearing the list in pola leaves no diagram selected, and the buttons stay disabled.
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
         Button1.Enabled = True
         Button6.Enabled = True
         Button3.Enabled = True

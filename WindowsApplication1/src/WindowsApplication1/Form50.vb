@@ -2099,12 +2099,9 @@ Public Class Form50
         sapis = sapis.Replace(vbNewLine, "<br>")
 
 
-        ' The file is written relative to the working directory but opened through
-        ' Application.StartupPath, so the two must be the same folder, as for every ".\moduli"
-        ' path.
         My.Computer.FileSystem.WriteAllText("moduli\monit.htm", sapis, False)
         Panel3.Visible = True
-        WebBrowser1.Navigate(Application.StartupPath + "\moduli\monit.htm")
+        WebBrowser1.Navigate(CurDir() + "\moduli\monit.htm")
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
@@ -2450,7 +2447,7 @@ Public Class Form50
         sapis = sapis & "</table>"
         My.Computer.FileSystem.WriteAllText("moduli\monit.htm", sapis, False)
         Panel3.Visible = True
-        WebBrowser1.Navigate(Application.StartupPath + "\moduli\monit.htm")
+        WebBrowser1.Navigate(CurDir() + "\moduli\monit.htm")
 
     End Sub
     ''' <summary>

@@ -209,9 +209,7 @@ Public Class Form54
 
         sapis = BODI & GLTABL1 & GLTABL2 & GLTABL3 & BODI2
 
-        ' otcet.htm is the source read by Timer1_Tick, doc and SaveFileDialog1_FileOk. Relative
-        ' paths resolve against the current directory, while the WebBrowser paths use
-        ' Application.StartupPath, so both must point to the same folder.
+        ' otcet.htm is the source read by Timer1_Tick, doc and SaveFileDialog1_FileOk.
         My.Computer.FileSystem.WriteAllText(("moduli\otcet.htm"), sapis, False)
 
         ' Timer1 ticks once, a second after load, and then stops itself.
@@ -261,7 +259,7 @@ Public Class Form54
 
 
         PictureBox1.Visible = False
-        WebBrowser1.Navigate(Application.StartupPath & "\" & "moduli\otcet.htm")
+        WebBrowser1.Navigate(CurDir() & "\" & "moduli\otcet.htm")
         Timer1.Stop()
     End Sub
     ''' <summary>
@@ -1653,7 +1651,7 @@ Public Class Form54
     Private Sub PictureBox61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         If My.Computer.Network.IsAvailable Then
-            WebBrowser1.Navigate(Application.StartupPath & "\" & "moduli\otcet_publik.htm")
+            WebBrowser1.Navigate(CurDir() & "\" & "moduli\otcet_publik.htm")
 
             Timer3.Start()
 
@@ -1680,13 +1678,13 @@ Public Class Form54
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
 
         If WebBrowser1.DocumentText.IndexOf("не может отобразить эту веб-страницу") > -1 Then
-            WebBrowser1.Navigate(Application.StartupPath & "\" & "moduli\otcet_publik.htm")
+            WebBrowser1.Navigate(CurDir() & "\" & "moduli\otcet_publik.htm")
             MessageBox.Show("Операция не выполнена, проблемы на сервере", "Сообщение")
         End If
 
-        If WebBrowser1.DocumentText.IndexOf("502") > -1 Then
+        If WebBrowser1.DocumentTitle.IndexOf("502") > -1 Then
             Timer3.Stop()
-            WebBrowser1.Navigate(Application.StartupPath & "\" & "moduli\otcet_publik.htm")
+            WebBrowser1.Navigate(CurDir() & "\" & "moduli\otcet_publik.htm")
             MessageBox.Show("Сервер перегружен, повторите отправку отчета", "Сообщение")
         End If
 

@@ -458,8 +458,9 @@ Public Class Form63
 
         File_Ex = My.Computer.FileSystem.FileExists(".\moduli\inspektor\1.html")
         If File_Ex = True Then
-            Me.WebBrowser1.Navigate(Application.StartupPath & "\moduli\inspektor\1.html")
-            Me.WebBrowser1.Document.Encoding = "windows-1251"
+            Me.WebBrowser1.Navigate(CurDir() & "\moduli\inspektor\1.html")
+            ' Navigation is asynchronous: on the first show there is no document yet.
+            If Me.WebBrowser1.Document IsNot Nothing Then Me.WebBrowser1.Document.Encoding = "windows-1251"
         End If
 
     End Sub

@@ -51,11 +51,13 @@ Partial Public Class haccp
             If My.Computer.FileSystem.FileExists("moduli\setinter.txt") = True Then
                 a = Trim(My.Computer.FileSystem.ReadAllText("moduli\setinter.txt"))
                 If a.IndexOf(vbCrLf) > -1 Then
-                    a = Trim(put_internet_sprav.Substring(0, put_internet_sprav.IndexOf(vbCrLf)))
+                    a = Trim(a.Substring(0, a.IndexOf(vbCrLf)))
                 End If
                 a = a & "download.php?attachment=haccp_manfger.pdf"
             End If
         End If
+        ' Without setinter.txt there is no address to download from.
+        If a = "" Then Exit Sub
         If My.Computer.Network.IsAvailable = True Then
 
             MessageBox.Show("Внимание сейчас с помощь Вашего браузера, который используется по умолчанию будет скачен Самоучитель в файле  haccp_manfger.pdf в папку которая настроена для скачивания файлов." & vbCrLf & vbCrLf & "Открыть этот файл можно с помощью специального PDF-ПРОСМОТРЩИКА, скачать который можно в интернете." & vbCrLf & vbCrLf & "Для возвращения в основную программу просто закройте браузер. ", "Сообщение")
