@@ -1672,8 +1672,8 @@ Public Class Form54
     End Sub
 
     ''' <summary>
-    ''' Checks the page shown after posting. On either error text it returns to the publishing page
-    ''' so the report can be sent again.
+    ''' Checks the page shown after posting. On the browser's error text, or a page title with
+    ''' "502", it returns to the publishing page so the report can be sent again.
     ''' </summary>
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
 
